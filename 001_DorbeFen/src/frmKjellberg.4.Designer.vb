@@ -1,0 +1,69 @@
+Partial Class frmKjellberg
+    Inherits System.Windows.Forms.Form
+
+#Region "Windows Form Designer generated code "
+    Public WithEvents _txtVelocita_4 As System.Windows.Forms.TextBox
+    Public WithEvents _Label1_4 As System.Windows.Forms.Label
+    Public WithEvents _Label3_4 As System.Windows.Forms.Label
+    Public WithEvents _labRitardoSfondamento_4 As System.Windows.Forms.Label
+    Public WithEvents _Label5_4 As System.Windows.Forms.Label
+    Public WithEvents _labRitardoControlloAltezza_4 As System.Windows.Forms.Label
+    Public WithEvents _Label9_4 As System.Windows.Forms.Label
+    Public WithEvents _labCorrenteSpigolo_4 As System.Windows.Forms.Label
+    Public WithEvents _Label11_4 As System.Windows.Forms.Label
+    Public WithEvents _labAltezzaSfondamento_4 As System.Windows.Forms.Label
+    Public WithEvents _Label13_4 As System.Windows.Forms.Label
+    Public WithEvents _labAltezzaInnesco_4 As System.Windows.Forms.Label
+    Public WithEvents _Label15_4 As System.Windows.Forms.Label
+    Public WithEvents _labTensioneArco_4 As System.Windows.Forms.Label
+    Public WithEvents _Label17_4 As System.Windows.Forms.Label
+    Public WithEvents _labCorrenteArco_4 As System.Windows.Forms.Label
+    Public WithEvents _Label19_4 As System.Windows.Forms.Label
+    Public WithEvents _labKerf_4 As System.Windows.Forms.Label
+    Public WithEvents _labVelocita_4 As System.Windows.Forms.Label
+    Public WithEvents _frmDatiGenerali_4 As System.Windows.Forms.GroupBox
+    Public WithEvents _frmGasPlasma_4 As System.Windows.Forms.GroupBox
+    Public WithEvents _tabStripKjellberg_TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents tabStripKjellberg As System.Windows.Forms.TabControl
+    Public WithEvents labModello As System.Windows.Forms.Label
+    Public WithEvents labTitolo As System.Windows.Forms.Label
+    Public WithEvents Label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label11 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label13 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label15 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label17 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label19 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label2 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label3 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label5 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label7 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label9 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents cbCorrente As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cbGasUsati As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cbMateriale As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cbSpessore As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cbTipoTaglio As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents frmDatiGenerali As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents frmGasPlasma As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents frmProcesso As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents labAltezzaInnesco As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labCorrenteSpigolo As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labAltezzaSfondamento As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labCorrenteArco As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labCorrenteNominale As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labGasPreflusso As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labGasSchermo As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labGasTaglio As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labGasUsati As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labMm As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labKerf As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labMateriale As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labRitardoInserzione As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labRitardoControlloAltezza As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labSpessore As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labRitardoSfondamento As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labTensioneArco As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labTipoTaglio As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labVelocita As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+#End Region
+End Class

@@ -1,0 +1,65 @@
+Partial Class frmThermal
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents _Label5_4 As System.Windows.Forms.Label
+	Public WithEvents _labRitardoInserzione_4 As System.Windows.Forms.Label
+	Public WithEvents _Label7_4 As System.Windows.Forms.Label
+	Public WithEvents _labRitardoMovimento_4 As System.Windows.Forms.Label
+	Public WithEvents _Label9_4 As System.Windows.Forms.Label
+	Public WithEvents _labAltezzaTaglio_4 As System.Windows.Forms.Label
+	Public WithEvents _Label11_4 As System.Windows.Forms.Label
+	Public WithEvents _labAltezzaTrasferimento_4 As System.Windows.Forms.Label
+	Public WithEvents _Label13_4 As System.Windows.Forms.Label
+	Public WithEvents _labAltezzaSfondamento_4 As System.Windows.Forms.Label
+	Public WithEvents _Label15_4 As System.Windows.Forms.Label
+	Public WithEvents _labTensioneArco_4 As System.Windows.Forms.Label
+	Public WithEvents _Label17_4 As System.Windows.Forms.Label
+	Public WithEvents _labCorrenteArco_4 As System.Windows.Forms.Label
+	Public WithEvents _Label19_4 As System.Windows.Forms.Label
+	Public WithEvents _labKerf_4 As System.Windows.Forms.Label
+	Public WithEvents _labVelocita_4 As System.Windows.Forms.Label
+	Public WithEvents _frmDatiGenerali_4 As System.Windows.Forms.GroupBox
+	Public WithEvents _txtPressionePreflusso_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtPressioneTaglio_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtPressioneProtezione_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtGasPreflusso_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtGasSchermo_4 As System.Windows.Forms.TextBox
+	Public WithEvents _txtGasTaglio_4 As System.Windows.Forms.TextBox
+	Public WithEvents _labPlasmaPreflusso_4 As System.Windows.Forms.Label
+	Public WithEvents _labGasPreflusso_4 As System.Windows.Forms.Label
+	Public WithEvents _labPlasmaTaglio_4 As System.Windows.Forms.Label
+	Public WithEvents _labGasTaglio_4 As System.Windows.Forms.Label
+	Public WithEvents _labPlasmaProtezione_4 As System.Windows.Forms.Label
+	Public WithEvents _labGasSchermo_4 As System.Windows.Forms.Label
+	Public WithEvents _frmGasPlasma_4 As System.Windows.Forms.GroupBox
+	Public WithEvents _tabStripThermal_TabPage3 As System.Windows.Forms.TabPage
+	Public WithEvents tabStripThermal As System.Windows.Forms.TabControl
+    Public WithEvents labModello As System.Windows.Forms.Label
+    Public WithEvents labTitolo As System.Windows.Forms.Label
+    Public WithEvents Label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label11 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label13 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label15 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label17 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label19 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label2 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label3 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label5 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label7 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label9 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents cbCorrente As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cbGasUsati As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cbMateriale As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cbSpessore As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cbTipoTaglio As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents frmDatiGenerali As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents frmGasPlasma As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents frmProcesso As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents labAltezzaSfondamento As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labAltezzaTaglio As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labAltezzaTrasferimento As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labCorrenteArco As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labCorrenteNominale As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents labGasPreflusso As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+#End Region 
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmWizardDati_WaterJet
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents txtVelocitaQ5 As System.Windows.Forms.TextBox
+    Public WithEvents txtVelocitaQ4 As System.Windows.Forms.TextBox
+    Public WithEvents txtVelocitaQ3 As System.Windows.Forms.TextBox
+    Public WithEvents txtVelocitaQ2 As System.Windows.Forms.TextBox
+    Public WithEvents txtVelocitaQ1 As System.Windows.Forms.TextBox
+    Public WithEvents txtVelocitaRaggioQ1 As System.Windows.Forms.TextBox
+    Public WithEvents txtVelocitaRaggioQ2 As System.Windows.Forms.TextBox
+    Public WithEvents txtVelocitaRaggioQ3 As System.Windows.Forms.TextBox
+    Public WithEvents txtVelocitaRaggioQ4 As System.Windows.Forms.TextBox
+    Public WithEvents txtVelocitaRaggioQ5 As System.Windows.Forms.TextBox
+    Public WithEvents txtSpazioAccQ1 As System.Windows.Forms.TextBox
+    Public WithEvents txtSpazioAccQ2 As System.Windows.Forms.TextBox
+    Public WithEvents txtSpazioAccQ3 As System.Windows.Forms.TextBox
+    Public WithEvents txtSpazioAccQ4 As System.Windows.Forms.TextBox
+    Public WithEvents txtSpazioAccQ5 As System.Windows.Forms.TextBox
+    Public WithEvents labAttesaScarico As System.Windows.Forms.Label
+    Public WithEvents txtAttesaScarico As System.Windows.Forms.TextBox
+    Public WithEvents txtVelocitaInUscita As System.Windows.Forms.TextBox
+    Public WithEvents txtAnticipoRallentamento As System.Windows.Forms.TextBox
+    Public WithEvents txtPressioneDiTaglio As System.Windows.Forms.TextBox
+    Public WithEvents txtAnticipoOff As System.Windows.Forms.TextBox
+    Public WithEvents txtQuantitaAbrasivoBassa As System.Windows.Forms.TextBox
+    Public WithEvents txtQuantitaAbrasivoAlta As System.Windows.Forms.TextBox
+    Public WithEvents txtKerf As System.Windows.Forms.TextBox
+    Public WithEvents labTipoInizioTaglio As System.Windows.Forms.Label
+    Public WithEvents labVelocitaInUscita As System.Windows.Forms.Label
+    Public WithEvents labAnticipoRallentamento As System.Windows.Forms.Label
+    Public WithEvents labKerf As System.Windows.Forms.Label
+    Public WithEvents labQuantitaAbrasivoAlta As System.Windows.Forms.Label
+    Public WithEvents labQuantitaAbrasivoBassa As System.Windows.Forms.Label
+    Public WithEvents labAnticipoOff As System.Windows.Forms.Label
+    Public WithEvents labPressioneDiTaglio As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cbTipoInizioTaglio As System.Windows.Forms.ComboBox
+    Public WithEvents labAbrasivo As System.Windows.Forms.Label
+    Friend WithEvents cbAbrasivo As System.Windows.Forms.ComboBox
+    Friend WithEvents frmConForaturaDinamica As System.Windows.Forms.GroupBox
+    Public WithEvents txtValoreVelocita As System.Windows.Forms.TextBox
+    Public WithEvents txtValoreRaggio As System.Windows.Forms.TextBox
+    Public WithEvents txtGiriAltaPressione As System.Windows.Forms.TextBox
+    Public WithEvents txtGiriBassaPressione As System.Windows.Forms.TextBox
+    Public WithEvents labValoreVelocita As System.Windows.Forms.Label
+    Public WithEvents labValoreRaggio As System.Windows.Forms.Label
+    Public WithEvents labGiriAltaPressione As System.Windows.Forms.Label
+    Public WithEvents labGiriBassaPressione As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents frmConTempiDiSosta As System.Windows.Forms.GroupBox
+    Public WithEvents labSostaAltaPressione As System.Windows.Forms.Label
+    Public WithEvents labSostaBassaPressione As System.Windows.Forms.Label
+End Class
