@@ -32,6 +32,8 @@ Module CylevanGestioneTabelle
         Dim sTipoTorcia As String
         Dim sGasCableLength As String
         Dim sConsumableSet As String
+        Sub Initialize()
+        End Sub
     End Structure
 
     Public Structure DATI_VISUALIZZATI_CYLEVAN_CUT

@@ -60,6 +60,11 @@ Partial Module Generali
     Public Const conHwndNoTopmost As Short = -2
     Public Const conSwpNoActivate As Integer = &H10
     Public Const conSwpShowWindow As Integer = &H40
+    Public Const SWP_NOSIZE As Integer = &H1
+    Public Const SWP_NOMOVE As Integer = &H2
+    Public Const vbRed As Integer = &HFF
+    Public Const vbAltMask As Short = 4
+    Public sCodiciGas As Object
 
     Public Const GWL_STYLE As Short = -16
     Public Const WS_HSCROLL As Integer = &H100000
@@ -261,13 +266,6 @@ Partial Module Generali
     Public DataWriteLongNumero_HyperXPR As UShort
     Public DataWriteLongPrima_HyperXPR As UShort
 
-    Structure AREE_R
-        Dim Word_1 As UShort
-        Dim Word_0 As UShort
-        Dim Word_5 As UShort
-        Dim SerialWrite As String
-        Dim SerialRead As String
-    End Structure
     Public tAreeR As AREE_R
     Public KjellbergScambio_Prima_R As UShort
     Public KjellbergScambio_Numero_R As UShort

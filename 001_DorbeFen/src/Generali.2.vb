@@ -463,4 +463,64 @@ Partial Module Generali
         BIT_IN_Chk = A
     End Function
 
+    ''' <summary>
+    ''' The OUT_NOTIFICHE side of BIT_IN_Chk: Set and Clr change the bits of the mask nBit,
+    ''' Chk returns 1 when any of them is set and 0 otherwise.
+    ''' </summary>
+    Public Sub BIT_OUT_Set(ByRef nBit As Short)
+        OUT_NOTIFICHE = OUT_NOTIFICHE Or CUShort(nBit)
+    End Sub
+
+    Public Sub BIT_OUT_Clr(ByRef nBit As Short)
+        OUT_NOTIFICHE = OUT_NOTIFICHE And Not CUShort(nBit)
+    End Sub
+
+    Public Function BIT_OUT_Chk(ByRef nBit As Short) As Short
+        If (OUT_NOTIFICHE And CUShort(nBit)) Then BIT_OUT_Chk = 1
+    End Function
+
+    ''' <summary>
+    ''' One pass of the PLC exchange: the U areas (and the Kjellberg R areas) are exchanged, then
+    ''' the bits of the configured console are handled; with no plasma console, those of the
+    ''' oxy-fuel and waterjet screens.
+    ''' </summary>
+    Public Sub LoopGenerale()
+        Call ScambiaAreeU()
+        Select Case sConsoleAutomatica
+            Case "H"
+                Call BIT_Gestione_Hyper()
+            Case "T"
+                Call BIT_Gestione_Thermal()
+            Case "K"
+                Call LeggiAreeR()
+                Call BIT_Gestione_Kjellberg()
+            Case "C"
+                Call BIT_Gestione_Cylevan()
+            Case "X"
+                Call BIT_Gestione_HyperXPR()
+            Case Else
+                Call BIT_Gestione_OssiTaglio_WaterJet()
+        End Select
+    End Sub
+
+    Public Function SetTopmostWindow(ByVal hWnd As Integer) As Integer
+        SetTopmostWindow = SetWindowPos(hWnd, conHwndTopmost, 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE Or conSwpNoActivate Or conSwpShowWindow)
+    End Function
+
+    Public Sub SetNoTopmostWindow(ByVal hWnd As Integer)
+        SetWindowPos(hWnd, conHwndNoTopmost, 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE Or conSwpNoActivate Or conSwpShowWindow)
+    End Sub
+
+    ''' <summary>
+    ''' The decimal separator of the user's regional settings, "," when it cannot be read.
+    ''' </summary>
+    Public Sub GetSeparatoreDecimali(ByRef Separatore As String)
+        Dim tmp As String = ""
+        If GestioneRegistri.GetKeyValue(&H80000001, "Control Panel\International", "sDecimal", tmp) Then
+            Separatore = tmp
+        Else
+            Separatore = ","
+        End If
+    End Sub
+
 End Module

@@ -5,10 +5,8 @@ Option Explicit On
 Imports Microsoft.VisualBasic.Compatibility
 Partial Module Generali
 
-    Public Const C0_ESE As Integer = 32 '00000000 00100000
 
     ' ******  l'ESECUZIONE in corso viene mantenuta anche in caso di stop, reset, ... 
-    Public Const C0_VL1 As Integer = 8192 '00100000 00000000
 
     ' compatibilità PLC-CNC G31 precedente:  no dati forzati in macchina
 

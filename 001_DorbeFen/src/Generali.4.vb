@@ -8,8 +8,6 @@ Partial Module Generali
     ''' <summary>
     ''' Single-bit masks in the same form as the literal masks below: 2^5 = 32 and 2^13 = 8192.
     ''' </summary>
-    Public Const C0_ESE As Integer = 2 ^ 5
-    Public Const C0_VL1 As Integer = 2 ^ 13
 
     ' indirizzi ingressi
 
@@ -18,6 +16,15 @@ Partial Module Generali
 
     ' hardware
     '-----------------------------------------------------------------------------------
+    Public Const C0_NO As Short = 0
+    Public Const C1_SI As Short = 1
+    Public Const C1_VERO As Short = 1
+    Public Const C0_STATOSERIALECEBORA_NOCOMM As Short = 0 ' = IDLE_C, no exchange in progress
+    Public Const C0_PCO_Cylevan As Short = 0 ' technology numbers: 0 oxy-fuel, 1-4 plasma heads, 5 waterjet
+    Public Const C1_PCO_Cylevan_1Plasma As Short = 1
+    Public Const C2_PCO_Cylevan_2Plasma As Short = 2
+    Public Const C4_PCO_Cylevan_4Plasma As Short = 4
+    Public Const C5_TAG_WaterJet As Short = 5
     Public Sub BIT_Gestione_Cylevan()
         '-----------------------------------------------------------------------------------
 

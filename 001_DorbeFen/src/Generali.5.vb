@@ -8,8 +8,6 @@ Partial Module Generali
     ''' <summary>
     ''' Control-bit masks are single-bit values: 32 = 2^5, 8192 = 2^13.
     ''' </summary>
-    Public Const C0_ESE As Integer = 32 'Bit 5
-    Public Const C0_VL1 As Integer = 8192 'BIT 13
 
     ''-------------------------------------------------------------
     ''Routine di gestione dello scambio dati per Hyper XPR

@@ -14,8 +14,6 @@ Partial Module Generali
     ''' These are single-bit values, 2^5 and 2^13, passed to the bit checks like the literal bits 1
     ''' to 32768.
     ''' </summary>
-    Public Const C0_ESE = 32
-    Public Const C0_VL1 = 8192
 
     '******************************************************************************************************
     '*                          GESTIONE DEL PULSANTE SALVA E RESETTA DATI HYPERTHERM                     *

@@ -15,8 +15,6 @@ Partial Module Generali
 	''' <summary>
 	''' Single-bit masks: 32 is 2^5 and 8192 is 2^13, like the other values passed to BIT_IN_Chk.
 	''' </summary>
-	Public Const C0_ESE As Integer = 32
-	Public Const C0_VL1 As Integer = 8192
 
 #End Region
 

@@ -7,7 +7,6 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Module Generali
 
     'x ESE
-    Public Const C0_ESE As Integer = 32
 
     'x Cann.Secondaria
 

@@ -211,6 +211,8 @@ Module KjellbergGestioneTabelle
         Dim sSpessore As String
         Dim sCorrente As String
         Dim sTipoTaglio As String
+        Sub Initialize()
+        End Sub
     End Structure
 
     ''' <summary>

@@ -176,23 +176,23 @@ Module ThermalGenerali
         Dim i As Integer
         With frmPlasmaThermal1
             For i = 0 To .tabStripThermal.TabPages.Count - 1
-                SetForeColorDati(.txtVelocita(i))
-                SetForeColorDati(.txtKerf(i))
-                SetForeColorDati(.txtTempoSfondamento(i))
+                SetForeColorDati(.txtVelocita(i), False)
+                SetForeColorDati(.txtKerf(i), False)
+                SetForeColorDati(.txtTempoSfondamento(i), False)
 
-                SetForeColorDati(.txtRitardoInserzione(i))
-                SetForeColorDati(.txtRitardoMovimento(i))
+                SetForeColorDati(.txtRitardoInserzione(i), False)
+                SetForeColorDati(.txtRitardoMovimento(i), False)
 
-                SetForeColorDati(.txtAltezzaTaglio(i))
-                SetForeColorDati(.txtAltezzaTrasferimento(i))
-                SetForeColorDati(.txtAltezzaSfondamento(i))
+                SetForeColorDati(.txtAltezzaTaglio(i), False)
+                SetForeColorDati(.txtAltezzaTrasferimento(i), False)
+                SetForeColorDati(.txtAltezzaSfondamento(i), False)
 
-                SetForeColorDati(.txtTensioneArco(i))
-                SetForeColorDati(.txtCorrenteArco(i))
+                SetForeColorDati(.txtTensioneArco(i), False)
+                SetForeColorDati(.txtCorrenteArco(i), False)
 
-                SetForeColorDati(.txtPressionePreflusso(i))
-                SetForeColorDati(.txtPressioneTaglio(i))
-                SetForeColorDati(.txtPressioneProtezione(i))
+                SetForeColorDati(.txtPressionePreflusso(i), False)
+                SetForeColorDati(.txtPressioneTaglio(i), False)
+                SetForeColorDati(.txtPressioneProtezione(i), False)
             Next
         End With
     End Sub

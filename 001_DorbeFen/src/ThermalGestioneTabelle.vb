@@ -295,6 +295,8 @@ Module ThermalGestioneTabelle
         Dim sShieldGasH2O As String
         Dim sCorrente As String
         Dim sTipoTaglio As String
+        Sub Initialize()
+        End Sub
     End Structure
 
     ''' <summary>

@@ -30,25 +30,25 @@ Partial Friend Class frmCylevan
 		' shows the key rather than staying blank.
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "butPartiDiUsura", sStr, 256, szMsgFilePathDorbeFen)
 		' The API writes the value and a terminating null and leaves the padding spaces. Trim
-		' drops the spaces and Left(..., Len - 1) drops the null. For example, "Salva" comes back
+		' drops the spaces and Strings.Left(..., Len - 1) drops the null. For example, "Salva" comes back
 		' as 5 characters, a null and 250 spaces; Trim leaves 6 characters and Left keeps 5. An
 		' empty value leaves only the null and yields "".
-		butPartiDiUsura.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		butPartiDiUsura.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		stringa = "butFaultInfo"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "butFaultInfo", sStr, 256, szMsgFilePathDorbeFen)
-		butFaultInfo.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		butFaultInfo.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		stringa = "butMonitor"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "butMonitor", sStr, 256, szMsgFilePathDorbeFen)
-		butMonitor.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		butMonitor.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		stringa = "labTitolo"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labTitolo", sStr, 256, szMsgFilePathDorbeFen)
-		labTitolo.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		labTitolo.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		Dim i As Short
 		Sezione = "InComune"
@@ -58,7 +58,7 @@ Partial Friend Class frmCylevan
 		' TabPages is zero-based while the caption numbers start at 1, so with the default the
 		' tabs read "Plasma 1", "Plasma 2" and so on.
 		For i = 1 To tabStripCylevan.TabPages.Count
-			tabStripCylevan.TabPages(i - 1).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1) & " " & i
+			tabStripCylevan.TabPages(i - 1).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1) & " " & i
 			tabStripCylevan.Appearance = System.Windows.Forms.TabAppearance.Normal
 		Next
 
@@ -67,40 +67,40 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		' The defaults from here to butInviaDati are function-key labels, not key names.
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "F1", sStr, 256, szMsgFilePathDorbeFen)
-		butFactory.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		butFactory.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		stringa = "butSalva"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "F2", sStr, 256, szMsgFilePathDorbeFen)
-		butSalva.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		butSalva.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		' Only this key is read from "Cylevan". The section goes back to "InComune" right after.
 		Sezione = "Cylevan"
 		stringa = "butMarkSpot"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "F6", sStr, 256, szMsgFilePathDorbeFen)
-		butMarkSpot.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		butMarkSpot.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		Sezione = "InComune"
 		stringa = "butPlasma"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "F7", sStr, 256, szMsgFilePathDorbeFen)
-		butPlasma.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		butPlasma.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		stringa = "butOssiTaglio"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "F8", sStr, 256, szMsgFilePathDorbeFen)
-		butOssiTaglio.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		butOssiTaglio.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		stringa = "butWaterJet"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "F9", sStr, 256, szMsgFilePathDorbeFen)
-		butWaterJet.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		butWaterJet.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		stringa = "butInviaDati"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "F10", sStr, 256, szMsgFilePathDorbeFen)
-		butInviaDati.Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		butInviaDati.Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
         ' *******************************
         ' *** MASCHERA PROGRAMMAZIONE ***
@@ -112,13 +112,13 @@ Partial Friend Class frmCylevan
 		' These control arrays, and the ones below, are filled at indexes 1 and 2, the same
 		' numbering that iTab uses in ShowParametriPlasma_Cylevan.
 		For i = 1 To 2
-			frmProcesso(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			frmProcesso(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next
 
 		stringa = "frmProcesso"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "frmProcesso", sStr, 256, szMsgFilePathDorbeFen)
-		MemFrmGasPlasma = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		MemFrmGasPlasma = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		frmProcessiTaglio.Text = MemFrmGasPlasma
 
         ' ***************************************
@@ -128,7 +128,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "frmDatiGenerali", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			frmDatiGenerali(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			frmDatiGenerali(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next
 
         ' ***************************
@@ -138,7 +138,7 @@ Partial Friend Class frmCylevan
 		stringa = "frmGasPlasma"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "frmGasPlasma", sStr, 256, szMsgFilePathDorbeFen)
-		MemFrmGasPlasma = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		MemFrmGasPlasma = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		For i = 1 To 2
 			frmGasPlasma(i).Text = MemFrmGasPlasma
 		Next i
@@ -149,7 +149,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labMateriale", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labMateriale(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labMateriale(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labSpessore
@@ -157,7 +157,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labSpessore", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labSpessore(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labSpessore(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labCorrenteNominale
@@ -165,7 +165,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labCorrenteNominale", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labCorrenteNominale(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labCorrenteNominale(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labGasUsati
@@ -173,7 +173,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labGasUsati", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labGasUsati(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labGasUsati(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
         ' labPlasmaPreflow
@@ -181,7 +181,7 @@ Partial Friend Class frmCylevan
         sStr = Space(256)
         nBytes = GetPrivateProfileStringW(Sezione, stringa, "labPlasmaPreflow", sStr, 256, szMsgFilePathDorbeFen)
         For i = 1 To 2
-            labPlasmaPreflow(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+            labPlasmaPreflow(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
         Next i
 
         ' labPlasmaCutflow
@@ -189,7 +189,7 @@ Partial Friend Class frmCylevan
         sStr = Space(256)
         nBytes = GetPrivateProfileStringW(Sezione, stringa, "labPlasmaCutflow", sStr, 256, szMsgFilePathDorbeFen)
         For i = 1 To 2
-            labPlasmaCutflow(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+            labPlasmaCutflow(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
         Next i
 
         ' labSecondaryPreflow
@@ -197,7 +197,7 @@ Partial Friend Class frmCylevan
         sStr = Space(256)
         nBytes = GetPrivateProfileStringW(Sezione, stringa, "labSecondaryPreflow", sStr, 256, szMsgFilePathDorbeFen)
         For i = 1 To 2
-            labSecondaryPreflow(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+            labSecondaryPreflow(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
         Next i
 
         ' labSecondaryCutflow
@@ -205,7 +205,7 @@ Partial Friend Class frmCylevan
         sStr = Space(256)
         nBytes = GetPrivateProfileStringW(Sezione, stringa, "labSecondaryCutflow", sStr, 256, szMsgFilePathDorbeFen)
         For i = 1 To 2
-            labSecondaryCutflow(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+            labSecondaryCutflow(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
         Next i
 
         ' labVelocita
@@ -213,7 +213,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labVelocita", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labVelocita(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labVelocita(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labKerf
@@ -221,7 +221,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labKerf", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labKerf(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labKerf(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
         ' labTempoSfondamento
@@ -229,7 +229,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labTempoSfondamento", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labTempoSfondamento(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labTempoSfondamento(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labRitardoInserzione
@@ -237,7 +237,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labRitardoInserzione", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labRitardoInserzione(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labRitardoInserzione(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labRitardoMovimento
@@ -245,7 +245,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labRitardoMovimento", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labRitardoMovimento(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labRitardoMovimento(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labAltezzaTaglio
@@ -253,7 +253,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labAltezzaTaglio", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labAltezzaTaglio(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labAltezzaTaglio(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labAltezzaTrasferimento
@@ -261,7 +261,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labAltezzaTrasferimento", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labAltezzaTrasferimento(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labAltezzaTrasferimento(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labAltezzaSfondamento
@@ -269,7 +269,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labAltezzaSfondamento", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labAltezzaSfondamento(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labAltezzaSfondamento(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labTensioneArco
@@ -277,7 +277,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labTensioneArco", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labTensioneArco(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labTensioneArco(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labCorrenteArco
@@ -285,7 +285,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labCorrenteArco", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labCorrenteArco(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labCorrenteArco(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' labCorrenteSpigolo
@@ -293,7 +293,7 @@ Partial Friend Class frmCylevan
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "labCorrenteSpigolo", sStr, 256, szMsgFilePathDorbeFen)
 		For i = 1 To 2
-			labCorrenteSpigolo(i).Text = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+			labCorrenteSpigolo(i).Text = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		Next i
 
 		' *** MESSAGGI COMUNI ***
@@ -302,28 +302,28 @@ Partial Friend Class frmCylevan
 		stringa = "MsgAttenzione"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "MsgAttenzione", sStr, 256, szMsgFilePathDorbeFen)
-		MsgAttenzione = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		MsgAttenzione = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 		' MsgDatiCambiati
 		stringa = "MsgDatiCambiati"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "MsgDatiCambiati", sStr, 256, szMsgFilePathDorbeFen)
-		MsgDatiCambiati = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+		MsgDatiCambiati = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
 		Sezione = "Cylevan"
 		stringa = "stbInitInCorso"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "stbInitInCorso", sStr, 256, szMsgFilePathDorbeFen)
-        CylevanGenerali.stbInitInCorso_C = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+        CylevanGenerali.stbInitInCorso_C = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
         stringa = "stbAttesaInizioPurging"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "stbAttesaInizioPurging", sStr, 256, szMsgFilePathDorbeFen)
-        CylevanGenerali.stbAttesaInizioPurging_C = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+        CylevanGenerali.stbAttesaInizioPurging_C = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
 
         stringa = "stbPurgingInCorso"
 		sStr = Space(256)
 		nBytes = GetPrivateProfileStringW(Sezione, stringa, "stbPurgingInCorso", sStr, 256, szMsgFilePathDorbeFen)
-        CylevanGenerali.stbPurgingInCorso_C = Left(Trim(sStr), Len(Trim(sStr)) - 1)
+        CylevanGenerali.stbPurgingInCorso_C = Strings.Left(Trim(sStr), Len(Trim(sStr)) - 1)
     End Sub
 
     ''' <summary>

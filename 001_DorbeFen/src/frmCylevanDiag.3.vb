@@ -251,6 +251,6 @@ Partial Friend Class frmCylevanDiag
 		' Together with ReleaseCapture, this makes Windows treat a press anywhere on the form as a
 		' press on the title bar, so the borderless window can be dragged. Capture must be
 		' released first, because the form holds the mouse from this MouseDown.
-		SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HT_CAPTION, 0)
+		SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
 	End Sub
 End Class

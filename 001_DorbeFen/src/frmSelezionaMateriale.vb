@@ -1,6 +1,7 @@
 Option Compare Text
 Option Strict Off
 Option Explicit On
+Imports Microsoft.VisualBasic.Compatibility.VB6
 
 Friend Class frmSelezionaMateriale
 	Inherits System.Windows.Forms.Form

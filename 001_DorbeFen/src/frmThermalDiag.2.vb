@@ -1,6 +1,7 @@
 Option Compare Text
 Option Strict Off
 Option Explicit On
+Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Friend Class frmThermalDiag
 	Inherits System.Windows.Forms.Form
 	

@@ -1830,7 +1830,7 @@ Friend Class frmTimerSistema
         ' C:\CNC\CutDataBase\DorbeFen gives C:\CNC\. A shorter path uses the drive of the config
         ' path plus a fixed folder.
         If Len(My.Application.Info.DirectoryPath) > 11 Then
-            nPosizione = InStr(My.Application.Info.DirectoryPath, "\CutDataBase")
+            nPosizione = InStr(Replace(My.Application.Info.DirectoryPath, "/", "\"), "\CutDataBase")
             szPathRootCnc = Mid(My.Application.Info.DirectoryPath, 1, nPosizione - 1) & "\"
         Else
             szPathRootCnc = Mid(szConfigFilePath, 1, 3) & "DORDANOR.CNC\"

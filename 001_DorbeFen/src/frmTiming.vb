@@ -153,6 +153,18 @@ Friend Class frmTiming
 
     End Sub
 
+    ''' <summary>
+    ''' Draws the round-trip time nTime (ms) of slot nIndex as a bar from the bottom of the chart,
+    ''' the full height being the chosen scale: 100, 500 or 1000 ms.
+    ''' </summary>
+    Private Sub DisegnaElemento(ByVal nTime As Integer)
+        Dim nScala As Integer = 100
+        If OptScala(1).Checked Then nScala = 500
+        If OptScala(2).Checked Then nScala = 1000
+        g.DrawLine(myPenGrafica, nIndex, Picture1.Height, nIndex, Picture1.Height - CInt(Math.Min(nTime, nScala) * Picture1.Height / nScala))
+        Picture1.Image = myBit
+    End Sub
+
     Private Sub RidisegnaGrafico()
 
         Dim nIndiceAttuale As Short

@@ -1,0 +1,24 @@
+#!/usr/bin/env bash
+# Installs what is missing, builds every part and runs the tests under Xvfb with mono.
+# Each test class (trait "Programma") starts its own program, so each runs in a runner of its own.
+set -uo pipefail
+cd "$(dirname "$0")/.."
+for p in mono xvfb-run xauth socat gcc; do command -v $p >/dev/null || need=1; done
+if [ -n "${need:-}" ]; then
+  apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb xauth socat gcc || exit 1
+fi
+for p in tests/DorbeFen.Tests/DorbeFen.Tests.vbproj 00{2,3,4}_ConvertiCSV/src/ConvertiCSV.vbproj; do
+  dotnet build "$p" -nologo -v q -clp:ErrorsOnly || exit 1
+done
+runner="$(dotnet nuget locals global-packages --list | sed 's/^[^/]*//')xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+export MONO_IOMAP=all
+passed=0; failed=0
+for t in $(grep -rhoE 'Trait\("Programma", "[A-Za-z]+"\)' tests --include=*.vb | sed -E 's/.*, "([A-Za-z]+)"\)/\1/' | sort -u); do
+  out=$(xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" build/tests/CutDataBase/DorbeFen/DorbeFen.Tests.dll -noshadow -noappdomain -trait "Programma=$t" 2>&1)
+  echo "$out"
+  tot=$(echo "$out" | sed -nE 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+).*/\1 \2 \3/p' | tail -1)
+  if [ -z "$tot" ]; then echo "runner for $t ended without a summary"; failed=$((failed+1)); continue; fi
+  set -- $tot; passed=$((passed+$1-$2-$3)); failed=$((failed+$2+$3))
+done
+echo "$passed passed, $failed failed"
+[ "$failed" -eq 0 ] && [ "$passed" -gt 0 ]
