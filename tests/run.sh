@@ -3,18 +3,20 @@
 # Each test class (trait "Programma") starts its own program, so each runs in a runner of its own.
 set -uo pipefail
 cd "$(dirname "$0")/.."
-for p in mono xvfb-run xauth socat gcc; do command -v $p >/dev/null || need=1; done
+for p in mono xvfb-run xauth socat gcc evilwm; do command -v $p >/dev/null || need=1; done
 if [ -n "${need:-}" ]; then
-  apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb xauth socat gcc || exit 1
+  apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb xauth evilwm socat gcc libx11-dev || exit 1
 fi
-for p in tests/DorbeFen.Tests/DorbeFen.Tests.vbproj 00{2,3,4}_ConvertiCSV/src/ConvertiCSV.vbproj; do
+for p in 00{2,3,4}_ConvertiCSV/src/ConvertiCSV.vbproj stubs/devices/Generatori.vbproj tests/DorbeFen.Tests/DorbeFen.Tests.vbproj; do
   dotnet build "$p" -nologo -v q -clp:ErrorsOnly || exit 1
 done
-runner="$(dotnet nuget locals global-packages --list | sed 's/^[^/]*//')xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+# The runner goes beside the tests: My.Application.Info.DirectoryPath is the entry assembly's folder.
+cd build/tests/CutDataBase/DorbeFen
+cp "$(dotnet nuget locals global-packages --list | sed 's/^[^/]*//')"xunit.runner.console/2.9.3/tools/net472/* .
 export MONO_IOMAP=all
 passed=0; failed=0
-for t in $(grep -rhoE 'Trait\("Programma", "[A-Za-z]+"\)' tests --include=*.vb | sed -E 's/.*, "([A-Za-z]+)"\)/\1/' | sort -u); do
-  out=$(xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" build/tests/CutDataBase/DorbeFen/DorbeFen.Tests.dll -noshadow -noappdomain -trait "Programma=$t" 2>&1)
+for t in $(grep -rhoE 'Trait\("Programma", "[A-Za-z0-9]+"\)' ../../../../tests --include=*.vb | sed -E 's/.*, "([A-Za-z0-9]+)"\)/\1/' | sort -u); do
+  out=$(xvfb-run -a -s "-screen 0 1280x1024x24" bash -c "evilwm & timeout 600 mono xunit.console.exe DorbeFen.Tests.dll -noshadow -noappdomain -trait Programma=$t" 2>&1)
   echo "$out"
   tot=$(echo "$out" | sed -nE 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+).*/\1 \2 \3/p' | tail -1)
   if [ -z "$tot" ]; then echo "runner for $t ended without a summary"; failed=$((failed+1)); continue; fi

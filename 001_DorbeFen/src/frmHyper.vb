@@ -292,8 +292,8 @@ Partial Friend Class frmHyper
 		Dim nFileTempUsr As Object
 		Dim nFileUsr As Object
         Dim sDescrizioneFileFac As String = "Spessore_"
-		sFileUsr = sPath & "*.USR"
-		sFileFac = sPath & "*.FAC"
+		sFileUsr = sPath & "*.usr"
+		sFileFac = sPath & "*.fac"
 		sFileTmp = sPath & "file.tmp"
 		Dim aTempFileSorg As Object
 		Dim aTempFileDest As Object
@@ -307,9 +307,9 @@ Partial Friend Class frmHyper
 			ReDim Preserve aFileLock(nIndex)
 			aFile(nIndex) = sPath & sFile
 			aFileLock(nIndex) = aFile(nIndex)
-			' Overwrites the last three characters, so "A-B.FAC" is paired with "A-B.USR". A
+			' Overwrites the last three characters, so "A-B.fac" is paired with "A-B.usr". A
 			' factory file with no user file is skipped.
-			Mid(aFileLock(nIndex), Len(aFileLock(nIndex)) - 2, 3) = "USR"
+			Mid(aFileLock(nIndex), Len(aFileLock(nIndex)) - 2, 3) = "usr"
 			nIndex = nIndex + 1
 			sFile = Dir()
 		Loop
