@@ -13,7 +13,8 @@ done
 # The runner goes beside the tests: My.Application.Info.DirectoryPath is the entry assembly's folder.
 cd build/tests/CutDataBase/DorbeFen
 cp "$(dotnet nuget locals global-packages --list | sed 's/^[^/]*//')"xunit.runner.console/2.9.3/tools/net472/* .
-export MONO_IOMAP=all
+# The program falls back to "," as decimal separator where the registry has none (Mono): an Italian locale matches it.
+export MONO_IOMAP=all LANG=it_IT.UTF-8
 passed=0; failed=0
 for t in $(grep -rhoE 'Trait\("Programma", "[A-Za-z0-9]+"\)' ../../../../tests --include=*.vb | sed -E 's/.*, "([A-Za-z0-9]+)"\)/\1/' | sort -u); do
   out=$(xvfb-run -a -s "-screen 0 1280x1024x24" bash -c "evilwm & timeout 600 mono xunit.console.exe DorbeFen.Tests.dll -noshadow -noappdomain -trait Programma=$t" 2>&1)

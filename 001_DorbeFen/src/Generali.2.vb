@@ -419,12 +419,11 @@ Partial Module Generali
         WriteWordU(0) = OUT_NOTIFICHE
         WriteWordU(1) = OUT_TECNOLOGIA_A_VIDEO
         WriteWordU(2) = OUT_TECNOLOGIA_DATI
-        ' Reverse of the read mapping, expecting OUT_FUNZIONE_H in 0..65535: 32767 passes as is,
-        ' 32768 becomes -32768 and 65535 becomes -1.
+        ' WriteWordU holds unsigned 16-bit words, so OUT_FUNZIONE_H in 0..65535 passes as is.
         If OUT_FUNZIONE_H <= &H7FFF Then
             WriteWordU(3) = CShort(OUT_FUNZIONE_H)
         Else
-            WriteWordU(3) = -(&HFFFF - OUT_FUNZIONE_H + 1)
+            WriteWordU(3) = OUT_FUNZIONE_H
         End If
         WriteWordU(4) = OUT_STATO_GEN
         WriteWordU(5) = OUT_ERRORE_1

@@ -247,6 +247,7 @@ Partial Friend Class frmThermal
             Next
         End If
     End Sub
+    Private sRxBuffer_Thermal As String ' Bytes of the reply being received, kept between OnComm events.
     Private Sub MSComm_OnComm(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MSComm.OnComm
         Dim I As Short
         Dim t1 As Decimal
