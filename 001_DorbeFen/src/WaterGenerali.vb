@@ -42,6 +42,10 @@ Module WaterGenerali
     ''' Initialize also sets up the three nested structures.
     ''' </summary>
     Public Structure TIPO_INIZIO_TAGLIO
+        ' Values of nIndexMode (Dati(1)): standard, dynamic piercing, dwell times.
+        Public Const INIZIO_DALL_ASSE_Z As Short = 0
+        Public Const INIZIO_DA_FORATURA As Short = 1
+        Public Const INIZIO_AD_TEMPO As Short = 2
         Public nIndexMode As Short
 
         <VBFixedArray(2)> Public sTipoInizioTaglio() As String
