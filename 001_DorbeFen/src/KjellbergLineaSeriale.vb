@@ -238,6 +238,17 @@ Module KjellbergLineaSeriale
     Public Const INIZIALIZZAZIONE_END_DA_PLC_K As Short = 5
     Public Const INIZIALIZZAZIONE_END_DA_BOTTONE_K As Short = 6
     Public Const INIZIALIZZAZIONE_END_K As Short = 7
+    ''' <summary>
+    ''' The states the Send button of frmKjellberg uses: it asks for the button-driven start (2)
+    ''' unless a button-driven send is already running (4), as the thermal console does.
+    ''' </summary>
+    Public Enum STATI_LINEA_KJELLBERG As Short
+        INVIA_INFO_PARAMETRI = INIZIALIZZAZIONE_START_DA_BOTTONE_K
+        IN_INIZIALIZZAZIONE_K = INIZIALIZZAZIONE_RUN_DA_BOTTONE_K
+    End Enum
+    Public Enum CMD_K As Short
+        INFO_PARAMETRI_PROCESSO_49 = 49
+    End Enum
 
     'POLLING BUFFER TEST/PURGING
     Public Const POLLING_PURGING_WAIT_START_K As Short = 8
