@@ -443,7 +443,7 @@ ErrOpenPort:
                             OUT_STATO_GEN = OUT_STATO_GEN And Not MaskStat
                         End If
 
-                        frmHyperDiag.ShowDataTest_Hyper(ArrayGeneratori_Hyper(nGen).FunzioneH)
+                        frmHyperDiag.ShowDataTest_Hyper(ArrayGeneratori_Hyper(nGen - 1).FunzioneH)
 
                         ' An error code is stored only while the output is 0. The first error
                         ' reported stays until OUT_ERRORE_n is set back to 0.
@@ -456,7 +456,7 @@ ErrOpenPort:
 
                         For I = 0 To 3
                             If ArrayGeneratori_Hyper(I).bPresente Then
-                                frmPlasmaHyper1.stbPlasmaHyper.Items(I + 1).Text = VB6.Format(tDiag_H(I).sST, "##")
+                                frmPlasmaHyper1.stbPlasmaHyper.Items(I + 1).Text = VB6.Format(tDiag_H(I + 1).sST, "##")
                             Else
                                 frmPlasmaHyper1.stbPlasmaHyper.Items(I + 1).Text = ""
                             End If

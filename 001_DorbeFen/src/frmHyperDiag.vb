@@ -217,7 +217,7 @@ Partial Friend Class frmHyperDiag
         tabStripTestHyper.SelectedIndex = IndexGeneratoreAttuale - 1
         nGenHyper = IndexGeneratoreAttuale
 
-        ShowDataTest_Hyper(ArrayGeneratori_Hyper(nGenHyper).FunzioneH)
+        ShowDataTest_Hyper(ArrayGeneratori_Hyper(nGenHyper - 1).FunzioneH)
 
         System.Windows.Forms.Application.DoEvents()
 
@@ -368,7 +368,7 @@ Partial Friend Class frmHyperDiag
 
         nGenHyper = tabStripTestHyper.SelectedIndex + 1
 
-        ShowDataTest_Hyper(ArrayGeneratori_Hyper(nGenHyper).FunzioneH)
+        ShowDataTest_Hyper(ArrayGeneratori_Hyper(nGenHyper - 1).FunzioneH)
 
         AttivaTabStripDiag_Hyper((tabStripTestHyper.SelectedIndex))
 

@@ -265,7 +265,7 @@ Friend Class frmTrace
         Else
             chkBitOut(14).CheckState = System.Windows.Forms.CheckState.Unchecked
         End If
-        If (D_IN_ABILITAZIONI And 32768) <> 0 Then
+        If (D_OUT_NOTIFICHE And 32768) <> 0 Then
             chkBitOut(15).CheckState = System.Windows.Forms.CheckState.Checked
         Else
             chkBitOut(15).CheckState = System.Windows.Forms.CheckState.Unchecked

@@ -14,6 +14,8 @@ Public Module Programma
     ''' <summary>The exe folder, …/CutDataBase/DorbeFen, where the program finds its data.</summary>
     Public ReadOnly Cartella As String = Path.GetDirectoryName(GetType(DorbeFen.frmTimerSistema).Assembly.Location)
     Public ErroreAvvio As Exception
+    ''' <summary>Run by Avvia once the data are laid, before the start: a test's own settings.</summary>
+    Public PrimaDellAvvio As Action
     Private oPorta As Control
     Private sAvviato As String
 
@@ -37,6 +39,7 @@ Public Module Programma
             File.Copy(f, sDest, True)
         Next
         File.Delete(Path.Combine(Cartella, "ECSCOMLib.txt"))
+        If PrimaDellAvvio IsNot Nothing Then PrimaDellAvvio()
         Dim sIni As String = Path.Combine(Cartella, "Configuration", "DorbeFen.ini")
         DorbeFen.Generali.WritePrivateProfileString("Comunicazioni", "Plasma", sPlasma, sIni)
         DorbeFen.Generali.WritePrivateProfileString("Comunicazioni", "OssiTaglio", sOssi, sIni)
@@ -111,4 +114,15 @@ Public Module Programma
                      End Function)
     End Function
 
+End Module
+
+''' <summary>The user's mouse and keys on a control that has no PerformClick (a logo, a text box, a form's keys).</summary>
+Public Module Utente
+    Public Sub Clicca(ByVal c As Control)
+        Esegui(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty}))
+    End Sub
+
+    Public Sub Premi(ByVal c As Control, ByVal k As Keys)
+        Esegui(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)}))
+    End Sub
 End Module
