@@ -678,10 +678,10 @@ Module ThermalGenerali
                         Exit Function
 
                     Case DA_INVIARE_T
+                        ' cambio lo stato, before the send: the reply can arrive in its DoEvents
+                        .tComando(nIndex).iStatus = INVIATO_T
                         ' invio i dati tramite la seriale
                         InviaMessaggio_Thermal()
-                        ' cambio lo stato
-                        .tComando(nIndex).iStatus = INVIATO_T
                         bBufferVuoto = False
                         Exit Function
                     Case INVIATO_T
@@ -1058,7 +1058,7 @@ Module ThermalGenerali
             If tDatiPerTest_T(nDevice).bTimeOut Then
                 With tComandiDaInviare_Thermal
                     'e' TimeOut
-                    frmPlasmaThermal1.stbPlasmaThermal.Items(0).Text = "Plasma " & nDevice & ": TimeOut"
+                    frmPlasmaThermal1.stbPlasmaThermal.Items(0).Text = "Plasma " & nDevice + 1 & ": TimeOut"
                     ' errore di TimeOut
                     frmPlasmaThermal1.stbPlasmaThermal.Items(0).BackColor = mFormBackColorError
                 End With
@@ -1075,7 +1075,7 @@ Module ThermalGenerali
 
                         ' 1004 is set here for a generator fault, where a timeout sets 1000. As
                         ' there, an existing code is not overwritten.
-                        Select Case nDevice
+                        Select Case nDevice + 1
                             Case 1
                                 If OUT_ERRORE_1 = 0 Then
                                     OUT_ERRORE_1 = 1004
@@ -1095,7 +1095,7 @@ Module ThermalGenerali
                         End Select
 
                         ' rimuovo tutto finchè il PLC non rimuove l'errore
-                        sTitle_T = "(PLASMA " & nDevice & ") " & .tDevice(k).tFaultStatus.sErrTitle
+                        sTitle_T = "(PLASMA " & nDevice + 1 & ") " & .tDevice(k).tFaultStatus.sErrTitle
 
                         ' The title is shown only when the diagnostic form is hidden and the main
                         ' form is visible. The error code above is set either way.

@@ -1195,9 +1195,8 @@ There_Error:
         ' Apre il File DEST
 
         nFileDest = FreeFile()
-        ' The DbMelviFen folder under the application directory must already exist; nothing here
-        ' creates it.
-        szFileDestTEMP = My.Application.Info.DirectoryPath & "\DbMelviFen" & "\CUTCHART.TMP"
+        ' The temp file sits beside the USR file, as in SalvaProcessoAttuale_Thermal.
+        szFileDestTEMP = My.Application.Info.DirectoryPath & "\DbThermaDyne" & "\CUTCHART.TMP"
 
         ' A read-only temp file left from an earlier call would make the Output open fail, so its
         ' attributes are reset first. Output mode then truncates it.

@@ -189,6 +189,8 @@ Partial Friend Class frmThermal
         'Apertura finestra MONITOR
         Me.Hide()
         frmThermalDiag.ShowDialog()
+        ' Mono leaves the other forms disabled when a dialog ends by Hide, as the monitor does.
+        Me.Enabled = True
 
     End Sub
 
@@ -272,12 +274,12 @@ Partial Friend Class frmThermal
                                     ' other case on this path it is cleared.
                                     If Mid(.tFaultStatus.sErrTitle, 1, 7) = "CCM-3-4" Then
                                         If nStatoSeriale_Thermal = 8 Or nStatoSeriale_Thermal = 9 Or nStatoSeriale_Thermal = 10 Then
-                                            bPurgingInCorso_T(nInd1) = True
+                                            bPurgingInCorso_T(nInd1 + 1) = True
                                         Else
-                                            bPurgingInCorso_T(nInd1) = False
+                                            bPurgingInCorso_T(nInd1 + 1) = False
                                         End If
                                     Else
-                                        bPurgingInCorso_T(nInd1) = False
+                                        bPurgingInCorso_T(nInd1 + 1) = False
                                     End If
                                 End If
                             Else
@@ -299,7 +301,7 @@ Partial Friend Class frmThermal
                         Else
                             ' Only device slot 0 clears the generator's purging flag when it has
                             ' no new fault.
-                            If nInd3 = 0 Then bPurgingInCorso_T(nInd1) = False
+                            If nInd3 = 0 Then bPurgingInCorso_T(nInd1 + 1) = False
                             .tFaultStatus.sErrTitle = ""
                             .tFaultStatus.sMsg = ""
                         End If
@@ -682,7 +684,7 @@ Partial Friend Class frmThermal
 
     End Sub
 
-    Private Sub txtFunzioneH_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtFunzioneH_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtFunzioneH.KeyDown
 
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
@@ -701,7 +703,7 @@ Partial Friend Class frmThermal
     ''' <summary>
     ''' Every typed character is dropped, so the text only changes through the selection dialog.
     ''' </summary>
-    Private Sub txtFunzioneH_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtFunzioneH_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtFunzioneH.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         KeyAscii = 0
 
@@ -760,10 +762,8 @@ Partial Friend Class frmThermal
                 With tDiagDaGen_T(nInd1)
 
                     If .tDevice(nInd2).tFaultStatus.sMsg <> "" Then
-                        ' One box is shown per non-empty message, devices 2 down to 0. The title
-                        ' shows the 0-based generator index, so the first generator appears as
-                        ' "WARNING PLASMA 0".
-                        MsgBox(.tDevice(nInd2).tFaultStatus.sMsg, MsgBoxStyle.Exclamation, "WARNING PLASMA " & nInd1)
+                        ' One box is shown per non-empty message, devices 2 down to 0.
+                        MsgBox(.tDevice(nInd2).tFaultStatus.sMsg, MsgBoxStyle.Exclamation, "WARNING PLASMA " & nInd1 + 1)
                     End If
 
                 End With

@@ -476,6 +476,9 @@ Partial Friend Class frmThermalDiag
             End If
         Next
 
+        ' Mono leaves no page selected once the selected page (3, the designer's) is removed.
+        tabStripTestThermal.SelectedIndex = IndexGeneratoreAttuale - 1
+
         'inizializzazione dati dianostici x test
         For K = 1 To 4
             ' Test data for all four generators is zeroed on every load, so nothing from an

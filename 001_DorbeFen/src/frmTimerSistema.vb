@@ -508,7 +508,7 @@ Friend Class frmTimerSistema
     ''' </summary>
     Private Sub tmrSistema_Thermal()
         Static bSuspended As Boolean = False
-        Static iGeneratoreCom As Short
+        Static iGeneratoreCom As Short = 1
         Static nCommMaxDeviceTime As Short
         Static nCommDeviceTimer As Short
         Static bGestioneDaPLC As Boolean
@@ -759,7 +759,7 @@ Friend Class frmTimerSistema
                                 End Select
                             Else
                                 ArrayGeneratori_Thermal(IN_TECNOLOGIA_DATI - 1).bInizializzato = True
-                                DatiInviati_Thermal(IN_TECNOLOGIA_DATI) = ArrayGeneratori_Thermal(IN_TECNOLOGIA_DATI - 1)
+                                DatiInviati_Thermal(IN_TECNOLOGIA_DATI - 1) = ArrayGeneratori_Thermal(IN_TECNOLOGIA_DATI - 1)
 
                                 NomeTab = "Generale"
                                 Chiave = "GeneratoreAttivo"
@@ -879,8 +879,8 @@ Friend Class frmTimerSistema
                             Else
                                 ' nSecPurging is shown as minutes and seconds without zero
                                 ' padding, so 125 gives "2:5".
-                                stKey = (tDatiPerTest_T(iGeneratoreCom).nSecPurging \ 60)
-                                stKey = stKey & ":" & (tDatiPerTest_T(iGeneratoreCom).nSecPurging Mod 60)
+                                stKey = (tDatiPerTest_T(iGeneratoreCom - 1).nSecPurging \ 60)
+                                stKey = stKey & ":" & (tDatiPerTest_T(iGeneratoreCom - 1).nSecPurging Mod 60)
                                 frmPlasmaThermal1.stbPlasmaThermal.Items(0).Text = "(PLASMA " & iGeneratoreCom & ") " & stbPurgingInCorso_T & " (" & stKey & " min.)"
                                 ' Purging is over once bPurgingInCorso_T drops. Until then, info
                                 ' keeps being requested under the same conditions as in state 8.

@@ -8,7 +8,7 @@ Imports System.IO
 ' CRC-8, nodes 1..15 with boards CCM/DMC/DPC). It serves the device end of a pseudo-terminal pair:
 '   socat pty,raw,echo=0,link=/tmp/ttyH pty,raw,echo=0,link=/tmp/ttyHdev &
 '   mono Generatori.exe H /tmp/ttyHdev [error code of generator 1]
-'   mono Generatori.exe T /tmp/ttyTdev [fault status word of node 1, CCM]
+'   mono Generatori.exe T /tmp/ttyTdev [fault status word of node 1, CCM [that fault's code]]
 ' and prints every frame received and sent.
 Module Generatori
     Private mIn, mOut As Stream
@@ -18,7 +18,7 @@ Module Generatori
         mIn = New FileStream(args(1), FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
         mOut = New FileStream(args(1), FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
         Dim nGuasto As Integer = If(args.Length > 2, CInt(args(2)), 0)
-        If UCase(args(0)) = "H" Then Hypertherm(nGuasto) Else Thermal(nGuasto)
+        If UCase(args(0)) = "H" Then Hypertherm(nGuasto) Else Thermal(nGuasto, If(args.Length > 3, CInt(args(3)), 0))
     End Sub
 
     Sub Invia(b() As Byte)
@@ -88,7 +88,7 @@ Module Generatori
     ' Every board keeps its parameters: a SET (02 A 0A 02 pL pH vL vH CRC 03) stores the value and is
     ' acknowledged (02 A 08 02 pL pH CRC 03); a GET (02 A 08 05 pL pH CRC 03) is answered with it
     ' (02 A 0A 05 pL pH vL vH CRC 03). Firmware 1.0.0, hardware 1, status 1 (idle) until set otherwise.
-    Sub Thermal(nGuasto As Integer)
+    Sub Thermal(nGuasto As Integer, nCodice As Integer)
         For i = 0 To 255
             Dim r As Integer = i
             For j = 1 To 8
@@ -98,6 +98,8 @@ Module Generatori
         Next
         Dim mem As New Dictionary(Of Integer, Integer), f As New List(Of Byte), c As Integer
         mem(&H10 * 65536 + 8) = nGuasto
+        ' The code goes with the lowest status bit b (0-based), at CCM parameter 4096 + b.
+        If nGuasto <> 0 Then mem(&H10 * 65536 + &H1000 + CInt(Math.Log(nGuasto And -nGuasto, 2))) = nCodice
         Do
             c = mIn.ReadByte()
             If c >= 0 And (f.Count > 0 Or c = 2) Then f.Add(c)
