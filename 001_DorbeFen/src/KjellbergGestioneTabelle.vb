@@ -267,7 +267,7 @@ Module KjellbergGestioneTabelle
                     tDbParam = tDbKjellbergFULL.USR
             End Select
 
-            PrintLine(k, "Kjellberg - CutChar Rev " & tDbParam.sRevision(3) & "." & tDbParam.sRevision(4) & "." & tDbParam.sRevision(5))
+            PrintLine(k, "Kjellberg - CutChar Rev " & Replace(tDbParam.sRevision, ", ", "."))
             PrintLine(k, VB6.Format(Now, "Long Date") & " " & VB6.Format(TimeOfDay, "Long Time"))
             PrintLine(k, "")
             PrintLine(k, "")

@@ -542,19 +542,20 @@ Module KjellbergLineaSeriale
             '130: 'KjellBerg-Spessore
             ReDim dOut(Generali.PlasmaWriteFloatNumeroU_CUT - 1)
             ' Indices up to 16 are assigned below, so PlasmaWriteFloatNumeroU_CUT must be at least
-            ' 17, or these assignments throw.
+            ' 17, or these assignments throw. The elements are Doubles, so a text converts in the
+            ' current locale: decimals go in with the locale's separator (AggiornaPunto).
             oOut = VB6.CopyArray(dOut)
             oOut(0) = tDatiProcessi_K.sHeader.sCuttingSpeed_Quality
             oOut(1) = tDatiProcessi_K.sHeader.sKerf_Quality
             oOut(2) = tDatiProcessi_K.sHeader.sPierceTime
-            oOut(3) = Utility.MettiPunto(tDatiProcessi_K.sHeader.sRitardoInserzioneHCS)
-            oOut(4) = Utility.MettiPunto(tDatiProcessi_K.sHeader.sRitardoMovimentoHCS)
+            oOut(3) = Utility.AggiornaPunto(tDatiProcessi_K.sHeader.sRitardoInserzioneHCS)
+            oOut(4) = Utility.AggiornaPunto(tDatiProcessi_K.sHeader.sRitardoMovimentoHCS)
             oOut(5) = tDatiProcessi_K.sHeader.sCuttingHeight
             oOut(6) = tDatiProcessi_K.sHeader.sIgnitionHeight
             oOut(7) = tDatiProcessi_K.sHeader.sAdditionalHeight
             oOut(8) = tDatiProcessi_K.sHeader.sCuttingVoltage
             oOut(9) = tDatiProcessi_K.sHeader.sCuttingCurrent
-            oOut(10) = Utility.MettiPunto(tDatiProcessi_K.sHeader.sThickness)
+            oOut(10) = Utility.AggiornaPunto(tDatiProcessi_K.sHeader.sThickness)
             '-- KjellbergUscite
             '139: 'Kjellberg Electric Condenser
             '140: 'Kjellberg Proc Param PLC Present Current A

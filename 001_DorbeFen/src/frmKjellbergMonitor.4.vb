@@ -498,7 +498,7 @@ Partial Friend Class frmKjellbergMonitor
         ' lo sposto a destra di 5 bit
         dAppoggio = dAppoggio >> 5
         ' calcolo il numero del mese
-        nMonth = dAppoggio And &H1F
+        nMonth = dAppoggio And &HF
         ' lo sposto a destra di 4 bit
         dAppoggio = dAppoggio >> 4
         ' calcolo il numero dell'anno
