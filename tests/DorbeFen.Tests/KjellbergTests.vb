@@ -268,6 +268,7 @@ Public Class KjellbergTests
     <Fact>
     Public Sub InfoErrori()
         ScriviR(1053, &H104)
+        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 1004))
         Dim t = Task.Run(Sub() Clicca(frmPlasmaKjellberg1.butFaultInfo))
         Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of frmKjellbergInfoErrori).Any(Function(x) x.Visible AndAlso x.txtErrorGAC1.Text = "0x00000104")))
         Dim f = Leggi(Function() Application.OpenForms.OfType(Of frmKjellbergInfoErrori).First)
@@ -275,7 +276,6 @@ Public Class KjellbergTests
         Esegui(Sub() f.butChiudi.PerformClick())
         Assert.True(t.Wait(5000))
         ScriviR(1053, 0)
-        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 1004))
         ScriviWordPlc(105, 1004)
         Assert.True(Aspetta(Function() LeggiWordPlc(125) = 0))
         ScriviWordPlc(105, 0)
