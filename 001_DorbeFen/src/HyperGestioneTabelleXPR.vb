@@ -2403,8 +2403,9 @@ ESCI_ULTIMO:
 
 #Region "Function Build"
     ''' <summary>
-    ''' Copies the DORDANOR data and nine generator fields of the first record whose cut ID equals
-    ''' sFunzioneH. Initialize has an empty body, so fields not copied keep the caller's values.
+    ''' Copies the DORDANOR data and nine generator fields (from USR also the two cut flows the PLC
+    ''' send reads) of the first record whose cut ID equals sFunzioneH. Initialize has an empty
+    ''' body, so fields not copied keep the caller's values.
     ''' </summary>
     Public Function FindAndLoadProcessFacUsrDaFunzioneH_HyperXPR(ByVal bFac As Boolean, ByVal sFunzioneH As String, ByRef sArrayCUT As DATI_PROCESSO_XPR) As Boolean
 
@@ -2471,6 +2472,8 @@ ESCI_ULTIMO:
                         sArrayCUT.sDatiGeneratore.sArcVolt = .sProcessi(i).sDatiGeneratore.sArcVolt
                         sArrayCUT.sDatiGeneratore.sNominalCurrent = .sProcessi(i).sDatiGeneratore.sNominalCurrent
                         sArrayCUT.sDatiGeneratore.sXPRProcessID = .sProcessi(i).sDatiGeneratore.sXPRProcessID
+                        sArrayCUT.sDatiGeneratore.sPlasmaCutflowDef = .sProcessi(i).sDatiGeneratore.sPlasmaCutflowDef
+                        sArrayCUT.sDatiGeneratore.sShieldCutflowDef = .sProcessi(i).sDatiGeneratore.sShieldCutflowDef
 
                         RetOper = True
 

@@ -73,7 +73,7 @@ Module HyperLineaSerialeXPR
         End If
 
         sXPRprocessID = FindXPRprocessID(sFUN_H_Generatore)
-        frmTrace1.nXPRprocessID = CLng(sXPRprocessID)
+        frmTrace1.nXPRprocessID = Val(sXPRprocessID)
 
         If sXPRprocessID <> "" Then
 

@@ -1350,7 +1350,7 @@ Module WaterGenerali
                             ' The leading "H" is dropped so the code is stored as a number:
                             ' "H31205" gives 31205.
                             tWizListaProcessiPerMateriale_WaterJet.sProcessi(j).Dati(0) = CDec(Mid(CStr(sValoriDati(0)), 2))
-                            For k = 1 To UBound(sValoriDati) - 1
+                            For k = 1 To UBound(sValoriDati)
                                 tWizListaProcessiPerMateriale_WaterJet.sProcessi(j).Dati(k) = CDec(Utility.AggiornaPunto(sValoriDati(k)))
                             Next
                             j = j + 1

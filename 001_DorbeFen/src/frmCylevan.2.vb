@@ -100,6 +100,8 @@ Partial Friend Class frmCylevan
         If butMonitor.Enabled = True Then
             Me.Hide()
             frmCylevanDiag1.ShowDialog()
+            ' The monitor ends by Hide (its Close would close every form); Mono then leaves this form disabled.
+            Me.Enabled = True
         End If
     End Sub
     Private Sub butPlasma_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles butPlasma.Click

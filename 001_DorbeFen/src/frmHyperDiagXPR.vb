@@ -129,10 +129,12 @@ Friend Class frmHyperDiagXPR
             ' While any flow test is running, the form stays open.
             MsgBox("Test In Progress", MsgBoxStyle.Exclamation, "WARNING")
         Else
-            Me.Hide()
+            ' The screen is shown before this form hides, so this form is deactivated (Mono keeps a
+            ' hidden active form active, and its next Show would raise no Activated).
+            frmPlasmaHyperXPR1.Visible = True
             ' Hide keeps this instance alive; closing it would run FormClosed and close the other
             ' open forms.
-            frmPlasmaHyperXPR1.Visible = True
+            Me.Hide()
         End If
         ' Runs on both branches and pairs with BIT_OUT_Set in Activated. 16384 is bit 14 (&H4000).
         BIT_OUT_Clr(16384) 'Abilita lato operatore su modulo

@@ -417,8 +417,8 @@ Partial Friend Class frmOssiTaglio
         bCbReadOnly = True
         bPermettiAggiungiElimina = True
         
-        ' Adding and deleting are allowed, but both buttons start hidden. cbSpessore_Enter only
-        ' sets their captions and the delete state.
+        ' Adding and deleting are allowed, but both buttons start hidden. cbSpessore_Enter shows
+        ' them with their captions and the delete state.
         butAggiungiElemento.Visible = False
         butEliminaElemento.Visible = False
         
@@ -633,6 +633,8 @@ Partial Friend Class frmOssiTaglio
         Dim szKeyName0 As String
         
         If bPermettiAggiungiElimina = True Then
+            butAggiungiElemento.Visible = True
+            butEliminaElemento.Visible = True
             butAggiungiElemento.Text = MsgButAggiungiElementoSpessore
             butEliminaElemento.Text = MsgButEliminaElementoSpessore
             

@@ -1373,7 +1373,7 @@ Friend Class frmTimerSistema
         Static tStartTimeOutSegnaleInvioComando_PLC_XPR As Decimal
         Static tEndWaitTimeOutPLCSends_XPR As Decimal
 
-        Dim Posizione2 As Short
+        Dim Posizione2 As String
         Dim nGeneratore As Short
         Dim nBitGen As Short
 

@@ -109,6 +109,9 @@ Partial Friend Class frmWaterJet
 
     ' ShowDialog blocks until the wizard closes. This form stays hidden afterwards.
     frmWizardSelMateriale_WaterJet.ShowDialog()
+    ' The wizard steps hide one another, and under Mono a modal dialog that ends hidden leaves the
+    ' forms it disabled so.
+    Me.Enabled = True
 
     WaterGenerali.szPathFileUSR_WaterJet = szSavePathUSR_WaterJet
     WaterGenerali.szPathFileFAC_WaterJet = szSavePathFAC_WaterJet

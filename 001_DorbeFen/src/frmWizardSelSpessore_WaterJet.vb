@@ -374,10 +374,11 @@ Public Class frmWizardSelSpessore_WaterJet
             sDestPath_Recovery = sPathRecovery & "\" & sNome_file
 
             'toglie il readonly ai files
-            SetAttr(szPathFileFAC_WaterJet, FileAttribute.Normal)
+            ' A material copied in this wizard has no FAC file until it is saved.
+            If Dir(szPathFileFAC_WaterJet, FileAttribute.Normal) <> "" Then SetAttr(szPathFileFAC_WaterJet, FileAttribute.Normal)
 
             ' dopo se non c'era prima qui lo inserisce in /RECOVERY
-            If Dir(sDestPath_Recovery, FileAttribute.Normal) = "" Then
+            If Dir(sDestPath_Recovery, FileAttribute.Normal) = "" And Dir(szPathFileFAC_WaterJet, FileAttribute.Normal) <> "" Then
                 My.Computer.FileSystem.CopyFile(szPathFileFAC_WaterJet, sDestPath_Recovery)
             End If
 

@@ -1,0 +1,154 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.Threading.Tasks
+Imports DorbeFen
+
+''' <summary>The oxy-fuel screen (O): no plasma console, OssiTaglio=YES, technology 0 from the PLC.</summary>
+<Trait("Programma", "O")>
+Public Class OssiTaglioTests
+
+    ' Show, save/factory, edit, thickness choice, send button.
+    Private Const BIT As Integer = 1 Or 2 Or 4 Or 8 Or 32
+    Private ReadOnly sUsr As String = Path.Combine(Cartella, "DbOxyFuel", "OxyFuel.USR")
+
+    Public Sub New()
+        Programma.Avvia("", "YES", "NO")
+        ScriviWordPlc(101, 0)
+        ScriviWordPlc(100, BIT)
+        Assert.True(Aspetta(Function() frmOssiTaglio1.Visible))
+    End Sub
+
+    Private Sub Spessore(ByVal s As String)
+        Esegui(Sub() frmOssiTaglio1.cbSpessore.SelectedItem = s)
+        Assert.True(Aspetta(Function() frmOssiTaglio1.txtProcesso.Text.EndsWith(" " & s & "mm")))
+    End Sub
+
+    ''' <summary>The modal dialog T the program opened, once it shows.</summary>
+    Private Function Dialogo(Of T As Form)() As T
+        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible), 10000), GetType(T).Name)
+        Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
+    End Function
+
+    Private Function Record(ByVal sKey As String) As String
+        Return File.ReadAllLines(sUsr).FirstOrDefault(Function(l) l.StartsWith(sKey & "="))
+    End Function
+
+    <Fact>
+    Public Sub PlcMostraLoSchermo()
+        ScriviWordPlc(100, 0)
+        Assert.True(Aspetta(Function() Not frmOssiTaglio1.Visible))
+        ScriviWordPlc(100, BIT)
+        Assert.True(Aspetta(Function() frmOssiTaglio1.Visible))
+        Assert.Equal(0, LeggiWordPlc(121))
+        Assert.Equal(BIT, LeggiWordPlc(120) And BIT)
+        Assert.StartsWith("H10", Leggi(Function() frmOssiTaglio1.txtProcesso.Text))
+    End Sub
+
+    <Fact>
+    Public Sub SceltaSpessore()
+        Spessore("20")
+        Assert.Equal("450", Leggi(Function() frmOssiTaglio1.txtVelocita.Text))
+        Assert.Equal("H10020 - 20mm", Leggi(Function() frmOssiTaglio1.txtProcesso.Text))
+        Assert.Contains("Spessore=20", File.ReadAllText(Path.Combine(Cartella, "Configuration", "OssiTaglio.ini")))
+    End Sub
+
+    <Fact>
+    Public Sub SceltaProcessoDallaLista()
+        Spessore("5")
+        Dim t = Task.Run(Sub() Clicca(frmOssiTaglio1.txtProcesso))
+        Dim dlg = Dialogo(Of frmSelezionaProcessi)()
+        ' The grid is filled once the dialog is active.
+        Assert.True(Aspetta(Function()
+                                With dlg.fGridProcesso
+                                    For i = 0 To .Rows - 1
+                                        .Row = i
+                                        If .Text = "H10030 - 30mm" Then Return True
+                                    Next
+                                End With
+                                Return False
+                            End Function))
+        Esegui(Sub() dlg.butSeleziona.PerformClick())
+        Assert.True(t.Wait(5000))
+        Assert.Equal("380", Leggi(Function() frmOssiTaglio1.txtVelocita.Text))
+        Assert.Equal("30", Leggi(Function() frmOssiTaglio1.cbSpessore.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ModificaSalvaERipristina()
+        Spessore("5")
+        Esegui(Sub() frmOssiTaglio1.txtKerf.Text = "1,7")
+        Assert.Equal(Drawing.Color.Red.ToArgb, Leggi(Function() frmOssiTaglio1.txtKerf.ForeColor.ToArgb))
+        Premi(frmOssiTaglio1, Keys.F2)
+        Assert.StartsWith("Spessore_5=H10005,700,1.7,", Record("Spessore_5"))
+        Spessore("10")
+        Spessore("5")
+        Assert.Equal("1,7", Leggi(Function() frmOssiTaglio1.txtKerf.Text))
+        Premi(frmOssiTaglio1, Keys.F1)
+        Assert.Equal("1,5", Leggi(Function() frmOssiTaglio1.txtKerf.Text))
+        Assert.StartsWith("Spessore_5=H10005,700,1.5,", Record("Spessore_5"))
+    End Sub
+
+    <Fact>
+    Public Sub AggiungeEdEliminaSpessore()
+        Esegui(Sub() frmOssiTaglio1.ActiveControl = frmOssiTaglio1.cbSpessore)
+        Assert.True(Leggi(Function() frmOssiTaglio1.butAggiungiElemento.Visible))
+        Dim t = Task.Run(Sub() Premi(frmOssiTaglio1, Keys.F3))
+        Dim dlg = Dialogo(Of frmSelezionaItem)()
+        Esegui(Sub()
+                   dlg.cbElementi.SelectedItem = "12"
+                   dlg.butAggiungi.PerformClick()
+               End Sub)
+        Assert.True(t.Wait(5000))
+        Assert.Equal("12", Leggi(Function() frmOssiTaglio1.cbSpessore.Text))
+        Assert.StartsWith("Spessore_12=H10031,", Record("Spessore_12"))
+        Assert.EndsWith(",12", Record("Item"))
+
+        t = Task.Run(Sub() Premi(frmOssiTaglio1, Keys.F4))
+        Assert.True(Aspetta(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Visible AndAlso f.GetType.Name = "MessageBoxForm")))
+        Esegui(Sub()
+                   Dim f = Application.OpenForms.Cast(Of Form).First(Function(x) x.GetType.Name = "MessageBoxForm")
+                   f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+               End Sub)
+        Assert.True(t.Wait(5000))
+        Assert.Null(Record("Spessore_12"))
+        Assert.Equal("Item=5,10,20,30", Record("Item"))
+        Assert.DoesNotContain("12", Leggi(Function() frmOssiTaglio1.cbSpessore.Items.Cast(Of String).ToArray))
+    End Sub
+
+    <Fact>
+    Public Sub InvioDaBottone()
+        Spessore("10")
+        Premi(frmOssiTaglio1, Keys.F10)
+        Assert.Equal(New Double() {600, 1.8, 15, 3, 0.8, 50, 0.5, 0.3, 2.5, 0.4, 3.5, 6, 3}, LeggiFloatPlc(340, 13))
+        Assert.True(Aspetta(Function() LeggiWordPlc(123) = 10010 And (LeggiWordPlc(120) And 8192) <> 0))
+        ScriviWordPlc(100, BIT Or 8192)
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) = 0))
+        ScriviWordPlc(100, BIT)
+    End Sub
+
+    <Fact>
+    Public Sub RichiestaDalPlc()
+        ScriviWordPlc(102, 0)
+        ScriviWordPlc(103, 10020)
+        ScriviWordPlc(100, BIT Or 64)
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0))
+        Assert.Equal(10020, LeggiWordPlc(123))
+        Assert.Equal(New Double() {450, 2.2, 25, 5, 1.2, 50, 0.5, 0.3, 3, 0.5, 4, 7, 4}, LeggiFloatPlc(340, 13))
+        ScriviWordPlc(100, BIT)
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0))
+    End Sub
+
+    <Fact>
+    Public Sub RichiestaNonOssitaglioDaErrore1002()
+        ScriviWordPlc(102, 0)
+        ScriviWordPlc(103, 30010)
+        ScriviWordPlc(100, BIT Or 64)
+        Assert.True(Aspetta(Function() LeggiWordPlc(129) = 1002))
+        ScriviWordPlc(100, BIT)
+        ScriviWordPlc(109, 1002)
+        Assert.True(Aspetta(Function() LeggiWordPlc(129) = 0))
+        ScriviWordPlc(109, 0)
+    End Sub
+
+End Class
