@@ -17,7 +17,10 @@ cp "$(dotnet nuget locals global-packages --list | sed 's/^[^/]*//')"xunit.runne
 export MONO_IOMAP=all LANG=it_IT.UTF-8
 passed=0; failed=0
 for t in $(grep -rhoE 'Trait\("Programma", "[A-Za-z0-9]+"\)' ../../../../tests --include=*.vb | sed -E 's/.*, "([A-Za-z0-9]+)"\)/\1/' | sort -u); do
-  out=$(xvfb-run -a -s "-screen 0 1280x1024x24" bash -c "evilwm & timeout 600 mono xunit.console.exe DorbeFen.Tests.dll -noshadow -noappdomain -trait Programma=$t" 2>&1)
+  # The runner is ended once it has printed its summary: a thread the program leaves running would keep it alive.
+  log=$(mktemp)
+  xvfb-run -a -s "-screen 0 1280x1024x24" bash -c "evilwm & timeout 600 mono xunit.console.exe DorbeFen.Tests.dll -noshadow -noappdomain -trait Programma=$t > $log 2>&1 & p=\$!; while kill -0 \$p 2>/dev/null && ! grep -q 'Total:' $log; do sleep 1; done; sleep 1; kill \$p 2>/dev/null; wait \$p" >/dev/null 2>&1
+  out=$(cat "$log"); rm -f "$log"
   echo "$out"
   tot=$(echo "$out" | sed -nE 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+).*/\1 \2 \3/p' | tail -1)
   if [ -z "$tot" ]; then echo "runner for $t ended without a summary"; failed=$((failed+1)); continue; fi
