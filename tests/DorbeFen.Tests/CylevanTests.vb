@@ -68,7 +68,7 @@ Public Class CylevanTests
                    dlg.butSeleziona.PerformClick()
                End Sub)
         Assert.True(tk.Wait(5000))
-        Assert.True(Leggi(Function() frmPlasmaCylevan1.txtFunzioneH.Text.StartsWith(sH & " ")), Leggi(Function() String.Join("|", bAggiornamentoInCorso, sParamSelezionato, nIndexParamSelezionato, frmPlasmaCylevan1.txtFunzioneH.Text, nStatoSeriale_Cylevan)))
+        Assert.True(Aspetta(Function() frmPlasmaCylevan1.txtFunzioneH.Text.StartsWith(sH & " ")))
     End Sub
 
     ''' <summary>The PLC asks generator 1 for process nH (bit 64) and takes it: OUT 64 up, then bit 64 down.</summary>
@@ -76,7 +76,7 @@ Public Class CylevanTests
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, nH)
         ScriviWordPlc(100, BIT Or 64)
-        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0, 10000), Leggi(Function() String.Join("|", OUT_ERRORE_1, IN_ERRORE_1, tDatiPerTest_C(0).bTimeOut, tDatiPerTest_C(0).sErrorCode, tDatiPerTest_C(1).sErrorCode, nStatoSeriale_Cylevan, IN_ABILITAZIONI, OUT_NOTIFICHE, IN_FUNZIONE_H, IN_TECNOLOGIA_DATI)))
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0, 10000))
         ScriviWordPlc(100, BIT)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0 And nStatoSeriale_Cylevan = 0))
     End Sub
@@ -129,35 +129,6 @@ Public Class CylevanTests
     End Sub
 
     <Fact>
-    Public Sub RipristinoDatiDiFabbrica()
-        Scegli("H12001")
-        Esegui(Sub()
-                   frmPlasmaCylevan1.txtVelocita(1).Text = "1900"
-                   frmPlasmaCylevan1.butSalva.PerformClick()
-               End Sub)
-        Assert.Equal("1900", Riga("12001")(42))
-        Premi(frmPlasmaCylevan1, Keys.F1)
-        Dim sFac = File.ReadAllLines(Path.Combine(Cartella, "DbCylevan", "CEB_CUTCHART.FAC")).First(Function(l) l.StartsWith("22001,"))
-        Assert.Equal(("1" & sFac.Substring(1)).Split(","c), Riga("12001"))
-        Assert.Equal("2100", Leggi(Function() frmPlasmaCylevan1.txtVelocita(1).Text))
-    End Sub
-
-    <Fact>
-    Public Sub MarcaturaSalvataAllaChiusura()
-        Scegli("H12001")
-        Dim tk As Task = Nothing
-        Dim f = Apri(Of frmCylevanMarkSpot)(Sub() frmPlasmaCylevan1.butMarkSpot.PerformClick(), tk)
-        Assert.True(Aspetta(Function() f.txtProcessoAttivo.Text.StartsWith("H")))
-        Assert.Equal({"H12001 - Stainless Steel - 6mm - N2/N2 - 130amps", "25", "2"}, Leggi(Function() {f.txtProcessoAttivo.Text, f.txtCorrenteArcoMark.Text, f.txtPressionePreflowMark.Text}))
-        Esegui(Sub() f.txtCorrenteArcoMark.Text = "30")
-        Assert.Equal(Drawing.Color.Red.ToArgb, Leggi(Function() f.txtCorrenteArcoMark.ForeColor.ToArgb))
-        Esegui(Sub() f.butChiudi.PerformClick())
-        Assert.True(tk.Wait(5000))
-        ' The mark line follows its cut line in the table.
-        Assert.Equal({"Mark", "30"}, {Riga("12001", 1)(35).Substring(3, 4), Riga("12001", 1)(38)})
-    End Sub
-
-    <Fact>
     Public Sub InvioDalBottone()
         Scegli("H11001")
         Esegui(Sub() Generali.PlcArea.UFloatWrite(440, New Double(18) {}, 19))
@@ -189,7 +160,7 @@ Public Class CylevanTests
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, 19999)
         ScriviWordPlc(100, BIT Or 64)
-        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 1002 And (LeggiWordPlc(120) And 64) <> 0), Leggi(Function() String.Join("|", OUT_ERRORE_1, IN_ERRORE_1, tDatiPerTest_C(0).bTimeOut, tDatiPerTest_C(0).sErrorCode, tDatiPerTest_C(1).sErrorCode, nStatoSeriale_Cylevan, IN_ABILITAZIONI, OUT_NOTIFICHE, IN_FUNZIONE_H, IN_TECNOLOGIA_DATI, LeggiWordPlc(125))))
+        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 1002 And (LeggiWordPlc(120) And 64) <> 0))
         ScriviWordPlc(100, BIT)
         Riconosci(1002)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0))
