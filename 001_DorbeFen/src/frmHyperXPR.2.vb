@@ -92,6 +92,8 @@ Partial Friend Class frmHyperXPR
     End Sub
     Private Sub butTest_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles butTest.Click
         Me.Hide()
+        ' The timer refreshes the page as soon as it shows, which can come before its Activated sets the generator.
+        frmHyperDiagXPR1.nGenHyperXPR = IndexGeneratoreAttuale
         frmHyperDiagXPR1.Show()
 
     End Sub

@@ -51,7 +51,7 @@ Public Class CylevanTests
     Private Shared Function Apri(Of T As Form)(ByVal a As Action, ByRef tk As Task) As T
         tk = Task.Run(Sub() Esegui(a))
         Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible)))
-        Return Leggi(Function() Application.OpenForms.OfType(Of T).First)
+        Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
     End Function
 
     ''' <summary>Picks process sH from the list the process box opens.</summary>
@@ -126,6 +126,35 @@ Public Class CylevanTests
         Esegui(Sub() frmPlasmaCylevan1.butSalva.PerformClick())
         sPrima(42) = "1750"
         Assert.Equal(sPrima, Riga("11002"))
+    End Sub
+
+    <Fact>
+    Public Sub RipristinoDatiDiFabbrica()
+        Scegli("H12001")
+        Esegui(Sub()
+                   frmPlasmaCylevan1.txtVelocita(1).Text = "1900"
+                   frmPlasmaCylevan1.butSalva.PerformClick()
+               End Sub)
+        Assert.Equal("1900", Riga("12001")(42))
+        Premi(frmPlasmaCylevan1, Keys.F1)
+        Dim sFac = File.ReadAllLines(Path.Combine(Cartella, "DbCylevan", "CEB_CUTCHART.FAC")).First(Function(l) l.StartsWith("22001,"))
+        Assert.Equal(("1" & sFac.Substring(1)).Split(","c), Riga("12001"))
+        Assert.Equal("2100", Leggi(Function() frmPlasmaCylevan1.txtVelocita(1).Text))
+    End Sub
+
+    <Fact>
+    Public Sub MarcaturaSalvataAllaChiusura()
+        Scegli("H12001")
+        Dim tk As Task = Nothing
+        Dim f = Apri(Of frmCylevanMarkSpot)(Sub() frmPlasmaCylevan1.butMarkSpot.PerformClick(), tk)
+        Assert.True(Aspetta(Function() f.txtProcessoAttivo.Text.StartsWith("H")))
+        Assert.Equal({"H12001 - Stainless Steel - 6mm - N2/N2 - 130amps", "25", "2"}, Leggi(Function() {f.txtProcessoAttivo.Text, f.txtCorrenteArcoMark.Text, f.txtPressionePreflowMark.Text}))
+        Esegui(Sub() f.txtCorrenteArcoMark.Text = "30")
+        Assert.Equal(Drawing.Color.Red.ToArgb, Leggi(Function() f.txtCorrenteArcoMark.ForeColor.ToArgb))
+        Esegui(Sub() f.butChiudi.PerformClick())
+        Assert.True(tk.Wait(5000))
+        ' The mark line follows its cut line in the table.
+        Assert.Equal({"Mark", "30"}, {Riga("12001", 1)(35).Substring(3, 4), Riga("12001", 1)(38)})
     End Sub
 
     <Fact>

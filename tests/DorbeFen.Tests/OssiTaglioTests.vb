@@ -24,12 +24,6 @@ Public Class OssiTaglioTests
         Assert.True(Aspetta(Function() frmOssiTaglio1.txtProcesso.Text.EndsWith(" " & s & "mm")))
     End Sub
 
-    ''' <summary>The modal dialog T the program opened, once it shows.</summary>
-    Private Function Dialogo(Of T As Form)() As T
-        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible), 10000), GetType(T).Name)
-        Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
-    End Function
-
     Private Function Record(ByVal sKey As String) As String
         Return File.ReadAllLines(sUsr).FirstOrDefault(Function(l) l.StartsWith(sKey & "="))
     End Function
@@ -58,17 +52,16 @@ Public Class OssiTaglioTests
         Spessore("5")
         Dim t = Task.Run(Sub() Clicca(frmOssiTaglio1.txtProcesso))
         Dim dlg = Dialogo(Of frmSelezionaProcessi)()
-        ' The grid is filled once the dialog is active.
+        ' The row is picked and chosen in one go: the dialog's activation fills the grid and moves its row.
         Assert.True(Aspetta(Function()
                                 With dlg.fGridProcesso
                                     For i = 0 To .Rows - 1
                                         .Row = i
-                                        If .Text = "H10030 - 30mm" Then Return True
+                                        If .Text = "H10030 - 30mm" Then dlg.butSeleziona.PerformClick() : Return True
                                     Next
                                 End With
                                 Return False
                             End Function))
-        Esegui(Sub() dlg.butSeleziona.PerformClick())
         Assert.True(t.Wait(5000))
         Assert.Equal("380", Leggi(Function() frmOssiTaglio1.txtVelocita.Text))
         Assert.Equal("30", Leggi(Function() frmOssiTaglio1.cbSpessore.Text))

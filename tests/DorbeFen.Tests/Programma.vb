@@ -125,4 +125,10 @@ Public Module Utente
     Public Sub Premi(ByVal c As Control, ByVal k As Keys)
         Esegui(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)}))
     End Sub
+
+    ''' <summary>The modal dialog T the program opened, once it shows (the click that opened it runs on a task).</summary>
+    Public Function Dialogo(Of T As Form)() As T
+        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible), 10000), GetType(T).Name)
+        Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
+    End Function
 End Module

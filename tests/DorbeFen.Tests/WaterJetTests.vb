@@ -27,29 +27,22 @@ Public Class WaterJetTests
         Return If(l Is Nothing, Nothing, l.Substring(sKey.Length + 1).Split(","c)(n))
     End Function
 
-    ''' <summary>The modal dialog T the program opened, once it shows.</summary>
-    Private Function Dialogo(Of T As Form)() As T
-        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible), 10000), GetType(T).Name)
-        Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
-    End Function
-
     ''' <summary>Clicks c and waits for the dialog T it opens.</summary>
     Private Function Apre(Of T As Form)(ByVal c As Control, ByRef tClic As Task) As T
         tClic = Task.Run(Sub() Clicca(c))
         Return Dialogo(Of T)()
     End Function
 
-    ''' <summary>Picks the row with text s in a list dialog's grid (filled once the dialog is
-    ''' active) and presses its Select button.</summary>
+    ''' <summary>Picks the row with text s in a list dialog's grid and presses its Select button, in
+    ''' one go: the dialog's activation fills the grid and moves its row.</summary>
     Private Sub Seleziona(ByVal g As AxMSHierarchicalFlexGridLib.AxMSHFlexGrid, ByVal b As Button, ByVal s As String)
         Assert.True(Aspetta(Function()
                                 For i = 0 To g.Rows - 1
                                     g.Row = i
-                                    If g.Text = s Then Return True
+                                    If g.Text = s Then b.PerformClick() : Return True
                                 Next
                                 Return False
                             End Function), s)
-        Esegui(Sub() b.PerformClick())
     End Sub
 
     ''' <summary>Material and thickness chosen through their grid dialogs, as the operator does.</summary>
@@ -116,11 +109,6 @@ Public Class WaterJetTests
         Assert.Equal("125,5", Leggi(Function() frmWaterJet1.txtVelocitaTaglio.Text))
         Premi(frmWaterJet1, Keys.F2)
         Assert.Equal("125.5", Campo("Db Steel.USR", "Spessore_10", 17))
-        ' Back to quality 1 for the other tests.
-        dq = Apre(Of frmWaterSelQualita)(frmWaterJet1.txtQualitaTaglio, t)
-        Clicca(dq.labQualitaParam(1))
-        Esegui(Sub() dq.butApplica.PerformClick())
-        Assert.True(t.Wait(5000))
     End Sub
 
     <Fact>
@@ -151,7 +139,7 @@ Public Class WaterJetTests
         Clicca(da.labAbrasivo(0))
         Esegui(Sub() da.butApplica.PerformClick())
         Assert.True(t.Wait(5000))
-        Assert.Equal(Leggi(Function() da.labAbrasivo(0).Text), Leggi(Function() frmWaterJet1.txtAbrasivo.Text))
+        Assert.Equal(Leggi(Function() tTipoAbrasivo.sTipoAbrasivoText(0)), Leggi(Function() frmWaterJet1.txtAbrasivo.Text))
         Premi(frmWaterJet1, Keys.F2)
         Assert.Equal("0", Campo("Db Steel.USR", "Spessore_20", 11))
     End Sub
@@ -174,8 +162,9 @@ Public Class WaterJetTests
     Public Sub InvioDaBottone()
         Scegli("Steel", "10")
         Premi(frmWaterJet1, Keys.F10)
+        ' The quality, then the record's 32 values (0.3 with the "," of the screen read right).
         Dim f = LeggiFloatPlc(360, 33)
-        Assert.Equal(1, f(0))
+        Assert.Equal(Leggi(Function() tQualitaTaglio.nIndex), CInt(f(0)))
         Assert.Equal(3800, f(9))
         Assert.Equal(0.3, f(10))
         Assert.True(Aspetta(Function() LeggiWordPlc(123) = 30102 And LeggiWordPlc(122) = 5 And (LeggiWordPlc(120) And 8192) <> 0))
@@ -214,7 +203,6 @@ Public Class WaterJetTests
 
     <Fact>
     Public Sub DatabaseChiusoSottoIlLivello30()
-        Attendi(300)
         Assert.False(Leggi(Function() frmWaterJet1.butManageDB.Enabled))
     End Sub
 
@@ -254,17 +242,11 @@ Public MustInherit Class WaterJetDb
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each p In Process.GetProcesses()
             Try
-                If File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("WaitDorbeFen.exe") And File.ReadAllText("/proc/" & p.Id & "/stat").Split(" "c)(3) = CStr(Process.GetCurrentProcess.Id) Then p.Kill() : Console.WriteLine("KILLED " & p.Id)
+                If File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("WaitDorbeFen.exe") And File.ReadAllText("/proc/" & p.Id & "/stat").Split(" "c)(3) = CStr(Process.GetCurrentProcess.Id) Then p.Kill()
             Catch ex As IOException
             End Try
         Next
     End Sub
-
-    ''' <summary>The modal dialog T the program opened, once it shows.</summary>
-    Protected Function Dialogo(Of T As Form)() As T
-        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible), 10000), GetType(T).Name)
-        Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
-    End Function
 
     ''' <summary>Clicks button b without waiting for the dialog it opens.</summary>
     Protected Function Preme(ByVal b As Button) As Task
@@ -295,6 +277,55 @@ Public MustInherit Class WaterJetDb
 
 End Class
 
+<Trait("Programma", "WCopia")>
+Public Class WaterJetCopiaTests
+    Inherits WaterJetDb
+
+    <Fact>
+    Public Sub CopiaMaterialeESpessoreESalva()
+        Dim tDb As Task = Nothing
+        Dim dm = Materiali("Steel", tDb)
+        Preme(dm.butCopiaDb)
+        Dim dn = Dialogo(Of frmWizardInputNuovoMateriale_WaterJet)()
+        ' Its activation empties the six boxes, so they are filled and applied in one go.
+        Esegui(Sub()
+                   dn.txtITA.Text = "Titanio" : dn.txtENG.Text = "Titanium" : dn.txtFRA.Text = "Titane"
+                   dn.txtSPA.Text = "Titanio" : dn.txtDEU.Text = "Titan" : dn.txtCST.Text = "Ti"
+                   dn.butApplica.PerformClick()
+               End Sub)
+        Dim ds = Dialogo(Of frmWizardSelSpessore_WaterJet)()
+        ' Its activation lists the new material's thicknesses in place of the designer's.
+        Assert.True(Aspetta(Function() ds.lbSpessori.Items.Count = 3 AndAlso ds.lbSpessori.Items.Contains("20")))
+        Preme(ds.butCopiaSpessore)
+        Dim dns = Dialogo(Of frmWizardInputNuovoSpessore_WaterJet)()
+        Esegui(Sub()
+                   dns.txtSpessore.Text = "15"
+                   dns.butApplica.PerformClick()
+               End Sub)
+        Assert.True(Aspetta(Function() ds.lbSpessori.Items.Contains("15")))
+        Esegui(Sub() ds.lbSpessori.SelectedItem = "15")
+        Preme(ds.butNext)
+        Dim dd = Dialogo(Of frmWizardDati_WaterJet)()
+        ' Its activation shows the chosen thickness's data.
+        Assert.True(Aspetta(Function() dd.labSpessore.Text = "15mm"))
+        Esegui(Sub() dd.txtPressioneDiTaglio.Text = "3777")
+        Preme(dd.butSalvaDb)
+        Risponde(7, True)
+        Risponde(8, True)
+        Assert.True(tDb.Wait(10000))
+        Assert.True(Leggi(Function() frmWaterJet1.Visible And frmWaterJet1.Enabled))
+        Assert.Contains("MAT_00=Titanium", File.ReadAllText(sEng))
+        Assert.Equal("ID_MATERIALE=MAT_00", Record("DB Titanio.USR", "ID_MATERIALE"))
+        Assert.Equal("Item=5,10,15,20", Record("DB Titanio.USR", "Item"))
+        Assert.StartsWith("Spessore_15=H30000,2,0,4,3,5,1,4,2,3777,", Record("DB Titanio.USR", "Spessore_15"))
+        Assert.StartsWith("Spessore_15=H40000,", Record("DB Titanio.FAC", "Spessore_15"))
+        ' The last field (discharge wait) of the copied Steel records is kept.
+        Assert.EndsWith(",2,300,1", Record("DB Titanio.USR", "Spessore_5"))
+        Assert.False(Directory.Exists(Path.Combine(sDb, "RECOVERY")))
+    End Sub
+
+End Class
+
 <Trait("Programma", "WElimina")>
 Public Class WaterJetEliminaTests
     Inherits WaterJetDb
@@ -314,7 +345,7 @@ Public Class WaterJetEliminaTests
         Esegui(Sub() dm.lbMateriali.SelectedItem = "Steel")
         Preme(dm.butNext)
         Dim ds = Dialogo(Of frmWizardSelSpessore_WaterJet)()
-        Assert.True(Aspetta(Function() ds.lbSpessori.Items.Contains("5")))
+        Assert.True(Aspetta(Function() ds.lbSpessori.Items.Count = 3 AndAlso ds.lbSpessori.Items.Contains("5")))
         Esegui(Sub() ds.lbSpessori.SelectedItem = "5")
         Preme(ds.butEliminaSpessore)
         Risponde(11, True)

@@ -57,7 +57,7 @@ Public Class XprTests
     Private Shared Function Apri(Of T As Form)(ByVal a As Action, ByRef tk As Task) As T
         tk = Task.Run(Sub() Esegui(a))
         Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible)))
-        Return Leggi(Function() Application.OpenForms.OfType(Of T).First)
+        Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
     End Function
 
     ''' <summary>Picks process sH from the list the process box opens.</summary>
@@ -213,12 +213,65 @@ Public Class XprTests
         Mostra(1)
         Assert.True(Aspetta(Function() frmPlasmaHyperXPR1.butTest.Enabled))
         Premi(frmPlasmaHyperXPR1, Keys.F5)
-        Assert.True(Aspetta(Function() frmHyperDiagXPR1.Visible And Not frmPlasmaHyperXPR1.Visible And (LeggiWordPlc(120) And 16384) <> 0), Leggi(Function() String.Join("|", frmHyperDiagXPR1.Visible, frmPlasmaHyperXPR1.Visible, LeggiWordPlc(120), OUT_NOTIFICHE, Form.ActiveForm?.Name, frmHyperDiagXPR1.ContainsFocus)))
+        Assert.True(Aspetta(Function() frmHyperDiagXPR1.Visible And Not frmPlasmaHyperXPR1.Visible And (LeggiWordPlc(120) And 16384) <> 0))
     End Sub
 
     Private Shared Sub ChiudiDiagnostica()
         Premi(frmHyperDiagXPR1, Keys.F10)
         Assert.True(Aspetta(Function() Not frmHyperDiagXPR1.Visible And frmPlasmaHyperXPR1.Visible And (LeggiWordPlc(120) And 16384) = 0))
+    End Sub
+
+    <Fact>
+    Public Sub DiagnosticaMostraLoStatoDelGeneratore()
+        ' Fault 24, state &H12, XPR process 1011, coolant level ok and 25.3 °C, firmware, ID "ABCD", status 4.
+        Esegui(Sub() Generali.PlcArea.UWordWrite(201, New Short() {24, &H12, 1011, 1, 253, &H304, &H102, &H4443, &H4241, 4}, 10))
+        ApriDiagnostica()
+        Assert.True(Aspetta(Function() frmHyperDiagXPR1.txtXPRprocessID(1).Text = "1011"))
+        Assert.Equal({"24", "OK", "25,3", "ABCD", "4  Cutting"}, Leggi(Function() {frmHyperDiagXPR1.txtFaultCode(1).Text, frmHyperDiagXPR1.txtlCoolantLevel(1).Text, frmHyperDiagXPR1.txtCoolantTemp(1).Text, frmHyperDiagXPR1.txtMACaddress(1).Text, frmHyperDiagXPR1.txtSystemStatus(1).Text}))
+        Assert.Contains("12", Leggi(Function() frmHyperDiagXPR1.txtState(1).Text))
+        ChiudiDiagnostica()
+    End Sub
+
+    <Fact>
+    Public Sub TestDeiGas()
+        ApriDiagnostica()
+        ' F1 starts the preflow test: the command goes to the PLC in OUT_FUNZIONE_H (word 3); the PLC echoes it in IN_FUNZIONE_H.
+        Premi(frmHyperDiagXPR1, Keys.F1)
+        Assert.True(Aspetta(Function() LeggiWordPlc(123) = 672))
+        Assert.False(Leggi(Function() frmHyperDiagXPR1.butTestTaglio.Enabled Or frmHyperDiagXPR1.butTestForatura.Enabled))
+        ScriviWordPlc(103, 672)
+        Assert.True(Aspetta(Function() LeggiWordPlc(123) = 0 And tComandiDaInviare_HyperXPR.nComandiPresenti = 0))
+        Premi(frmHyperDiagXPR1, Keys.F1)
+        Assert.True(Aspetta(Function() LeggiWordPlc(123) = 673))
+        ScriviWordPlc(103, 673)
+        Assert.True(Aspetta(Function() LeggiWordPlc(123) = 0 And tComandiDaInviare_HyperXPR.nComandiPresenti = 0))
+        ScriviWordPlc(103, 0)
+        Assert.True(Leggi(Function() frmHyperDiagXPR1.butTestTaglio.Enabled))
+        ChiudiDiagnostica()
+    End Sub
+
+    <Fact>
+    Public Sub TestDeiGasSenzaRispostaDelPlc()
+        ApriDiagnostica()
+        Premi(frmHyperDiagXPR1, Keys.F3)
+        Assert.True(Aspetta(Function() LeggiWordPlc(123) = 768))
+        Riconosci(1000)
+        Premi(frmHyperDiagXPR1, Keys.F3)
+        Assert.True(Aspetta(Function() LeggiWordPlc(123) = 769))
+        Riconosci(1000)
+        ChiudiDiagnostica()
+    End Sub
+
+    <Fact>
+    Public Sub InfoGuasto()
+        ScriviWordPlc(201, 24)
+        ApriDiagnostica()
+        Dim tk = Task.Run(Sub() Esegui(Sub() frmHyperDiagXPR1.butFaultInfo.PerformClick()))
+        ' The message box is titled with the code of the line found in ErrorCodesXPR.
+        Assert.True(Aspetta(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType.Name = "MessageBoxForm" And x.Text = "024")))
+        Esegui(Sub() Application.OpenForms.Cast(Of Form).First(Function(x) x.GetType.Name = "MessageBoxForm").Controls.OfType(Of Button).First.PerformClick())
+        Assert.True(tk.Wait(5000))
+        ChiudiDiagnostica()
     End Sub
 
 End Class
