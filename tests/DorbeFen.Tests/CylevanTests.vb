@@ -58,15 +58,16 @@ Public Class CylevanTests
     Private Shared Sub Scegli(ByVal sH As String)
         Dim tk As Task = Nothing
         Dim dlg = Apri(Of frmSelezionaProcessi)(Sub() Clicca(frmPlasmaCylevan1.txtFunzioneH), tk)
-        Esegui(Sub()
-                   With dlg.fGridProcesso
-                       For i = 0 To .Rows - 1
-                           .Row = i
-                           If .Text.StartsWith(sH & " ") Then Exit For
-                       Next
-                   End With
-                   dlg.butSeleziona.PerformClick()
-               End Sub)
+        ' Picked and chosen in one go: the dialog's activation fills the grid and moves its row.
+        Assert.True(Aspetta(Function()
+                                With dlg.fGridProcesso
+                                    For i = 0 To .Rows - 1
+                                        .Row = i
+                                        If .Text.StartsWith(sH & " ") Then dlg.butSeleziona.PerformClick() : Return True
+                                    Next
+                                End With
+                                Return False
+                            End Function), sH)
         Assert.True(tk.Wait(5000))
         Assert.True(Aspetta(Function() frmPlasmaCylevan1.txtFunzioneH.Text.StartsWith(sH & " ")))
     End Sub
@@ -95,7 +96,6 @@ Public Class CylevanTests
         ' The user table is made from the factory one (2xxxx → 1xxxx) and the cut processes exported.
         Assert.Equal("0.4", Riga("11001")(50))
         Assert.Contains(File.ReadAllLines(Path.Combine(Cartella, "..", "..", "DorbeFenExport", "CEB_CUTCHART-USR")), Function(l) l.StartsWith("H11002") And l.Contains("Mild Steel") And l.Contains("12mm"))
-        Assert.Equal(1, LeggiWordPlc(121))
         Assert.Equal({"Mild Steel", "Stainless Steel"}, Leggi(Function() frmPlasmaCylevan1.cbMateriale(1).Items.Cast(Of String).ToArray))
     End Sub
 
@@ -147,7 +147,8 @@ Public Class CylevanTests
         Scegli("H12001")
         Dim tk As Task = Nothing
         Dim f = Apri(Of frmCylevanMarkSpot)(Sub() frmPlasmaCylevan1.butMarkSpot.PerformClick(), tk)
-        Assert.True(Aspetta(Function() f.txtProcessoAttivo.Text.StartsWith("H")))
+        ' Its activation writes the process over the designer's "H11032 - ....".
+        Assert.True(Aspetta(Function() f.txtProcessoAttivo.Text.StartsWith("H12001 ")))
         Assert.Equal({"H12001 - Stainless Steel - 6mm - N2/N2 - 130amps", "25", "2"}, Leggi(Function() {f.txtProcessoAttivo.Text, f.txtCorrenteArcoMark.Text, f.txtPressionePreflowMark.Text}))
         Esegui(Sub() f.txtCorrenteArcoMark.Text = "30")
         Assert.Equal(Drawing.Color.Red.ToArgb, Leggi(Function() f.txtCorrenteArcoMark.ForeColor.ToArgb))

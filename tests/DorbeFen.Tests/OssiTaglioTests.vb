@@ -33,9 +33,9 @@ Public Class OssiTaglioTests
         ScriviWordPlc(100, 0)
         Assert.True(Aspetta(Function() Not frmOssiTaglio1.Visible))
         ScriviWordPlc(100, BIT)
-        Assert.True(Aspetta(Function() frmOssiTaglio1.Visible))
+        ' The pass that shows the screen echoes the bits after it.
+        Assert.True(Aspetta(Function() frmOssiTaglio1.Visible And (LeggiWordPlc(120) And BIT) = BIT))
         Assert.Equal(0, LeggiWordPlc(121))
-        Assert.Equal(BIT, LeggiWordPlc(120) And BIT)
         Assert.StartsWith("H10", Leggi(Function() frmOssiTaglio1.txtProcesso.Text))
     End Sub
 

@@ -64,15 +64,16 @@ Public Class XprTests
     Private Shared Sub Scegli(ByVal sH As String)
         Dim tk As Task = Nothing
         Dim dlg = Apri(Of frmSelezionaProcessi)(Sub() Clicca(frmPlasmaHyperXPR1.txtFunzioneH), tk)
-        Esegui(Sub()
-                   With dlg.fGridProcesso
-                       For i = 0 To .Rows - 1
-                           .Row = i
-                           If .Text.StartsWith(sH & " ") Then Exit For
-                       Next
-                   End With
-                   dlg.butSeleziona.PerformClick()
-               End Sub)
+        ' Picked and chosen in one go: the dialog's activation fills the grid and moves its row.
+        Assert.True(Aspetta(Function()
+                                With dlg.fGridProcesso
+                                    For i = 0 To .Rows - 1
+                                        .Row = i
+                                        If .Text.StartsWith(sH & " ") Then dlg.butSeleziona.PerformClick() : Return True
+                                    Next
+                                End With
+                                Return False
+                            End Function), sH)
         Assert.True(tk.Wait(5000))
         Assert.StartsWith(sH & " ", Leggi(Function() frmPlasmaHyperXPR1.txtFunzioneH.Text))
     End Sub
@@ -271,6 +272,8 @@ Public Class XprTests
         Assert.True(Aspetta(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType.Name = "MessageBoxForm" And x.Text = "024")))
         Esegui(Sub() Application.OpenForms.Cast(Of Form).First(Function(x) x.GetType.Name = "MessageBoxForm").Controls.OfType(Of Button).First.PerformClick())
         Assert.True(tk.Wait(5000))
+        ' The closed box hands the activation back (its Activated raises OUT 16384 again) before the operator closes the window.
+        Assert.True(Aspetta(Function() Form.ActiveForm Is frmHyperDiagXPR1))
         ChiudiDiagnostica()
     End Sub
 
