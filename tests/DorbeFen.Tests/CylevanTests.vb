@@ -47,28 +47,9 @@ Public Class CylevanTests
                      End Function)
     End Function
 
-    ''' <summary>A modal window the click opens: the click runs on in a task until the window closes.</summary>
-    Private Shared Function Apri(Of T As Form)(ByVal a As Action, ByRef tk As Task) As T
-        tk = Task.Run(Sub() Esegui(a))
-        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible)))
-        Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
-    End Function
-
     ''' <summary>Picks process sH from the list the process box opens.</summary>
     Private Shared Sub Scegli(ByVal sH As String)
-        Dim tk As Task = Nothing
-        Dim dlg = Apri(Of frmSelezionaProcessi)(Sub() Clicca(frmPlasmaCylevan1.txtFunzioneH), tk)
-        ' Picked and chosen in one go: the dialog's activation fills the grid and moves its row.
-        Assert.True(Aspetta(Function()
-                                With dlg.fGridProcesso
-                                    For i = 0 To .Rows - 1
-                                        .Row = i
-                                        If .Text.StartsWith(sH & " ") Then dlg.butSeleziona.PerformClick() : Return True
-                                    Next
-                                End With
-                                Return False
-                            End Function), sH)
-        Assert.True(tk.Wait(5000))
+        ScegliProcesso(frmPlasmaCylevan1.txtFunzioneH, sH)
         Assert.True(Aspetta(Function() frmPlasmaCylevan1.txtFunzioneH.Text.StartsWith(sH & " ")))
     End Sub
 
@@ -80,14 +61,6 @@ Public Class CylevanTests
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0, 10000))
         ScriviWordPlc(100, BIT)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0 And nStatoSeriale_Cylevan = 0))
-    End Sub
-
-    ''' <summary>The PLC echoes error n of generator 1 (IN_ERRORE_1), which clears OUT_ERRORE_1.</summary>
-    Private Shared Sub Riconosci(ByVal n As Integer)
-        Assert.True(Aspetta(Function() LeggiWordPlc(125) = n))
-        ScriviWordPlc(105, n)
-        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 0))
-        ScriviWordPlc(105, 0)
     End Sub
 
     <Fact>

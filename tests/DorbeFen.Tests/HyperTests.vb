@@ -89,9 +89,7 @@ Public Class HyperTests
 
     ''' <summary>A modal window opened by a key of the console: the key runs on in t until the window closes.</summary>
     Friend Shared Function Apri(Of F As Form)(ByVal k As Keys, ByRef t As Task) As F
-        t = Task.Run(Sub() Premi(frmPlasmaHyper1, k))
-        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of F).Any(Function(x) x.Visible)))
-        Return Leggi(Function() Application.OpenForms.OfType(Of F).First)
+        Return Utente.Apri(Of F)(Sub() Premi(frmPlasmaHyper1, k), t)
     End Function
 
     <Fact>

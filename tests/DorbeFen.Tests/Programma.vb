@@ -114,6 +114,14 @@ Public Module Programma
                      End Function)
     End Function
 
+    ''' <summary>The PLC echoes error n of generator 1 (IN_ERRORE_1), which clears OUT_ERRORE_1.</summary>
+    Public Sub Riconosci(ByVal n As Integer)
+        Assert.True(Aspetta(Function() LeggiWordPlc(125) = n))
+        ScriviWordPlc(105, n)
+        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 0))
+        ScriviWordPlc(105, 0)
+    End Sub
+
 End Module
 
 ''' <summary>The user's mouse and keys on a control that has no PerformClick (a logo, a text box, a form's keys).</summary>
@@ -131,4 +139,27 @@ Public Module Utente
         Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible), 10000), GetType(T).Name)
         Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
     End Function
+
+    ''' <summary>The modal dialog T that a opens: a runs on in tk, on the program's thread, until the dialog closes.</summary>
+    Public Function Apri(Of T As Form)(ByVal a As Action, Optional ByRef tk As Tasks.Task = Nothing) As T
+        tk = Tasks.Task.Run(Sub() Esegui(a))
+        Return Dialogo(Of T)()
+    End Function
+
+    ''' <summary>Picks process sH from the list that the process box c opens, in one go: the dialog's
+    ''' activation fills the grid and moves its row.</summary>
+    Public Sub ScegliProcesso(ByVal c As Control, ByVal sH As String)
+        Dim tk As Tasks.Task = Nothing
+        Dim dlg = Apri(Of DorbeFen.frmSelezionaProcessi)(Sub() Clicca(c), tk)
+        Assert.True(Aspetta(Function()
+                                With dlg.fGridProcesso
+                                    For i = 0 To .Rows - 1
+                                        .Row = i
+                                        If .Text.StartsWith(sH & " ") Then dlg.butSeleziona.PerformClick() : Return True
+                                    Next
+                                End With
+                                Return False
+                            End Function), sH)
+        Assert.True(tk.Wait(5000))
+    End Sub
 End Module

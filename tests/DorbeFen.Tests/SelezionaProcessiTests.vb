@@ -17,9 +17,7 @@ Public Class SelezionaProcessiTests
 
     ''' <summary>A click on the process box; the list is modal, so the click runs on in t.</summary>
     Private Function Apri(ByRef t As Task) As frmSelezionaProcessi
-        t = Task.Run(Sub() Clicca(frmPlasmaHyper1.txtFunzioneH))
-        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of frmSelezionaProcessi).Any(Function(f) f.Visible)))
-        Return Leggi(Function() Application.OpenForms.OfType(Of frmSelezionaProcessi).First)
+        Return Utente.Apri(Of frmSelezionaProcessi)(Sub() Clicca(frmPlasmaHyper1.txtFunzioneH), t)
     End Function
 
     <Fact>

@@ -35,13 +35,6 @@ Public MustInherit Class MacchinaThermal
         Do Until File.Exists(sTty) Or Now > t : Thread.Sleep(100) : Loop
     End Sub
 
-    ''' <summary>Opens a modal window by a's click, without waiting for it to close.</summary>
-    Protected Shared Function Apri(Of F As Form)(ByVal a As Action) As F
-        Threading.Tasks.Task.Run(Sub() Esegui(a))
-        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of F).Any(Function(x) x.Visible)))
-        Return Leggi(Function() Application.OpenForms.OfType(Of F).First(Function(x) x.Visible))
-    End Function
-
     ''' <summary>Sends the shown process with the button (F10) and waits for the end of the sequence (OUT bit 8192).</summary>
     Protected Shared Sub InviaConBottone()
         If (LeggiWordPlc(120) And 8192) <> 0 Then ' the PLC acknowledges the previous end

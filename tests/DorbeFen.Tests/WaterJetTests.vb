@@ -29,8 +29,7 @@ Public Class WaterJetTests
 
     ''' <summary>Clicks c and waits for the dialog T it opens.</summary>
     Private Function Apre(Of T As Form)(ByVal c As Control, ByRef tClic As Task) As T
-        tClic = Task.Run(Sub() Clicca(c))
-        Return Dialogo(Of T)()
+        Return Apri(Of T)(Sub() Clicca(c), tClic)
     End Function
 
     ''' <summary>Picks the row with text s in a list dialog's grid and presses its Select button, in

@@ -53,37 +53,10 @@ Public Class XprTests
                      End Function)
     End Function
 
-    ''' <summary>A modal window the click opens: the click runs on in a task until the window closes.</summary>
-    Private Shared Function Apri(Of T As Form)(ByVal a As Action, ByRef tk As Task) As T
-        tk = Task.Run(Sub() Esegui(a))
-        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible)))
-        Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
-    End Function
-
     ''' <summary>Picks process sH from the list the process box opens.</summary>
     Private Shared Sub Scegli(ByVal sH As String)
-        Dim tk As Task = Nothing
-        Dim dlg = Apri(Of frmSelezionaProcessi)(Sub() Clicca(frmPlasmaHyperXPR1.txtFunzioneH), tk)
-        ' Picked and chosen in one go: the dialog's activation fills the grid and moves its row.
-        Assert.True(Aspetta(Function()
-                                With dlg.fGridProcesso
-                                    For i = 0 To .Rows - 1
-                                        .Row = i
-                                        If .Text.StartsWith(sH & " ") Then dlg.butSeleziona.PerformClick() : Return True
-                                    Next
-                                End With
-                                Return False
-                            End Function), sH)
-        Assert.True(tk.Wait(5000))
+        ScegliProcesso(frmPlasmaHyperXPR1.txtFunzioneH, sH)
         Assert.StartsWith(sH & " ", Leggi(Function() frmPlasmaHyperXPR1.txtFunzioneH.Text))
-    End Sub
-
-    ''' <summary>The PLC echoes error n of generator 1 (IN_ERRORE_1), which clears OUT_ERRORE_1.</summary>
-    Private Shared Sub Riconosci(ByVal n As Integer)
-        Assert.True(Aspetta(Function() LeggiWordPlc(125) = n))
-        ScriviWordPlc(105, n)
-        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 0))
-        ScriviWordPlc(105, 0)
     End Sub
 
     <Fact>
