@@ -8,7 +8,8 @@ Option Explicit On
 '   R 1000 = 32769   R double                   ALT = 0          IsInAlt
 '   LANGUAGE = 1     ReadCNCLanguage            STATUS = 0       GetStatus (&H100 = reset)
 ' Unset cells read 0 (LANGUAGE 1). Each read takes the file as it is then; each write changes
-' only the cells it writes. Numbers use "." (a "," is taken as "." too).
+' only the cells it writes, and leaves the file alone when no value changes. Numbers use "."
+' (a "," is taken as "." too).
 
 Imports System.Globalization
 Imports System.IO
@@ -67,11 +68,16 @@ Namespace ECSCOMLib
                 Dim v As Double = Numero(data(i))
                 nuove(tipo & " " & (first + i)) = If(parola, (CLng(v) And &HFFFF).ToString(), v.ToString("R", CultureInfo.InvariantCulture))
             Next
-            Dim r = Righe()
+            Dim r = Righe(), cambiata As Boolean = False
             For j = 0 To r.Count - 1
                 Dim k = Chiave(r(j))
-                If r(j).Contains("=") AndAlso nuove.ContainsKey(k) Then r(j) = k & " = " & nuove(k) : nuove.Remove(k)
+                If r(j).Contains("=") AndAlso nuove.ContainsKey(k) Then
+                    cambiata = cambiata OrElse r(j).Substring(r(j).IndexOf("="c) + 1).Trim() <> nuove(k)
+                    r(j) = k & " = " & nuove(k) : nuove.Remove(k)
+                End If
             Next
+            ' A write that changes no cell leaves the file alone, so an edit made since is kept.
+            If Not cambiata AndAlso nuove.Count = 0 Then Return 1
             r.AddRange(nuove.Select(Function(n) n.Key & " = " & n.Value))
             ' Written aside and renamed, so a reader never sees a half-written file.
             File.WriteAllLines(Percorso() & ".tmp", r)
