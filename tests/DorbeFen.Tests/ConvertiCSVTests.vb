@@ -78,9 +78,9 @@ Public Class ConvertiCSV004Tests
         ' The source is left with "." decimals; the two header lines dropped; each row prefixed
         ' with its H by material, separated by "," and ended by the two HCS delays.
         Assert.DoesNotContain(",", File.ReadAllText(Path.Combine(Cartella, "XPR_CUTCHART.CSV")))
-        Assert.Equal({"22000", "22001", "23000"}, aFac.Select(Function(s) s.Split(","c)(0)))
+        Assert.Equal({"21000", "22000", "22001", "23000"}, aFac.Select(Function(s) s.Split(","c)(0)))
         Assert.All(aFac, Sub(s) Assert.EndsWith(",0.3,0.5", s))
-        Assert.Equal("2.3", aFac(0).Split(","c)(29))
+        Assert.Equal("2.3", aFac(1).Split(","c)(29))
         Assert.Equal(Tabella("DbHyperThermXPR", "XPR_CUTCHART"), aFac)
     End Sub
 

@@ -224,11 +224,6 @@ Public MustInherit Class WaterJetDb
         For Each f In Directory.GetFiles(sDb, "DB Titanio.*") : File.Delete(f) : Next
         Environment.SetEnvironmentVariable("DORBEFEN_ACCESS_LEVEL", "30")
         Programma.Avvia("", "NO", "YES")
-        ' The six language folders of a CNC: the shipped data hold English only.
-        For Each l In {"00.ITA", "02.FRA", "03.SPA", "04.DEU", "05.CST"}
-            Directory.CreateDirectory(Path.Combine(Cartella, "LANGUAGES", l))
-            File.WriteAllText(Path.Combine(Cartella, "LANGUAGES", l, "DbMaterialiWater." & l.Substring(3)), "[" & l.Substring(3) & "]" & vbCrLf & "MAT_01=Steel" & vbCrLf & "MAT_02=Aluminium" & vbCrLf)
-        Next
         ScriviWordPlc(101, 5)
         ScriviWordPlc(100, 1 Or 2 Or 4 Or 8 Or 32)
         Assert.True(Aspetta(Function() frmWaterJet1.Visible))

@@ -77,6 +77,8 @@ Public Class XprTests
         Esegui(Sub() frmPlasmaHyperXPR1.cbCorrente(1).SelectedItem = "170")
         Assert.Equal({"H12001 - 1012 - Mild Steel - 12mm - 170A O2-Air - Cut", "Mild Steel", "12", "O2-Air", "170", "1650"}, Schermo)
         Assert.Contains("Spessore=12", File.ReadAllText(sIni))
+        Esegui(Sub() frmPlasmaHyperXPR1.cbMateriale(1).SelectedItem = "Aluminum")
+        Assert.Equal({"H11000 - 3011 - Aluminum - 6mm - 130A N2-Air - Cut", "Aluminum", "6", "N2-Air", "130", "3050"}, Schermo)
     End Sub
 
     <Fact>
