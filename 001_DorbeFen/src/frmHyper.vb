@@ -253,6 +253,8 @@ Partial Friend Class frmHyper
 	Private Sub butTest_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles butTest.Click
 		Me.Hide()
 		frmHyperDiag.ShowDialog()
+		' The diagnostics end by Hide (their Close would close every form); Mono then leaves this form disabled.
+		Me.Enabled = True
 	End Sub
 	
 	Private Sub butPlasma_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles butPlasma.Click

@@ -487,6 +487,9 @@ Public Class frmWizardSelMateriale_WaterJet
         End With
 
         frmWizardSelSpessore_WaterJet.ShowDialog()
+        ' The next step ends hidden, and under Mono a modal dialog that ends so leaves this form disabled,
+        ' which the next ShowDialog of it refuses.
+        Me.Enabled = True
 
     End Sub
 
@@ -573,6 +576,8 @@ Public Class frmWizardSelMateriale_WaterJet
         End With
 
         frmWizardSelSpessore_WaterJet.ShowDialog()
+        ' Under Mono this form is left disabled here too (see above).
+        Me.Enabled = True
 
     End Sub
 

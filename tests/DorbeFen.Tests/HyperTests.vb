@@ -263,7 +263,8 @@ Public Class HyperTests
         Assert.True(Leggi(Function() f.butTestPreflow.Enabled And f.txtST(1).Text = "0"))
         Premi(f, Keys.F10)
         Assert.True(t.Wait(5000))
-        Assert.True(Leggi(Function() frmPlasmaHyper1.Visible))
+        ' The screen takes clicks and keys again.
+        Assert.True(Leggi(Function() frmPlasmaHyper1.Visible And frmPlasmaHyper1.Enabled))
     End Sub
 
 End Class

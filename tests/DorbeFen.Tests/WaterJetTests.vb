@@ -316,6 +316,8 @@ Public Class WaterJetCopiaTests
         ' The last field (discharge wait) of the copied Steel records is kept.
         Assert.EndsWith(",2,300,1", Record("DB Titanio.USR", "Spessore_5"))
         Assert.False(Directory.Exists(Path.Combine(sDb, "RECOVERY")))
+        ' The database manager opens again after a session that ended in a save.
+        Materiali("Titanium", tDb)
     End Sub
 
 End Class
