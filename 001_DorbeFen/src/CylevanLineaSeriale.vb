@@ -185,36 +185,36 @@ Module CylevanLineaSeriale
     nTmp = MaterialToCode_Cylevan(sArrayProcessoCUT.sMateriale)
     DataWriteLong_Cylevan(4) = nTmp
     ' Thickness is rounded to a whole number, then scaled by 10, e.g. 12.4 becomes 12, then 120.
-    nTmp = CShort(sArrayProcessoCUT.sSpessore)
+    nTmp = CShort(AggiornaPunto(sArrayProcessoCUT.sSpessore))
     DataWriteLong_Cylevan(5) = MettiPunto(nTmp * 10)
     nTmp = GasToCode_Cylevan(sArrayProcessoCUT.sGasCutflow)
     DataWriteLong_Cylevan(6) = nTmp
     nTmp = GasToCode_Cylevan(sArrayProcessoCUT.sGasSecondaryCutflow)
     DataWriteLong_Cylevan(7) = nTmp
-    DataWriteLong_Cylevan(8) = CLng(sArrayProcessoCUT.sCurrentSet)
+    DataWriteLong_Cylevan(8) = CLng(AggiornaPunto(sArrayProcessoCUT.sCurrentSet))
     ' Pressures are sent as tenths: 5.5 becomes 55 after rounding into the Short.
-    nTmp = CDbl(sArrayProcessoCUT.sPressionePreflow) * 10
+    nTmp = CDbl(AggiornaPunto(sArrayProcessoCUT.sPressionePreflow)) * 10
     DataWriteLong_Cylevan(10) = nTmp
-    nTmp = CDbl(sArrayProcessoCUT.sPressioneCutflow) * 10
+    nTmp = CDbl(AggiornaPunto(sArrayProcessoCUT.sPressioneCutflow)) * 10
     DataWriteLong_Cylevan(11) = nTmp
-    nTmp = CDbl(sArrayProcessoCUT.sPressioneSecondaryPreflow) * 10
+    nTmp = CDbl(AggiornaPunto(sArrayProcessoCUT.sPressioneSecondaryPreflow)) * 10
     DataWriteLong_Cylevan(12) = nTmp
-    nTmp = CDbl(sArrayProcessoCUT.sPressioneSecondaryCutflow) * 10
+    nTmp = CDbl(AggiornaPunto(sArrayProcessoCUT.sPressioneSecondaryCutflow)) * 10
     DataWriteLong_Cylevan(13) = nTmp
   
     DataWriteLong_Cylevan(14) = 0
   
     Dim bTmp As Boolean = LoadProcessParametersMarkFULL_Cylevan(nFunzioneH, ArrayProcessoMARK, nNumCutUSR)
   
-    nTmp = CDbl(ArrayProcessoMARK.sCurrentSet) * 10
+    nTmp = CDbl(AggiornaPunto(ArrayProcessoMARK.sCurrentSet)) * 10
     DataWriteLong_Cylevan(9) = nTmp
-    nTmp = CDbl(ArrayProcessoMARK.sPressionePreflow) * 10
+    nTmp = CDbl(AggiornaPunto(ArrayProcessoMARK.sPressionePreflow)) * 10
     DataWriteLong_Cylevan(15) = nTmp
-    nTmp = CDbl(ArrayProcessoMARK.sPressioneCutflow) * 10
+    nTmp = CDbl(AggiornaPunto(ArrayProcessoMARK.sPressioneCutflow)) * 10
     DataWriteLong_Cylevan(16) = nTmp
-    nTmp = CDbl(ArrayProcessoMARK.sPressioneSecondaryPreflow) * 10
+    nTmp = CDbl(AggiornaPunto(ArrayProcessoMARK.sPressioneSecondaryPreflow)) * 10
     DataWriteLong_Cylevan(17) = nTmp
-    nTmp = CShort(ArrayProcessoMARK.sPressioneSecondaryCutflow)
+    nTmp = CShort(AggiornaPunto(ArrayProcessoMARK.sPressioneSecondaryCutflow))
     DataWriteLong_Cylevan(18) = nTmp
   
     ' 19 slots (0 to 18) match the count of 19 passed to UFloatWrite.

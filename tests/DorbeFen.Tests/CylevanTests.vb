@@ -150,6 +150,30 @@ Public Class CylevanTests
     End Sub
 
     <Fact>
+    Public Sub InvioDiDecimaliDellaTabella()
+        ' A process of 2.5 mm with a preflow of 5.5 bar, as the table writes them: with a "." whatever the locale.
+        Dim n = Leggi(Function() Array.FindIndex(tDbCylevanCUT.USR.sProcessi, Function(p) p.sProcCutID = "11001"))
+        Dim p0 = Leggi(Function() tDbCylevanCUT.USR.sProcessi(n))
+        Try
+            Esegui(Sub()
+                       tDbCylevanCUT.USR.sProcessi(n).sSpessore = "2.5"
+                       tDbCylevanCUT.USR.sProcessi(n).sPressionePreflow = "5.5"
+                   End Sub)
+            Scegli("H11001")
+            Esegui(Sub() frmPlasmaCylevan1.butInviaDati.PerformClick())
+            Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) <> 0))
+            ScriviWordPlc(100, BIT Or 8192)
+            Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) = 0))
+            ScriviWordPlc(100, BIT)
+            ' CAN data: thickness rounded to whole mm, then x10; preflow in tenths.
+            Dim f = LeggiFloatPlc(440, 11)
+            Assert.Equal({20.0, 55.0}, {f(5), f(10)})
+        Finally
+            Esegui(Sub() tDbCylevanCUT.USR.sProcessi(n) = p0)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RichiestaDalPlc()
         Esegui(Sub() Generali.PlcArea.UFloatWrite(300, New Double(16) {}, 17))
         RichiestaPlc(11002)
