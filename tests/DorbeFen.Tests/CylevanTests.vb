@@ -53,6 +53,16 @@ Public Class CylevanTests
         Assert.True(Aspetta(Function() frmPlasmaCylevan1.txtFunzioneH.Text.StartsWith(sH & " ")))
     End Sub
 
+    ''' <summary>Sends the chosen process with the button; the PLC answers within the timeout: 8192 up once
+    ''' the data is out, down once the CNC dropped its own.</summary>
+    Private Shared Sub InviaDalBottone()
+        Esegui(Sub() frmPlasmaCylevan1.butInviaDati.PerformClick())
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) <> 0))
+        ScriviWordPlc(100, BIT Or 8192)
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) = 0))
+        ScriviWordPlc(100, BIT)
+    End Sub
+
     ''' <summary>The PLC asks generator 1 for process nH (bit 64) and takes it: OUT 64 up, then bit 64 down.</summary>
     Private Shared Sub RichiestaPlc(ByVal nH As Integer)
         ScriviWordPlc(102, 1)
@@ -135,12 +145,7 @@ Public Class CylevanTests
     Public Sub InvioDalBottone()
         Scegli("H11001")
         Esegui(Sub() Generali.PlcArea.UFloatWrite(440, New Double(18) {}, 19))
-        Esegui(Sub() frmPlasmaCylevan1.butInviaDati.PerformClick())
-        ' The PLC answers within the timeout: 8192 up once the data is out, down once the CNC dropped its own.
-        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) <> 0))
-        ScriviWordPlc(100, BIT Or 8192)
-        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) = 0))
-        ScriviWordPlc(100, BIT)
+        InviaDalBottone()
         Assert.Equal({2500, 2.4, 0.4, 0.1, 0.2, 3, 6, 6, 140, 130, 5, 6, 0, 0, 0, 0, 0}, LeggiFloatPlc(300, 17))
         Assert.Equal({8000, 1, 0, 0.1, 0.2, 3, 3, 3, 90, 25}, LeggiFloatPlc(320, 10))
         ' CAN data: console, torch, cable, set, material, thickness x10, gases, current, mark current x10, pressures x10.
@@ -160,11 +165,7 @@ Public Class CylevanTests
                        tDbCylevanCUT.USR.sProcessi(n).sPressionePreflow = "5.5"
                    End Sub)
             Scegli("H11001")
-            Esegui(Sub() frmPlasmaCylevan1.butInviaDati.PerformClick())
-            Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) <> 0))
-            ScriviWordPlc(100, BIT Or 8192)
-            Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) = 0))
-            ScriviWordPlc(100, BIT)
+            InviaDalBottone()
             ' CAN data: thickness rounded to whole mm, then x10; preflow in tenths.
             Dim f = LeggiFloatPlc(440, 11)
             Assert.Equal({20.0, 55.0}, {f(5), f(10)})
