@@ -53,9 +53,11 @@ Public Class CylevanTests
         Assert.True(Aspetta(Function() frmPlasmaCylevan1.txtFunzioneH.Text.StartsWith(sH & " ")))
     End Sub
 
-    ''' <summary>Sends the chosen process with the button; the PLC answers within the timeout: 8192 up once
+    ''' <summary>Sends the chosen process with the button, once the console is idle and the button enabled
+    ''' (a click in any other state is ignored); the PLC answers within the timeout: 8192 up once
     ''' the data is out, down once the CNC dropped its own.</summary>
     Private Shared Sub InviaDalBottone()
+        Assert.True(Aspetta(Function() nStatoSeriale_Cylevan = 0 And frmPlasmaCylevan1.butInviaDati.Enabled))
         Esegui(Sub() frmPlasmaCylevan1.butInviaDati.PerformClick())
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) <> 0))
         ScriviWordPlc(100, BIT Or 8192)
@@ -68,7 +70,7 @@ Public Class CylevanTests
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, nH)
         ScriviWordPlc(100, BIT Or 64)
-        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0, 10000))
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0))
         ScriviWordPlc(100, BIT)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0 And nStatoSeriale_Cylevan = 0))
     End Sub
@@ -136,7 +138,7 @@ Public Class CylevanTests
         Esegui(Sub() f.txtCorrenteArcoMark.Text = "30")
         Assert.Equal(Drawing.Color.Red.ToArgb, Leggi(Function() f.txtCorrenteArcoMark.ForeColor.ToArgb))
         Esegui(Sub() f.butChiudi.PerformClick())
-        Assert.True(tk.Wait(5000))
+        Assert.True(tk.Wait(Attesa))
         ' The mark line follows its cut line in the table.
         Assert.Equal({"Mark", "30"}, {Riga("12001", 1)(35).Substring(3, 4), Riga("12001", 1)(38)})
     End Sub
@@ -222,7 +224,7 @@ Public Class CylevanTests
         Assert.Equal({"130", "25,3", "7", "O2"}, Leggi(Function() {f.txtSetPointCorrente(1).Text, f.txtCoolantTemperature(1).Text, f.txtErroreSistema(1).Text, f.txtGasPreflow(1).Text}))
         Assert.Equal(Drawing.Color.Coral.ToArgb, Leggi(Function() f.labErrorCode.BackColor.ToArgb))
         Premi(f, Keys.F10)
-        Assert.True(tk.Wait(5000))
+        Assert.True(tk.Wait(Attesa))
         Assert.True(Leggi(Function() frmPlasmaCylevan1.Visible And frmPlasmaCylevan1.Enabled))
         ScriviWordPlc(170, 0)
         Riconosci(1004)
@@ -231,6 +233,7 @@ Public Class CylevanTests
     <Fact>
     Public Sub InvioSenzaRispostaDelPlc()
         Scegli("H11001")
+        Assert.True(Aspetta(Function() nStatoSeriale_Cylevan = 0))
         Premi(frmPlasmaCylevan1, Keys.F10)
         ' No answer within Cylevan.ini's Timeout: generator 1 is marked timed out, on the screen and to the PLC.
         Assert.True(Aspetta(Function() frmPlasmaCylevan1.stbPlasmaCylevan.Items(0).Text = "Plasma 1: PLC TimeOut" And LeggiWordPlc(125) = 1004))
@@ -264,7 +267,7 @@ Public Class CylevanTests
         Assert.True(Aspetta(Function() f.txtProcessoAttivo.Text.StartsWith("H")))
         Assert.Equal({"H11002 - Mild Steel - 12mm - O2/Air - 200amps", "160-200", "Electrode", "220001", "Water tube", "220007"}, Leggi(Function() {f.txtProcessoAttivo.Text, f.txtCurrentRange.Text, f.txtElettrodo.Text, f.txtElettrodo_PN.Text, f.txtTuboAcqua.Text, f.txtTuboAcqua_PN.Text}))
         Esegui(Sub() f.butChiudi.PerformClick())
-        Assert.True(tk.Wait(5000))
+        Assert.True(tk.Wait(Attesa))
     End Sub
 
     <Fact>
@@ -276,7 +279,7 @@ Public Class CylevanTests
         Assert.True(Aspetta(Function() f.txtErrorNumber.Text = "101"))
         Assert.Contains("101   Coolant flow too low", Leggi(Function() f.TextBox1.Text))
         Esegui(Sub() f.butChiudi.PerformClick())
-        Assert.True(tk.Wait(5000))
+        Assert.True(tk.Wait(Attesa))
         ScriviWordPlc(170, 0)
         Riconosci(1004)
     End Sub

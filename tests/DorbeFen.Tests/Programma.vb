@@ -14,6 +14,8 @@ Public Module Programma
     ''' <summary>The exe folder, …/CutDataBase/DorbeFen, where the program finds its data.</summary>
     Public ReadOnly Cartella As String = Path.GetDirectoryName(GetType(DorbeFen.frmTimerSistema).Assembly.Location)
     Public ErroreAvvio As Exception
+    ''' <summary>How long a test waits for the program, in ms: enough for slow ticks on a busy machine.</summary>
+    Public Const Attesa As Integer = 30000
     ''' <summary>Run by Avvia once the data are laid, before the start: a test's own settings.</summary>
     Public PrimaDellAvvio As Action
     Private oPorta As Control
@@ -84,7 +86,7 @@ Public Module Programma
     End Sub
 
     ''' <summary>Waits up to ms milliseconds for a condition checked on the program's thread.</summary>
-    Public Function Aspetta(ByVal f As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
+    Public Function Aspetta(ByVal f As Func(Of Boolean), Optional ByVal ms As Integer = Attesa) As Boolean
         Dim t As Date = Now.AddMilliseconds(ms)
         Do
             If Leggi(f) Then Return True
@@ -136,7 +138,7 @@ Public Module Utente
 
     ''' <summary>The modal dialog T the program opened, once it shows (the click that opened it runs on a task).</summary>
     Public Function Dialogo(Of T As Form)() As T
-        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible), 10000), GetType(T).Name)
+        Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible)), GetType(T).Name)
         Return Leggi(Function() Application.OpenForms.OfType(Of T).First(Function(f) f.Visible))
     End Function
 
@@ -160,6 +162,6 @@ Public Module Utente
                                 End With
                                 Return False
                             End Function), sH)
-        Assert.True(tk.Wait(5000))
+        Assert.True(tk.Wait(Attesa))
     End Sub
 End Module
