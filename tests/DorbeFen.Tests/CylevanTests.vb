@@ -35,8 +35,9 @@ Public Class CylevanTests
         Assert.True(Aspetta(Function() frmPlasmaCylevan1.Visible And LeggiWordPlc(120) = BIT And LeggiWordPlc(121) = n))
     End Sub
 
+    ''' <summary>The user table read on the program's thread, the one that rewrites it, so never half-written.</summary>
     Private Function Riga(ByVal sH As String, Optional ByVal nSalta As Integer = 0) As String()
-        Return File.ReadAllLines(sUsr).Where(Function(l) l.StartsWith(sH & ",")).ElementAt(nSalta).Split(","c)
+        Return Leggi(Function() File.ReadAllLines(sUsr)).Where(Function(l) l.StartsWith(sH & ",")).ElementAt(nSalta).Split(","c)
     End Function
 
     Private Shared Function Schermo() As String()
@@ -47,8 +48,15 @@ Public Class CylevanTests
                      End Function)
     End Function
 
+    ''' <summary>Waits for the console idle and c enabled, as the user sees c before using it: BIT_Gestione_Cylevan
+    ''' enables the buttons, combos and process box only while the console is idle.</summary>
+    Private Shared Sub Pronto(ByVal c As Control)
+        Assert.True(Aspetta(Function() nStatoSeriale_Cylevan = 0 And c.Enabled), c.Name)
+    End Sub
+
     ''' <summary>Picks process sH from the list the process box opens.</summary>
     Private Shared Sub Scegli(ByVal sH As String)
+        Pronto(frmPlasmaCylevan1.txtFunzioneH)
         ScegliProcesso(frmPlasmaCylevan1.txtFunzioneH, sH)
         Assert.True(Aspetta(Function() frmPlasmaCylevan1.txtFunzioneH.Text.StartsWith(sH & " ")))
     End Sub
@@ -67,12 +75,18 @@ Public Class CylevanTests
 
     ''' <summary>The PLC asks generator 1 for process nH (bit 64) and takes it: OUT 64 up, then bit 64 down.</summary>
     Private Shared Sub RichiestaPlc(ByVal nH As Integer)
+        PlcPronto()
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, nH)
         ScriviWordPlc(100, BIT Or 64)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0))
         ScriviWordPlc(100, BIT)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0 And nStatoSeriale_Cylevan = 0))
+    End Sub
+
+    ''' <summary>The console takes a PLC request only while idle, with OUT 64 down and no error 1 pending.</summary>
+    Private Shared Sub PlcPronto()
+        Assert.True(Aspetta(Function() nStatoSeriale_Cylevan = 0 And (LeggiWordPlc(120) And 64) = 0 And LeggiWordPlc(125) = 0))
     End Sub
 
     <Fact>
@@ -86,6 +100,7 @@ Public Class CylevanTests
 
     <Fact>
     Public Sub SceltaMaterialeSpessoreGasCorrente()
+        Pronto(frmPlasmaCylevan1.cbMateriale(1))
         Esegui(Sub() frmPlasmaCylevan1.cbMateriale(1).SelectedItem = "Stainless Steel")
         Assert.Equal({"H12001 - Stainless Steel - 6mm - N2/N2 - 130amps", "Stainless Steel", "6", "N2/N2", "130", "2100"}, Schermo)
         Esegui(Sub() frmPlasmaCylevan1.cbMateriale(1).SelectedItem = "Mild Steel")
@@ -99,7 +114,7 @@ Public Class CylevanTests
         Scegli("H11002")
         Assert.Equal({"H11002 - Mild Steel - 12mm - O2/Air - 200amps", "Mild Steel", "12", "O2/Air", "200"}, Schermo.Take(5))
         Assert.Equal({"150", "25"}, Leggi(Function() {frmPlasmaCylevan1.txtTensioneArco(1).Text, frmCylevanMarkSpot1.txtCorrenteArcoMark.Text}))
-        Assert.Contains("FunzioneH=11002", File.ReadAllText(sIni))
+        Assert.Contains("FunzioneH=11002", Leggi(Function() File.ReadAllText(sIni)))
     End Sub
 
     <Fact>
@@ -108,6 +123,7 @@ Public Class CylevanTests
         Dim sPrima = Riga("11002")
         Esegui(Sub() frmPlasmaCylevan1.txtVelocita(1).Text = "1750")
         Assert.Equal(Drawing.Color.Red.ToArgb, Leggi(Function() frmPlasmaCylevan1.txtVelocita(1).ForeColor.ToArgb))
+        Pronto(frmPlasmaCylevan1.butSalva)
         Esegui(Sub() frmPlasmaCylevan1.butSalva.PerformClick())
         sPrima(42) = "1750"
         Assert.Equal(sPrima, Riga("11002"))
@@ -116,11 +132,13 @@ Public Class CylevanTests
     <Fact>
     Public Sub RipristinoDatiDiFabbrica()
         Scegli("H12001")
+        Pronto(frmPlasmaCylevan1.butSalva)
         Esegui(Sub()
                    frmPlasmaCylevan1.txtVelocita(1).Text = "1900"
                    frmPlasmaCylevan1.butSalva.PerformClick()
                End Sub)
         Assert.Equal("1900", Riga("12001")(42))
+        Pronto(frmPlasmaCylevan1.butFactory)
         Premi(frmPlasmaCylevan1, Keys.F1)
         Dim sFac = File.ReadAllLines(Path.Combine(Cartella, "DbCylevan", "CEB_CUTCHART.FAC")).First(Function(l) l.StartsWith("22001,"))
         Assert.Equal(("1" & sFac.Substring(1)).Split(","c), Riga("12001"))
@@ -130,6 +148,7 @@ Public Class CylevanTests
     <Fact>
     Public Sub MarcaturaSalvataAllaChiusura()
         Scegli("H12001")
+        Pronto(frmPlasmaCylevan1.butMarkSpot)
         Dim tk As Task = Nothing
         Dim f = Apri(Of frmCylevanMarkSpot)(Sub() frmPlasmaCylevan1.butMarkSpot.PerformClick(), tk)
         ' Its activation writes the process over the designer's "H11032 - ....".
@@ -182,11 +201,12 @@ Public Class CylevanTests
         RichiestaPlc(11002)
         Assert.Equal({1700, 3}, LeggiFloatPlc(300, 2))
         Assert.Equal({1, 11002}, {LeggiWordPlc(122), LeggiWordPlc(123)})
-        Assert.Contains("FunzioneH=11002", File.ReadAllText(sIni))
+        Assert.Contains("FunzioneH=11002", Leggi(Function() File.ReadAllText(sIni)))
     End Sub
 
     <Fact>
     Public Sub RichiestaDalPlcDiUnProcessoCheNonCe()
+        PlcPronto()
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, 19999)
         ScriviWordPlc(100, BIT Or 64)
@@ -253,18 +273,20 @@ Public Class CylevanTests
         Mostra(2)
         Assert.True(Aspetta(Function() IndexGeneratoreAttuale = 2 And frmPlasmaCylevan1.tabStripCylevan.SelectedIndex = 1 And frmPlasmaCylevan1.txtFunzioneH.Text.StartsWith("H11002 ")))
         Assert.Equal({"12", "200"}, Leggi(Function() {frmPlasmaCylevan1.cbSpessore(2).Text, frmPlasmaCylevan1.txtCorrenteArco(2).Text}))
-        Assert.Contains("GeneratoreAttivo=2", File.ReadAllText(sIni))
+        Assert.Contains("GeneratoreAttivo=2", Leggi(Function() File.ReadAllText(sIni)))
         Mostra(1)
         Assert.True(Aspetta(Function() IndexGeneratoreAttuale = 1 And frmPlasmaCylevan1.tabStripCylevan.SelectedIndex = 0))
-        Assert.Contains("GeneratoreAttivo=1", File.ReadAllText(sIni))
+        Assert.Contains("GeneratoreAttivo=1", Leggi(Function() File.ReadAllText(sIni)))
     End Sub
 
     <Fact>
     Public Sub Consumabili()
         Scegli("H11002")
+        Pronto(frmPlasmaCylevan1.butPartiDiUsura)
         Dim tk As Task = Nothing
         Dim f = Apri(Of frmCylevanConsumabili)(Sub() frmPlasmaCylevan1.butPartiDiUsura.PerformClick(), tk)
-        Assert.True(Aspetta(Function() f.txtProcessoAttivo.Text.StartsWith("H")))
+        ' Its activation writes the process, then its parts.
+        Assert.True(Aspetta(Function() f.txtProcessoAttivo.Text.StartsWith("H11002 ")))
         Assert.Equal({"H11002 - Mild Steel - 12mm - O2/Air - 200amps", "160-200", "Electrode", "220001", "Water tube", "220007"}, Leggi(Function() {f.txtProcessoAttivo.Text, f.txtCurrentRange.Text, f.txtElettrodo.Text, f.txtElettrodo_PN.Text, f.txtTuboAcqua.Text, f.txtTuboAcqua_PN.Text}))
         Esegui(Sub() f.butChiudi.PerformClick())
         Assert.True(tk.Wait(Attesa))
@@ -274,6 +296,7 @@ Public Class CylevanTests
     Public Sub InfoErrori()
         ScriviWordPlc(170, &H6520)
         Assert.True(Aspetta(Function() frmPlasmaCylevan1.butFaultInfo.Visible And tDatiPerTest_C(0).sErrorCode = "101"))
+        Pronto(frmPlasmaCylevan1.butFaultInfo)
         Dim tk As Task = Nothing
         Dim f = Apri(Of frmCylevanInfoErrori)(Sub() frmPlasmaCylevan1.butFaultInfo.PerformClick(), tk)
         Assert.True(Aspetta(Function() f.txtErrorNumber.Text = "101"))

@@ -41,8 +41,9 @@ Public Class XprTests
         Assert.True(Aspetta(Function() frmPlasmaHyperXPR1.Visible And LeggiWordPlc(120) = BIT And LeggiWordPlc(121) = n))
     End Sub
 
+    ''' <summary>The user table read on the program's thread, the one that rewrites it, so never half-written.</summary>
     Private Function Riga(ByVal sH As String) As String()
-        Return File.ReadAllLines(sUsr).First(Function(l) l.StartsWith(sH & ",")).Split(","c)
+        Return Leggi(Function() File.ReadAllLines(sUsr)).First(Function(l) l.StartsWith(sH & ",")).Split(","c)
     End Function
 
     Private Shared Function Schermo() As String()
@@ -53,8 +54,20 @@ Public Class XprTests
                      End Function)
     End Function
 
+    ''' <summary>Waits for the console idle and c enabled, as the user sees c before using it: BIT_Gestione_HyperXPR
+    ''' enables the buttons, combos and process box only while the console is idle.</summary>
+    Private Shared Sub Pronto(ByVal c As Control)
+        Assert.True(Aspetta(Function() nStatoSeriale_HyperXPR = 0 And c.Enabled), c.Name)
+    End Sub
+
+    ''' <summary>The console takes a PLC request only while idle, with OUT 64 down and no error 1 pending.</summary>
+    Private Shared Sub PlcPronto()
+        Assert.True(Aspetta(Function() nStatoSeriale_HyperXPR = 0 And (LeggiWordPlc(120) And 64) = 0 And LeggiWordPlc(125) = 0))
+    End Sub
+
     ''' <summary>Picks process sH from the list the process box opens.</summary>
     Private Shared Sub Scegli(ByVal sH As String)
+        Pronto(frmPlasmaHyperXPR1.txtFunzioneH)
         ScegliProcesso(frmPlasmaHyperXPR1.txtFunzioneH, sH)
         Assert.StartsWith(sH & " ", Leggi(Function() frmPlasmaHyperXPR1.txtFunzioneH.Text))
     End Sub
@@ -71,12 +84,13 @@ Public Class XprTests
     <Fact>
     Public Sub SceltaMaterialeSpessoreGasCorrente()
         Mostra(1)
+        Pronto(frmPlasmaHyperXPR1.cbMateriale(1))
         Esegui(Sub() frmPlasmaHyperXPR1.cbMateriale(1).SelectedItem = "Stainless Steel")
         Assert.Equal({"H13000 - 2011 - Stainless Steel - 6mm - 130A N2-N2 - Cut", "Stainless Steel", "6", "N2-N2", "130", "2030"}, Schermo)
         Esegui(Sub() frmPlasmaHyperXPR1.cbMateriale(1).SelectedItem = "Mild Steel")
         Esegui(Sub() frmPlasmaHyperXPR1.cbCorrente(1).SelectedItem = "170")
         Assert.Equal({"H12001 - 1012 - Mild Steel - 12mm - 170A O2-Air - Cut", "Mild Steel", "12", "O2-Air", "170", "1650"}, Schermo)
-        Assert.Contains("Spessore=12", File.ReadAllText(sIni))
+        Assert.Contains("Spessore=12", Leggi(Function() File.ReadAllText(sIni)))
         Esegui(Sub() frmPlasmaHyperXPR1.cbMateriale(1).SelectedItem = "Aluminum")
         Assert.Equal({"H11000 - 3011 - Aluminum - 6mm - 130A N2-Air - Cut", "Aluminum", "6", "N2-Air", "130", "3050"}, Schermo)
     End Sub
@@ -87,7 +101,7 @@ Public Class XprTests
         Scegli("H12001")
         Assert.Equal({"H12001 - 1012 - Mild Steel - 12mm - 170A O2-Air - Cut", "Mild Steel", "12", "O2-Air", "170"}, Schermo.Take(5))
         Assert.Equal({"141", "170"}, Leggi(Function() {frmPlasmaHyperXPR1.txtTensioneArco(1).Text, frmPlasmaHyperXPR1.txtCorrenteArco(1).Text}))
-        Assert.Contains("FunzioneH=12001", File.ReadAllText(sIni))
+        Assert.Contains("FunzioneH=12001", Leggi(Function() File.ReadAllText(sIni)))
     End Sub
 
     <Fact>
@@ -97,6 +111,7 @@ Public Class XprTests
         Dim sPrima = Riga("12001")
         Esegui(Sub() frmPlasmaHyperXPR1.txtVelocita(1).Text = "1700")
         Assert.Equal(Drawing.Color.Red.ToArgb, Leggi(Function() frmPlasmaHyperXPR1.txtVelocita(1).ForeColor.ToArgb))
+        Pronto(frmPlasmaHyperXPR1.butSalva)
         Esegui(Sub() frmPlasmaHyperXPR1.butSalva.PerformClick())
         sPrima(28) = "1700"
         Assert.Equal(sPrima, Riga("12001"))
@@ -106,11 +121,13 @@ Public Class XprTests
     Public Sub RipristinoDatiDiFabbrica()
         Mostra(1)
         Scegli("H13000")
+        Pronto(frmPlasmaHyperXPR1.butSalva)
         Esegui(Sub()
                    frmPlasmaHyperXPR1.txtVelocita(1).Text = "2100"
                    frmPlasmaHyperXPR1.butSalva.PerformClick()
                End Sub)
         Assert.Equal("2100", Riga("13000")(28))
+        Pronto(frmPlasmaHyperXPR1.butFactory)
         Premi(frmPlasmaHyperXPR1, Keys.F1)
         Dim sFac = File.ReadAllLines(Path.Combine(Cartella, "DbHyperThermXPR", "XPR_CUTCHART.FAC")).First(Function(l) l.StartsWith("23000,"))
         Assert.Equal(("1" & sFac.Substring(1)).Split(","c), Riga("13000"))
@@ -122,6 +139,8 @@ Public Class XprTests
         Mostra(1)
         Scegli("H12000")
         Esegui(Sub() Generali.PlcArea.UFloatWrite(300, New Double(16) {}, 17))
+        ' F10 is ignored unless the console is idle; the user sees it so by the send button enabled.
+        Pronto(frmPlasmaHyperXPR1.butInviaDati)
         Premi(frmPlasmaHyperXPR1, Keys.F10)
         ' The PLC answers within the timeout: 8192 up once the data is out, down once the CNC dropped its own.
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) <> 0))
@@ -131,27 +150,29 @@ Public Class XprTests
         Assert.Equal({2540, 2.3, 0.3, 0.3, 0.5, 2.8, 3.8, 3.8, 130, 130, 0, 0, 0, 0, 0, 0, 0}, LeggiFloatPlc(300, 17))
         Assert.Equal({1, 12000, 1011}, {LeggiWordPlc(122), LeggiWordPlc(123), LeggiWordPlc(220)})
         Assert.True(Aspetta(Function() nStatoSeriale_HyperXPR = 0 And ArrayGeneratori_HyperXPR(0).bInizializzato))
-        Assert.Contains("FunzioneH=12000", File.ReadAllText(sIni))
+        Assert.Contains("FunzioneH=12000", Leggi(Function() File.ReadAllText(sIni)))
     End Sub
 
     <Fact>
     Public Sub RichiestaDalPlc()
         Mostra(1)
         Esegui(Sub() Generali.PlcArea.UFloatWrite(300, New Double(16) {}, 17))
+        PlcPronto()
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, 12001)
         ScriviWordPlc(100, BIT Or 64)
-        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0, 10000))
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0))
         ScriviWordPlc(100, BIT)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0 And nStatoSeriale_HyperXPR = 0))
         Assert.Equal({1650, 2.7, 0.6, 0.3, 0.5, 3.1, 4.1, 5.6, 141, 170, 60, 90}, LeggiFloatPlc(300, 12))
         Assert.Equal({1, 12001, 1012}, {LeggiWordPlc(122), LeggiWordPlc(123), LeggiWordPlc(220)})
-        Assert.Contains("FunzioneH=12001", File.ReadAllText(sIni))
+        Assert.Contains("FunzioneH=12001", Leggi(Function() File.ReadAllText(sIni)))
     End Sub
 
     <Fact>
     Public Sub RichiestaDalPlcDiUnProcessoCheNonCe()
         Mostra(1)
+        PlcPronto()
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, 19999)
         ScriviWordPlc(100, BIT Or 64)
@@ -166,28 +187,29 @@ Public Class XprTests
         Mostra(2)
         Assert.True(Aspetta(Function() IndexGeneratoreAttuale = 2 And frmPlasmaHyperXPR1.tabStripHyper.SelectedIndex = 1 And frmPlasmaHyperXPR1.txtFunzioneH.Text.StartsWith("H13000 ")))
         Assert.Equal({"Stainless Steel", "2030"}, Leggi(Function() {frmPlasmaHyperXPR1.cbMateriale(2).Text, frmPlasmaHyperXPR1.txtVelocita(2).Text}))
-        Assert.Contains("GeneratoreAttivo=2", File.ReadAllText(sIni))
+        Assert.Contains("GeneratoreAttivo=2", Leggi(Function() File.ReadAllText(sIni)))
         Mostra(1)
         Assert.True(Aspetta(Function() IndexGeneratoreAttuale = 1 And frmPlasmaHyperXPR1.tabStripHyper.SelectedIndex = 0))
-        Assert.Contains("GeneratoreAttivo=1", File.ReadAllText(sIni))
+        Assert.Contains("GeneratoreAttivo=1", Leggi(Function() File.ReadAllText(sIni)))
     End Sub
 
     <Fact>
     Public Sub Consumabili()
         Mostra(1)
         Scegli("H12000")
+        Pronto(frmPlasmaHyperXPR1.butConsumabili)
         Dim tk As Task = Nothing
         Dim f = Apri(Of frmHyperConsumabiliXPR)(Sub() Premi(frmPlasmaHyperXPR1, Keys.F4), tk)
         Assert.True(Aspetta(Function() f.txtProcessoAttivo.Text.StartsWith("H12000 ")))
         Assert.Equal({"420365", "420368", "420347", "420363"}, Leggi(Function() {f.txtTorch.Text, f.txtCooligTube.Text, f.txtElectrode.Text, f.txtInnerRetainingCap.Text}))
         Esegui(Sub() f.butChiudi.PerformClick())
-        Assert.True(tk.Wait(5000))
+        Assert.True(tk.Wait(Attesa))
     End Sub
 
     ''' <summary>F5 opens the diagnostics (not modal); the PLC is told the operator is in it (OUT 16384).</summary>
     Private Shared Sub ApriDiagnostica()
         Mostra(1)
-        Assert.True(Aspetta(Function() frmPlasmaHyperXPR1.butTest.Enabled))
+        Pronto(frmPlasmaHyperXPR1.butTest)
         Premi(frmPlasmaHyperXPR1, Keys.F5)
         Assert.True(Aspetta(Function() frmHyperDiagXPR1.Visible And Not frmPlasmaHyperXPR1.Visible And (LeggiWordPlc(120) And 16384) <> 0))
     End Sub
@@ -246,7 +268,7 @@ Public Class XprTests
         ' The message box is titled with the code of the line found in ErrorCodesXPR.
         Assert.True(Aspetta(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType.Name = "MessageBoxForm" And x.Text = "024")))
         Esegui(Sub() Application.OpenForms.Cast(Of Form).First(Function(x) x.GetType.Name = "MessageBoxForm").Controls.OfType(Of Button).First.PerformClick())
-        Assert.True(tk.Wait(5000))
+        Assert.True(tk.Wait(Attesa))
         ' The closed box hands the activation back (its Activated raises OUT 16384 again) before the operator closes the window.
         Assert.True(Aspetta(Function() Form.ActiveForm Is frmHyperDiagXPR1))
         ChiudiDiagnostica()
