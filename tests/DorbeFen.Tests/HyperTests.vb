@@ -12,7 +12,7 @@ Public Class HyperTests
     Implements IDisposable
 
     ' PLC bits: show, save/factory, edit values, choose process, send button, generator test.
-    Private Const Abilitazioni As Integer = 1 Or 2 Or 4 Or 8 Or 32 Or 128
+    Friend Const Abilitazioni As Integer = 1 Or 2 Or 4 Or 8 Or 32 Or 128
     ' The screen as the start left it: process, the five combos and the 17 values of generator 1.
     Private Shared sAvvio() As String
 
@@ -25,13 +25,14 @@ Public Class HyperTests
     Private Sub Mostra()
         ScriviWordPlc(101, 1)
         ScriviWordPlc(100, Abilitazioni)
-        Assert.True(Aspetta(Function() frmPlasmaHyper1.Visible))
+        ' Shown and every permission handled: the console echoes them to the PLC a pass later.
+        Assert.True(Aspetta(Function() frmPlasmaHyper1.Visible And (LeggiWordPlc(120) And Abilitazioni) = Abilitazioni))
     End Sub
 
     ''' <summary>The PLC hides the console again, so each test starts from the screen the PLC has not shown yet.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         ScriviWordPlc(100, 0)
-        Aspetta(Function() Not frmPlasmaHyper1.Visible)
+        Aspetta(Function() Not frmPlasmaHyper1.Visible And (LeggiWordPlc(120) And Abilitazioni) = 0)
     End Sub
 
     Friend Shared Function Schermo() As String()
@@ -135,7 +136,7 @@ Public Class HyperTests
                    f.fGridProcesso.Row = Array.IndexOf(ListaProcessi, sScelta)
                    f.butSeleziona.PerformClick()
                End Sub)
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.Equal({sScelta, "HPR130", "MildSteel", "130", "O2/O2", "12"}, Leggi(Function() Schermo()).Take(6))
         Assert.Equal(Valori(Record("MildSteel-HPR130.usr", "H11108")), ValoriGeneratore(1))
         Assert.Equal("12", Ini("Generatore 1", "Spessore"))
@@ -250,7 +251,7 @@ Public Class HyperTests
         Assert.Equal(Record("Stainless-HPR130.usr", Left(f.txtProcessoAttivo.Text, 6)).Skip(17),
                      Leggi(Function() {f.txtRetainingCap, f.txtShield, f.txtInnerRetainingCap, f.txtNozzle, f.txtSwirlRing, f.txtElectrode, f.txtCooligTube}.Select(Function(x) x.Text).ToArray()))
         Esegui(Sub() f.butChiudi.PerformClick())
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
     End Sub
 
     <Fact>
@@ -262,7 +263,7 @@ Public Class HyperTests
         Assert.True(Aspetta(Function() f.labTitolo.Text = frmPlasmaHyper1.txtFunzioneH.Text))
         Assert.True(Leggi(Function() f.butTestPreflow.Enabled And f.txtST(1).Text = "0"))
         Premi(f, Keys.F10)
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         ' The screen takes clicks and keys again.
         Assert.True(Leggi(Function() frmPlasmaHyper1.Visible And frmPlasmaHyper1.Enabled))
     End Sub
@@ -282,7 +283,7 @@ Public Class GeneratoreHyperSeriale
     Public Sub New()
         Dim sTty As String = Path.Combine(Path.GetTempPath(), "ttyH" & Process.GetCurrentProcess().Id)
         Avvia("socat", "pty,raw,echo=0,link=" & sTty & " pty,raw,echo=0,link=" & sTty & "dev")
-        Dim t As Date = Now.AddSeconds(10)
+        Dim t As Date = Now.AddMilliseconds(Attesa)
         Do Until File.Exists(sTty & "dev") Or Now > t : Thread.Sleep(50) : Loop
         Avvia("mono", Path.Combine(Cartella, "..", "..", "..", "devices", "Generatori.exe") & " H " & sTty & "dev 20")
         Environment.SetEnvironmentVariable("COM1", sTty)
@@ -332,8 +333,8 @@ Public Class HyperSerialeTests
         ' Both generators powered (IN_STATO_GEN); the console shown with every permission.
         ScriviWordPlc(104, 3)
         ScriviWordPlc(101, 1)
-        ScriviWordPlc(100, 1 Or 2 Or 4 Or 8 Or 32 Or 128)
-        Assert.True(Aspetta(Function() frmPlasmaHyper1.Visible))
+        ScriviWordPlc(100, HyperTests.Abilitazioni)
+        Assert.True(Aspetta(Function() frmPlasmaHyper1.Visible And (LeggiWordPlc(120) And HyperTests.Abilitazioni) = HyperTests.Abilitazioni))
         Esegui(Sub() If Not frmTrace1.Visible Then Clicca(frmPlasmaHyper1.Picture1))
     End Sub
 
@@ -343,35 +344,38 @@ Public Class HyperSerialeTests
 
     <Fact>
     Public Sub AvvioMostraModelloEStatoDelGeneratore()
-        Assert.True(Aspetta(Function() frmPlasmaHyper1.labModello.Text.Trim = "HPR260XD #1", 15000))
-        Assert.True(Aspetta(Function() Regex.IsMatch(frmTrace1.txtTrace.Text, "RX\(079\): >079.* ST0003 "), 15000))
-        Assert.Contains("TX(GET_PS_INFO): >079A0<", Traccia())
+        Assert.True(Aspetta(Function() frmPlasmaHyper1.labModello.Text.Trim = "HPR260XD #1"))
+        Assert.True(Aspetta(Function() Regex.IsMatch(frmTrace1.txtTrace.Text, "RX\(079\): >079.* ST0003 ")))
+        ' The trace empties itself at 20000 characters: the next request shows again.
+        Assert.True(Aspetta(Function() frmTrace1.txtTrace.Text.Contains("TX(GET_PS_INFO): >079A0<")))
     End Sub
 
     <Fact>
     Public Sub StatoDeiGeneratoriAlPlcEInBarra()
         ' Idle (ST 3) sets the generator's bit in OUT_STATO_GEN; the status bar shows each state.
-        Assert.True(Aspetta(Function() LeggiWordPlc(124) = 3, 15000))
-        Assert.True(Aspetta(Function() frmPlasmaHyper1.stbPlasmaHyper.Items(1).Text = "3" And frmPlasmaHyper1.stbPlasmaHyper.Items(2).Text = "3", 15000))
+        Assert.True(Aspetta(Function() LeggiWordPlc(124) = 3))
+        Assert.True(Aspetta(Function() frmPlasmaHyper1.stbPlasmaHyper.Items(1).Text = "3" And frmPlasmaHyper1.stbPlasmaHyper.Items(2).Text = "3"))
     End Sub
 
     <Fact>
     Public Sub CambioGeneratoreLoSvegliaELoSaluta()
         Esegui(Sub() frmPlasmaHyper1.tabStripHyper.SelectedIndex = 1)
-        Assert.True(Aspetta(Function() frmPlasmaHyper1.labModello.Text.Trim = "HPR260XD #2", 15000))
+        Assert.True(Aspetta(Function() frmPlasmaHyper1.labModello.Text.Trim = "HPR260XD #2"))
         Assert.Matches("TX\(HELLO\): >00090<(.|\n)*TX\(WAKE\): >08500025F<", Traccia())
         Esegui(Sub() frmPlasmaHyper1.tabStripHyper.SelectedIndex = 0)
-        Assert.True(Aspetta(Function() frmPlasmaHyper1.labModello.Text.Trim = "HPR260XD #1", 15000))
+        Assert.True(Aspetta(Function() frmPlasmaHyper1.labModello.Text.Trim = "HPR260XD #1"))
     End Sub
 
     <Fact>
     Public Sub F10InviaIParametriAlGeneratore()
+        ' Earlier sends are answered and traced before they leave the queue: count them once it is empty.
+        Assert.True(Aspetta(Function() tComandiDaInviare_Hyper.nComandiPresenti = 0))
         Dim n As Integer = Regex.Matches(Traccia(), "SET_ALL_PARAMETERS: comando accettato").Count
         Dim r() As String = HyperTests.Record("MildSteel-HPR130.usr", Left(Leggi(Function() frmPlasmaHyper1.txtFunzioneH.Text), 6))
         Premi(frmPlasmaHyper1, Keys.F10)
-        Assert.True(Aspetta(Function() Regex.Matches(frmTrace1.txtTrace.Text, "SET_ALL_PARAMETERS: comando accettato").Count > n, 15000))
+        Assert.True(Aspetta(Function() Regex.Matches(frmTrace1.txtTrace.Text, "SET_ALL_PARAMETERS: comando accettato").Count > n))
         ' Current, corner current, plasma and shield gas codes (O2 1, Air 5), then the gas flows.
-        Assert.Contains("RX >095" & String.Join(" ", {r(9), r(10), "1", "5", r(12), r(11), r(16), r(15), r(13), r(14)}), g.Dispositivo)
+        Assert.True(Aspetta(Function() g.Dispositivo.Contains("RX >095" & String.Join(" ", {r(9), r(10), "1", "5", r(12), r(11), r(16), r(15), r(13), r(14)}))))
     End Sub
 
     <Fact>
@@ -384,7 +388,7 @@ Public Class HyperSerialeTests
         Dim r() As String = HyperTests.Record("Stainless-HPR260.usr", "H12206")
         Assert.Equal(HyperTests.Valori(r), LeggiFloatPlc(300, 17))
         ' Generator 2 is woken and gets the process: current, corner current, N2 (6) and N2.
-        Assert.True(Aspetta(Function() Regex.IsMatch(g.Dispositivo, "RX >08500025F<\s+TX >08500025F<\s+RX >095" & r(9) & " " & r(10) & " 6 6 "), 15000))
+        Assert.True(Aspetta(Function() Regex.IsMatch(g.Dispositivo, "RX >08500025F<\s+TX >08500025F<\s+RX >095" & r(9) & " " & r(10) & " 6 6 ")))
         ScriviWordPlc(100, 1 Or 2 Or 4 Or 8 Or 32 Or 128)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0))
     End Sub
@@ -392,10 +396,10 @@ Public Class HyperSerialeTests
     <Fact>
     Public Sub AvvisoRiconosciutoDalPlcVieneCancellato()
         ' Generator 1's warning 20 reaches OUT_ERRORE_1; the PLC acknowledges it in IN_ERRORE_1.
-        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 20, 15000))
+        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 20))
         ScriviWordPlc(105, 20)
         ' CLEAR_WARNINGS goes out, and the generator then reports no error.
-        Assert.True(Aspetta(Function() Regex.IsMatch(g.Dispositivo, "RX >131(.|\n)*CS1001 ST\d+ ER0000"), 20000))
+        Assert.True(Aspetta(Function() Regex.IsMatch(g.Dispositivo, "RX >131(.|\n)*CS1001 ST\d+ ER0000")))
         Assert.True(Aspetta(Function() LeggiWordPlc(125) = 0))
         ScriviWordPlc(105, 0)
     End Sub
@@ -404,14 +408,15 @@ Public Class HyperSerialeTests
     Public Sub DiagnosticaAvviaEFermaIlTestDelPreflusso()
         Dim t As Task = Nothing
         Dim f As frmHyperDiag = HyperTests.Apri(Of frmHyperDiag)(Keys.F5, t)
-        Assert.True(Aspetta(Function() f.txtST(1).Text = "3" And f.txtCS(1).Text = "1001", 15000))
+        ' Activated enables the test buttons last; a click on a disabled one does nothing.
+        Assert.True(Aspetta(Function() f.txtST(1).Text = "3" And f.txtCS(1).Text = "1001" And f.butTestPreflow.Enabled))
         ' Preflow test on: the generator's reply turns the button green, its state becomes 20; off again.
         Esegui(Sub() f.butTestPreflow.PerformClick())
-        Assert.True(Aspetta(Function() ColorTranslator.ToOle(f.butTestPreflow.BackColor) = &H80FF80 And f.txtST(1).Text = "20", 15000))
+        Assert.True(Aspetta(Function() ColorTranslator.ToOle(f.butTestPreflow.BackColor) = &H80FF80 And f.txtST(1).Text = "20"))
         Esegui(Sub() f.butTestPreflow.PerformClick())
-        Assert.True(Aspetta(Function() ColorTranslator.ToOle(f.butTestPreflow.BackColor) <> &H80FF80 And f.txtST(1).Text = "3", 15000))
+        Assert.True(Aspetta(Function() ColorTranslator.ToOle(f.butTestPreflow.BackColor) <> &H80FF80 And f.txtST(1).Text = "3"))
         Premi(f, Keys.F10)
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
     End Sub
 
 End Class

@@ -41,12 +41,12 @@ Public Class TraceTests
     Public Sub TraceMostraTxRxESalvaLog()
         ' With the serial line on (OUT_CONFIG 2) the log buttons are enabled.
         Assert.True(Leggi(Function() frmTrace1.butSalva.Enabled And frmTrace1.butOpenFile.Enabled))
-        Assert.True(Aspetta(Function() frmTrace1.txtTrace.Text.Contains(" - TX(GET_PS_INFO): >079") And frmTrace1.txtTrace.Text.Contains(" - RX(079): >079"), 10000))
+        Assert.True(Aspetta(Function() frmTrace1.txtTrace.Text.Contains(" - TX(GET_PS_INFO): >079") And frmTrace1.txtTrace.Text.Contains(" - RX(079): >079")))
         Assert.True(Leggi(Function() CInt(frmTrace1.txtNumMsgTX.Text) > 0 And CInt(frmTrace1.txtNumMsgRX.Text) > 0))
         Dim aPrima() As String = Directory.GetFiles(Cartella, "*.log")
         Esegui(Sub() frmTrace1.butSalva.PerformClick())
         Dim nRX As Integer = Leggi(Function() CInt(frmTrace1.txtNumMsgRX.Text))
-        Assert.True(Aspetta(Function() CInt(frmTrace1.txtNumMsgRX.Text) > nRX + 1, 10000))
+        Assert.True(Aspetta(Function() CInt(frmTrace1.txtNumMsgRX.Text) > nRX + 1))
         Esegui(Sub() frmTrace1.butSalva.PerformClick())
         Dim sLog As String = Directory.GetFiles(Cartella, "*.log").Except(aPrima).Single()
         Assert.Matches("^\d{4}-\d{1,2}-\d{1,2}-\d{1,2}-\d{1,2}-\d{1,2}\.log$", Path.GetFileName(sLog))
@@ -85,7 +85,7 @@ Public Class TraceTests
     <Fact>
     Public Sub TimingDisegnaITempiDiRisposta()
         MostraTiming()
-        Assert.True(Aspetta(Function() CInt(frmTiming1.txtUltimo.Text) > 0, 10000))
+        Assert.True(Aspetta(Function() CInt(frmTiming1.txtUltimo.Text) > 0))
         ' The first reply's bar, in column 0, is taller at full scale 100 ms than at 500 ms.
         Clicca(frmTiming1.OptScala(1))
         Dim nAlta500 As Integer = Leggi(Function() Barra())
