@@ -41,8 +41,15 @@ Public Class KjellbergTests
         Return File.ReadAllLines(sUsr).First(Function(l) l.StartsWith(sH & ","))
     End Function
 
+    ''' <summary>True while the link is idle (0 or 12), the only states in which BIT_Gestione_Kjellberg
+    ''' enables the screen's controls and takes a request of the PLC.</summary>
+    Private Shared Function Libera() As Boolean
+        Return nStatoSeriale_Kjellberg = 0 Or nStatoSeriale_Kjellberg = 12
+    End Function
+
     ''' <summary>Picks process sH from the list the process box opens (modal, so the click runs on in a task).</summary>
     Private Sub Scegli(ByVal sH As String)
+        Assert.True(Aspetta(Function() frmPlasmaKjellberg1.Visible And Libera() And frmPlasmaKjellberg1.txtFunzioneH.Enabled))
         Dim sPrima As String = Leggi(Function() frmPlasmaKjellberg1.txtFunzioneH.Text)
         Dim t = Task.Run(Sub() Clicca(frmPlasmaKjellberg1.txtFunzioneH))
         ' The list is filled on activation, on the console's process.
@@ -57,14 +64,15 @@ Public Class KjellbergTests
                    End With
                    dlg.butSeleziona.PerformClick()
                End Sub)
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.StartsWith(sH & " ", Leggi(Function() frmPlasmaKjellberg1.txtFunzioneH.Text))
     End Sub
 
     ''' <summary>F10 on the screen, until the PLC is told (OUT 8192) and polling runs; then the PLC's ack.</summary>
     Private Sub Invia()
+        Assert.True(Aspetta(Function() frmPlasmaKjellberg1.Visible And Libera() And frmPlasmaKjellberg1.butInviaDati.Enabled))
         Premi(frmPlasmaKjellberg1, Keys.F10)
-        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) <> 0 And nStatoSeriale_Kjellberg = 12, 10000))
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) <> 0 And nStatoSeriale_Kjellberg = 12))
         ScriviWordPlc(100, BIT Or 8192)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) = 0))
         ScriviWordPlc(100, BIT)
@@ -135,7 +143,7 @@ Public Class KjellbergTests
                    Dim f = Application.OpenForms.Cast(Of Form).First(Function(x) x.GetType.Name = "MessageBoxForm")
                    f.Controls.OfType(Of Button).First(Function(b) b.Text = "Yes").PerformClick()
                End Sub)
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Dim sFac = File.ReadAllLines(Path.Combine(Cartella, "DbKjellberg", "KJ_CUTCHART.FAC")).First(Function(l) l.StartsWith("23001,"))
         Assert.Equal("1" & sFac.Substring(1).Replace(",23002,", ",13002,"), Riga("13001"))
         Assert.Equal({"1600", "150"}, Leggi(Function() {frmPlasmaKjellberg1.txtVelocita(1).Text, frmPlasmaKjellberg1.txtTensioneArco(1).Text}))
@@ -163,12 +171,13 @@ Public Class KjellbergTests
 
     <Fact>
     Public Sub RichiestaDalPlc()
+        Assert.True(Aspetta(AddressOf Libera))
         Esegui(Sub() Generali.PlcArea.UFloatWrite(300, New Double(16) {}, 17))
         ScriviR(1080, 0)
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, 14000)
         ScriviWordPlc(100, BIT Or 64)
-        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0, 10000))
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0))
         Assert.Equal({1, 14000}, {LeggiWordPlc(122), LeggiWordPlc(123)})
         Assert.Equal(2000.0, LeggiFloatPlc(300, 1)(0))
         Assert.Equal(130.0, LeggiR(1080))
@@ -178,6 +187,7 @@ Public Class KjellbergTests
 
     <Fact>
     Public Sub RichiestaConGeneratoreNonPronto()
+        Assert.True(Aspetta(AddressOf Libera))
         ScriviWordPlc(104, 1)
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, 14000)
@@ -197,7 +207,7 @@ Public Class KjellbergTests
         ' The link breaks: a poll fails and the port reports "interrupted".
         ScriviR(1012, -1)
         ScriviR(1206, 5)
-        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 1006, 10000))
+        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 1006))
         ScriviR(1206, 0)
         ScriviR(1005, 0)
         Attendi(1000)
@@ -234,6 +244,7 @@ Public Class KjellbergTests
 
     <Fact>
     Public Sub MonitorAOgniCiclo()
+        Assert.True(Aspetta(Function() frmPlasmaKjellberg1.Visible And frmPlasmaKjellberg1.butMonitor.Enabled))
         Premi(frmPlasmaKjellberg1, Keys.F5)
         Assert.True(Aspetta(Function() frmPlasmaKjellbergMonitor1.Visible And Not frmPlasmaKjellberg1.Visible))
         Dim m = frmPlasmaKjellbergMonitor1
@@ -256,25 +267,27 @@ Public Class KjellbergTests
     <Fact>
     Public Sub PartiDiUsura()
         Scegli("H14000")
+        Assert.True(Aspetta(Function() frmPlasmaKjellberg1.butPartiDiUsura.Enabled))
         Dim t = Task.Run(Sub() Clicca(frmPlasmaKjellberg1.butPartiDiUsura))
         Dim f = frmKjellbergConsumabili1
         Assert.True(Aspetta(Function() f.Visible AndAlso f.txtProcessoAttivo.Text.StartsWith("H14000 ")))
         Assert.Equal({"K1", ".11.848-221", ".11.848-411", ".11.848-401", ".11.848-431", ".11.848-441", ".11.848-451"},
                      Leggi(Function() {f.txtCooligTube.Text, f.txtCathode.Text, f.txtGasGuide.Text, f.txtNozzle.Text, f.txtNozzleCap.Text, f.txtSwirlGasCap.Text, f.txtProtectionCap.Text}))
         Esegui(Sub() f.butChiudi.PerformClick())
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
     End Sub
 
     <Fact>
     Public Sub InfoErrori()
         ScriviR(1053, &H104)
         Assert.True(Aspetta(Function() LeggiWordPlc(125) = 1004))
+        Assert.True(Aspetta(Function() frmPlasmaKjellberg1.Visible And frmPlasmaKjellberg1.butFaultInfo.Enabled))
         Dim t = Task.Run(Sub() Clicca(frmPlasmaKjellberg1.butFaultInfo))
         Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of frmKjellbergInfoErrori).Any(Function(x) x.Visible AndAlso x.txtErrorGAC1.Text = "0x00000104")))
         Dim f = Leggi(Function() Application.OpenForms.OfType(Of frmKjellbergInfoErrori).First)
         Assert.Equal({Drawing.Color.Red, Drawing.Color.White, Drawing.Color.Red}, Leggi(Function() {f.txtErrorGAC1_2.BackColor, f.txtErrorGAC1_4.BackColor, f.txtErrorGAC3_17.BackColor}))
         Esegui(Sub() f.butChiudi.PerformClick())
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         ScriviR(1053, 0)
         ScriviWordPlc(105, 1004)
         Assert.True(Aspetta(Function() LeggiWordPlc(125) = 0))

@@ -35,6 +35,12 @@ Public MustInherit Class MacchinaThermal
         Do Until File.Exists(sTty) Or Now > t : Thread.Sleep(100) : Loop
     End Sub
 
+    ''' <summary>Waits for the screen as a user sees it ready for c: shown and enabled, the link idle (0 or 12,
+    ''' the states in which BIT_Gestione_Thermal sets the controls) and c enabled.</summary>
+    Protected Shared Sub Pronto(ByVal c As Control)
+        Assert.True(Aspetta(Function() frmPlasmaThermal1.Visible And frmPlasmaThermal1.Enabled And (nStatoSeriale_Thermal = 0 Or nStatoSeriale_Thermal = 12) And c.Enabled))
+    End Sub
+
     ''' <summary>Sends the shown process with the button (F10) and waits for the end of the sequence (OUT bit 8192).</summary>
     Protected Shared Sub InviaConBottone()
         If (LeggiWordPlc(120) And 8192) <> 0 Then ' the PLC acknowledges the previous end
@@ -42,6 +48,7 @@ Public MustInherit Class MacchinaThermal
             Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) = 0))
             ScriviWordPlc(100, ABILITAZIONI)
         End If
+        Pronto(frmPlasmaThermal1.butInviaDati)
         Esegui(Sub() frmPlasmaThermal1.butInviaDati.PerformClick())
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 8192) <> 0, 120000))
     End Sub
@@ -85,7 +92,7 @@ Public Class ThermalTests
     <Fact>
     Public Sub AvvioCaricaLaTabellaEIlPlcMostraLoSchermo()
         Assert.True(Aspetta(Function() frmPlasmaThermal1.Visible))
-        Assert.Equal(1, LeggiWordPlc(121))
+        Assert.True(Aspetta(Function() LeggiWordPlc(121) = 1)) ' written to the PLC on the next pass
         Assert.Equal(4 Or 256 Or 512, LeggiWordPlc(131))
         Assert.Equal("ThermaDyne - CutChar Rev 2.1.0", Leggi(Function() frmPlasmaThermal1.labTitolo.Text))
         ' The USR table is made from the FAC one, with the IDs of the user's side.
@@ -95,6 +102,7 @@ Public Class ThermalTests
 
     <Fact>
     Public Sub SceltaDiMaterialeESpessoreMostraIlProcesso()
+        Pronto(frmPlasmaThermal1.cbMateriale(1))
         Scegli(frmPlasmaThermal1.cbMateriale(1), "Stainless Steel")
         Assert.Equal("13103", Funzione())
         Assert.Equal("2032", Leggi(Function() frmPlasmaThermal1.txtVelocita(1).Text))
@@ -110,6 +118,7 @@ Public Class ThermalTests
     <Fact>
     Public Sub SceltaDallaListaDeiProcessi()
         ' The box takes no typing; Enter opens the list.
+        Pronto(frmPlasmaThermal1.txtFunzioneH)
         Assert.True(Digita(frmPlasmaThermal1.txtFunzioneH, "1"c))
         Dim d As frmSelezionaProcessi = Apri(Of frmSelezionaProcessi)(Sub() Premi(frmPlasmaThermal1.txtFunzioneH, Keys.Enter))
         Assert.True(Aspetta(Function() d.fGridProcesso.Text <> ""))
@@ -132,6 +141,8 @@ Public Class ThermalTests
     <Fact>
     Public Sub ModificaDiUnParametroSecondoIlPlc()
         Dim t As TextBox = Leggi(Function() frmPlasmaThermal1.txtVelocita(1))
+        Pronto(t)
+        Assert.True(Aspetta(Function() bPermettiModificaDati))
         Dim sPrima As String = Leggi(Function() t.Text)
         Assert.False(Digita(t, "7"c))
         Assert.True(Digita(t, "x"c))
@@ -150,6 +161,7 @@ Public Class ThermalTests
 
     <Fact>
     Public Sub SalvataggioInUsrERipristinoFactory()
+        Pronto(frmPlasmaThermal1.butSalva)
         Dim sId As String = Funzione()
         Esegui(Sub() frmPlasmaThermal1.txtVelocita(1).Text = "1999")
         Esegui(Sub() frmPlasmaThermal1.butSalva.PerformClick())
@@ -163,6 +175,7 @@ Public Class ThermalTests
 
     <Fact>
     Public Sub CambioDelGeneratoreAttivo()
+        Pronto(frmPlasmaThermal1.tabStripThermal.TabPages(1))
         Esegui(Sub() frmPlasmaThermal1.tabStripThermal.SelectedIndex = 1)
         Clicca(frmPlasmaThermal1.tabStripThermal)
         Assert.Equal("2", Ini("Generale", "GeneratoreAttivo"))
@@ -185,13 +198,15 @@ Public Class ThermalTests
         Assert.Equal(CDbl(Leggi(Function() frmPlasmaThermal1.txtCorrenteArco(1).Text)), f(9))
         ' The polling reads the process back from the generator into the monitor.
         Dim d As frmThermalDiag = Apri(Of frmThermalDiag)(Sub() frmPlasmaThermal1.butMonitor.PerformClick())
-        Assert.True(Aspetta(Function() d.txtProcessID(1).Text = sId And d.txtStatoSistema(1).Text = "Idle", 20000))
+        Assert.True(Aspetta(Function() d.txtProcessID(1).Text = sId And d.txtStatoSistema(1).Text = "Idle"))
         Esegui(Sub() d.butChiudi.PerformClick())
         Assert.True(Aspetta(Function() frmPlasmaThermal1.Visible And Not d.Visible))
     End Sub
 
     <Fact>
     Public Sub RichiestaDelPlcConIlBit64()
+        ' The PLC's request is taken only with the link idle.
+        Assert.True(Aspetta(Function() nStatoSeriale_Thermal = 0 Or nStatoSeriale_Thermal = 12))
         Dim sId As String = If(Funzione() = "13103", "12101", "13103")
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, CInt(sId))
@@ -201,17 +216,18 @@ Public Class ThermalTests
         Assert.Equal(0, LeggiWordPlc(125))
         Assert.True(Aspetta(Function() Funzione() = sId))
         Assert.Equal(CDbl(Leggi(Function() frmPlasmaThermal1.txtVelocita(1).Text)), LeggiFloatPlc(300, 1)(0))
-        Assert.Equal(sId, Ini("Generatore 1", "FunzioneH"))
+        Assert.True(Aspetta(Function() Ini("Generatore 1", "FunzioneH") = sId)) ' rewritten on each pass in state 11
         ScriviWordPlc(100, ABILITAZIONI)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0))
     End Sub
 
     <Fact>
     Public Sub RichiestaDelPlcDiUnProcessoCheNonCe()
+        Assert.True(Aspetta(Function() nStatoSeriale_Thermal = 0 Or nStatoSeriale_Thermal = 12))
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, 12345)
         ScriviWordPlc(100, ABILITAZIONI Or 64)
-        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0, 30000))
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0))
         Assert.Equal(1002, LeggiWordPlc(125))
         ' The PLC acknowledges the error and drops its request.
         ScriviWordPlc(105, 1002)
@@ -222,15 +238,20 @@ Public Class ThermalTests
 
     <Fact>
     Public Sub MonitorEConsumabili()
+        Assert.True(Aspetta(Function() frmPlasmaThermal1.Visible And frmPlasmaThermal1.Enabled And frmPlasmaThermal1.butMonitor.Enabled))
         Dim d As frmThermalDiag = Apri(Of frmThermalDiag)(Sub() frmPlasmaThermal1.butMonitor.PerformClick())
         ' Read from the generator at the start.
-        Assert.True(Aspetta(Function() d.txtFwCCM(1).Text = "1.0.0" And d.txtHw(1).Text = "1", 20000))
-        Dim c As frmThermalConsumabili = Apri(Of frmThermalConsumabili)(Sub() d.butConsumabili.PerformClick())
+        Assert.True(Aspetta(Function() d.txtFwCCM(1).Text = "1.0.0" And d.txtHw(1).Text = "1"))
+        Dim tk As Tasks.Task = Nothing
+        Dim c As frmThermalConsumabili = Apri(Of frmThermalConsumabili)(Sub() d.butConsumabili.PerformClick(), tk)
+        ' Filled on activation.
+        Assert.True(Aspetta(Function() c.txtProcessoAttivo.Text.StartsWith("H")))
         Dim sId As String = Leggi(Function() Mid(c.txtProcessoAttivo.Text, 2, 5))
         Assert.Equal(Funzione(), sId)
         Assert.Equal(Campo(sUsr, sId, 10), Leggi(Function() c.txtElectrode.Text))
         Assert.Equal(Campo(sUsr, sId, 12), Leggi(Function() c.txtTip.Text))
         Esegui(Sub() c.butChiudi.PerformClick())
+        Assert.True(tk.Wait(Attesa))
         Esegui(Sub() d.butChiudi.PerformClick())
         Assert.True(Aspetta(Function() frmPlasmaThermal1.Visible And frmPlasmaThermal1.Enabled And Not d.Visible And Not c.Visible))
     End Sub
@@ -250,7 +271,7 @@ Public Class ThermalGuastoTests
     Public Sub GuastoDelGeneratoreSulloSchermoAlPlcENelleInfo()
         ' The generator is polled once it has its process.
         InviaConBottone()
-        Assert.True(Aspetta(Function() frmPlasmaThermal1.stbPlasmaThermal.Items(0).Text = "(PLASMA 1) CCM-1-1 Gas pressure low ", 20000))
+        Assert.True(Aspetta(Function() frmPlasmaThermal1.stbPlasmaThermal.Items(0).Text = "(PLASMA 1) CCM-1-1 Gas pressure low "))
         Assert.True(Aspetta(Function() LeggiWordPlc(125) = 1004))
         Assert.True(Leggi(Function() frmPlasmaThermal1.butFaultInfo.Visible))
         Threading.Tasks.Task.Run(Sub() Esegui(Sub() frmPlasmaThermal1.butFaultInfo.PerformClick()))
@@ -273,6 +294,7 @@ Public Class ThermalSpurgoTests
     <Fact>
     Public Sub InvioAttendeLoSpurgoFinCheIlPlcLoChiude()
         ScriviWordPlc(100, ABILITAZIONI And Not 4096)
+        Pronto(frmPlasmaThermal1.butInviaDati)
         Esegui(Sub() frmPlasmaThermal1.butInviaDati.PerformClick())
         Assert.True(Aspetta(Function() frmPlasmaThermal1.stbPlasmaThermal.Items(0).Text.EndsWith("(0:0 min.)"), 120000))
         Assert.Equal(0, LeggiWordPlc(120) And 8192)
