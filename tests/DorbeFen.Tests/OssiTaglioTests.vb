@@ -20,6 +20,8 @@ Public Class OssiTaglioTests
     End Sub
 
     Private Sub Spessore(ByVal s As String)
+        ' A choice is taken only once a timer pass has read the PLC's permissions, which enable the combo.
+        Assert.True(Aspetta(Function() frmOssiTaglio1.cbSpessore.Enabled))
         Esegui(Sub() frmOssiTaglio1.cbSpessore.SelectedItem = s)
         Assert.True(Aspetta(Function() frmOssiTaglio1.txtProcesso.Text.EndsWith(" " & s & "mm")))
     End Sub
@@ -62,7 +64,7 @@ Public Class OssiTaglioTests
                                 End With
                                 Return False
                             End Function))
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.Equal("380", Leggi(Function() frmOssiTaglio1.txtVelocita.Text))
         Assert.Equal("30", Leggi(Function() frmOssiTaglio1.cbSpessore.Text))
     End Sub
@@ -92,7 +94,7 @@ Public Class OssiTaglioTests
                    dlg.cbElementi.SelectedItem = "12"
                    dlg.butAggiungi.PerformClick()
                End Sub)
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.Equal("12", Leggi(Function() frmOssiTaglio1.cbSpessore.Text))
         Assert.StartsWith("Spessore_12=H10031,", Record("Spessore_12"))
         Assert.EndsWith(",12", Record("Item"))
@@ -103,7 +105,7 @@ Public Class OssiTaglioTests
                    Dim f = Application.OpenForms.Cast(Of Form).First(Function(x) x.GetType.Name = "MessageBoxForm")
                    f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
                End Sub)
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.Null(Record("Spessore_12"))
         Assert.Equal("Item=5,10,20,30", Record("Item"))
         Assert.DoesNotContain("12", Leggi(Function() frmOssiTaglio1.cbSpessore.Items.Cast(Of String).ToArray))
@@ -112,6 +114,7 @@ Public Class OssiTaglioTests
     <Fact>
     Public Sub InvioDaBottone()
         Spessore("10")
+        Assert.True(Aspetta(Function() frmOssiTaglio1.butInviaDati.Enabled))
         Premi(frmOssiTaglio1, Keys.F10)
         Assert.Equal(New Double() {600, 1.8, 15, 3, 0.8, 50, 0.5, 0.3, 2.5, 0.4, 3.5, 6, 3}, LeggiFloatPlc(340, 13))
         Assert.True(Aspetta(Function() LeggiWordPlc(123) = 10010 And (LeggiWordPlc(120) And 8192) <> 0))

@@ -50,11 +50,11 @@ Public Class WaterJetTests
         If Leggi(Function() frmWaterJet1.txtMateriale.Text) <> sMateriale Then
             Dim dm = Apre(Of frmSelezionaMateriale)(frmWaterJet1.txtMateriale, t)
             Seleziona(dm.fGridMateriale, dm.butSeleziona, sMateriale)
-            Assert.True(t.Wait(5000))
+            Assert.True(t.Wait(Attesa))
         End If
         Dim ds = Apre(Of frmSelSpessoreWater)(frmWaterJet1.txtSpessore, t)
         Seleziona(ds.fGridSpessore, ds.butSeleziona, sSpessore)
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.Equal(sMateriale & "|" & sSpessore, Leggi(Function() frmWaterJet1.txtMateriale.Text & "|" & frmWaterJet1.txtSpessore.Text))
     End Sub
 
@@ -86,7 +86,7 @@ Public Class WaterJetTests
         Dim t As Task = Nothing
         Dim dlg = Apre(Of frmSelezionaProcessi)(frmWaterJet1.txtProcesso, t)
         Seleziona(dlg.fGridProcesso, dlg.butSeleziona, "H30202 - Aluminium - 10mm")
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.Equal("Aluminium|10|3600", Leggi(Function() frmWaterJet1.txtMateriale.Text & "|" & frmWaterJet1.txtSpessore.Text & "|" & frmWaterJet1.txtPressioneDiTaglio.Text))
     End Sub
 
@@ -97,14 +97,14 @@ Public Class WaterJetTests
         Dim dq = Apre(Of frmWaterSelQualita)(frmWaterJet1.txtQualitaTaglio, t)
         Clicca(dq.labQualitaParam(3))
         Esegui(Sub() dq.butApplica.PerformClick())
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.Equal("120,000", Leggi(Function() frmWaterJet1.txtVelocitaTaglio.Text))
         Dim dv = Apre(Of frmWaterSelValori)(frmWaterJet1.txtVelocitaTaglio, t)
         Esegui(Sub()
                    dv.txtValue(3).Text = "125,5"
                    dv.butApplica.PerformClick()
                End Sub)
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.Equal("125,5", Leggi(Function() frmWaterJet1.txtVelocitaTaglio.Text))
         Premi(frmWaterJet1, Keys.F2)
         Assert.Equal("125.5", Campo("Db Steel.USR", "Spessore_10", 17))
@@ -117,14 +117,14 @@ Public Class WaterJetTests
         Dim dt = Apre(Of frmWaterSelTipo)(frmWaterJet1.txtTipoInizioTaglio, t)
         Clicca(dt.labTipoParam(2))
         Esegui(Sub() dt.butApplica.PerformClick())
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Dim dp = Task.Run(Sub() Esegui(Sub() frmWaterJet1.butParameter.PerformClick()))
         Dim ds = Dialogo(Of frmWaterSelTempi)()
         Esegui(Sub()
                    ds.txtValueTempi(0).Text = "2,5"
                    ds.butApplica.PerformClick()
                End Sub)
-        Assert.True(dp.Wait(5000))
+        Assert.True(dp.Wait(Attesa))
         Premi(frmWaterJet1, Keys.F2)
         Assert.Equal("2", Campo("Db Steel.USR", "Spessore_5", 1))
         Assert.Equal("2.5", Campo("Db Steel.USR", "Spessore_5", 7))
@@ -137,7 +137,7 @@ Public Class WaterJetTests
         Dim da = Apre(Of frmWaterSelAbrasivo)(frmWaterJet1.txtAbrasivo, t)
         Clicca(da.labAbrasivo(0))
         Esegui(Sub() da.butApplica.PerformClick())
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.Equal(Leggi(Function() tTipoAbrasivo.sTipoAbrasivoText(0)), Leggi(Function() frmWaterJet1.txtAbrasivo.Text))
         Premi(frmWaterJet1, Keys.F2)
         Assert.Equal("0", Campo("Db Steel.USR", "Spessore_20", 11))
@@ -160,6 +160,7 @@ Public Class WaterJetTests
     <Fact>
     Public Sub InvioDaBottone()
         Scegli("Steel", "10")
+        Assert.True(Aspetta(Function() frmWaterJet1.butInviaDati.Enabled))
         Premi(frmWaterJet1, Keys.F10)
         ' The quality, then the record's 32 values (0.3 with the "," of the screen read right).
         Dim f = LeggiFloatPlc(360, 33)
@@ -306,7 +307,7 @@ Public Class WaterJetCopiaTests
         Preme(dd.butSalvaDb)
         Risponde(7, True)
         Risponde(8, True)
-        Assert.True(tDb.Wait(10000))
+        Assert.True(tDb.Wait(Attesa))
         Assert.True(Leggi(Function() frmWaterJet1.Visible And frmWaterJet1.Enabled))
         Assert.Contains("MAT_00=Titanium", File.ReadAllText(sEng))
         Assert.Equal("ID_MATERIALE=MAT_00", Record("DB Titanio.USR", "ID_MATERIALE"))
@@ -352,7 +353,7 @@ Public Class WaterJetEliminaTests
         ' Closing without keeping the changes puts every file back.
         Preme(ds.butChiudi)
         Risponde(8, False)
-        Assert.True(tDb.Wait(10000))
+        Assert.True(tDb.Wait(Attesa))
         Assert.True(Leggi(Function() frmWaterJet1.Visible And frmWaterJet1.Enabled))
         Assert.True(File.Exists(Path.Combine(sDb, "Db Aluminium.USR")))
         Assert.NotNull(Record("Db Steel.USR", "Spessore_5"))
