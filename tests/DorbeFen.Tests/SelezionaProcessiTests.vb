@@ -17,7 +17,10 @@ Public Class SelezionaProcessiTests
 
     ''' <summary>A click on the process box; the list is modal, so the click runs on in t.</summary>
     Private Function Apri(ByRef t As Task) As frmSelezionaProcessi
-        Return Utente.Apri(Of frmSelezionaProcessi)(Sub() Clicca(frmPlasmaHyper1.txtFunzioneH), t)
+        Dim f As frmSelezionaProcessi = Utente.Apri(Of frmSelezionaProcessi)(Sub() Clicca(frmPlasmaHyper1.txtFunzioneH), t)
+        ' The grid is empty until the dialog's Activated fills it and puts the row on a process.
+        Assert.True(Aspetta(Function() f.fGridProcesso.Text <> ""))
+        Return f
     End Function
 
     <Fact>
@@ -34,7 +37,7 @@ Public Class SelezionaProcessiTests
         Next
         Dim sScelto As String = Leggi(Function() f.fGridProcesso.Text)
         Esegui(Sub() f.butSeleziona.PerformClick())
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.NotEqual(sPrima, sScelto)
         Assert.Equal(sScelto, Leggi(Function() frmPlasmaHyper1.txtFunzioneH.Text))
     End Sub
@@ -45,8 +48,9 @@ Public Class SelezionaProcessiTests
         Dim sPrima As String = Leggi(Function() frmPlasmaHyper1.txtFunzioneH.Text)
         Dim f As frmSelezionaProcessi = Apri(t)
         Esegui(Sub() f.butEnd.PerformClick())
+        Assert.True(Aspetta(Function() f.fGridProcesso.Row = f.fGridProcesso.Rows - 1))
         Premi(f, Keys.Escape)
-        Assert.True(t.Wait(5000))
+        Assert.True(t.Wait(Attesa))
         Assert.Equal(sPrima, Leggi(Function() frmPlasmaHyper1.txtFunzioneH.Text))
     End Sub
 

@@ -68,9 +68,9 @@ Public Class SistemaTests
         Plc(1, 1 Or 256 Or 512 Or 1024)
         Assert.True(Aspetta(Function() frmPlasmaHyper1.Visible And frmPlasmaHyper1.butOssiTaglio.Enabled))
         Esegui(Sub() frmPlasmaHyper1.butOssiTaglio.PerformClick())
-        Assert.True(Aspetta(Function() frmOssiTaglio1.Visible And Not frmPlasmaHyper1.Visible))
+        Assert.True(Aspetta(Function() frmOssiTaglio1.Visible And Not frmPlasmaHyper1.Visible And frmOssiTaglio1.butWaterJet.Enabled))
         Esegui(Sub() frmOssiTaglio1.butWaterJet.PerformClick())
-        Assert.True(Aspetta(Function() frmWaterJet1.Visible And Not frmOssiTaglio1.Visible))
+        Assert.True(Aspetta(Function() frmWaterJet1.Visible And Not frmOssiTaglio1.Visible And frmWaterJet1.butPlasma.Enabled))
         Esegui(Sub() frmWaterJet1.butPlasma.PerformClick())
         Assert.True(Aspetta(Function() frmPlasmaHyper1.Visible And Not frmWaterJet1.Visible))
         ' F7 on the plasma screen is the oxy-fuel button.
