@@ -359,6 +359,8 @@ Public Class HyperSerialeTests
 
     <Fact>
     Public Sub CambioGeneratoreLoSvegliaELoSaluta()
+        ' The trace empties itself at 20000 characters: cleared first, it keeps what the change sends.
+        Esegui(Sub() frmTrace1.butClear.PerformClick())
         Esegui(Sub() frmPlasmaHyper1.tabStripHyper.SelectedIndex = 1)
         Assert.True(Aspetta(Function() frmPlasmaHyper1.labModello.Text.Trim = "HPR260XD #2"))
         Assert.Matches("TX\(HELLO\): >00090<(.|\n)*TX\(WAKE\): >08500025F<", Traccia())
@@ -370,6 +372,7 @@ Public Class HyperSerialeTests
     Public Sub F10InviaIParametriAlGeneratore()
         ' Earlier sends are answered and traced before they leave the queue: count them once it is empty.
         Assert.True(Aspetta(Function() tComandiDaInviare_Hyper.nComandiPresenti = 0))
+        Esegui(Sub() frmTrace1.butClear.PerformClick())
         Dim n As Integer = Regex.Matches(Traccia(), "SET_ALL_PARAMETERS: comando accettato").Count
         Dim r() As String = HyperTests.Record("MildSteel-HPR130.usr", Left(Leggi(Function() frmPlasmaHyper1.txtFunzioneH.Text), 6))
         Premi(frmPlasmaHyper1, Keys.F10)
