@@ -22,7 +22,7 @@ Public Class HyperTests
     End Sub
 
     ''' <summary>The PLC shows the console with every permission.</summary>
-    Private Sub Mostra()
+    Friend Shared Sub Mostra()
         ScriviWordPlc(101, 1)
         ScriviWordPlc(100, Abilitazioni)
         ' Shown and every permission handled: the console echoes them to the PLC a pass later.
@@ -332,9 +332,7 @@ Public Class HyperSerialeTests
         Me.g = g
         ' Both generators powered (IN_STATO_GEN); the console shown with every permission.
         ScriviWordPlc(104, 3)
-        ScriviWordPlc(101, 1)
-        ScriviWordPlc(100, HyperTests.Abilitazioni)
-        Assert.True(Aspetta(Function() frmPlasmaHyper1.Visible And (LeggiWordPlc(120) And HyperTests.Abilitazioni) = HyperTests.Abilitazioni))
+        HyperTests.Mostra()
         Esegui(Sub() If Not frmTrace1.Visible Then Clicca(frmPlasmaHyper1.Picture1))
     End Sub
 
@@ -386,13 +384,13 @@ Public Class HyperSerialeTests
         ' Generator 2: generator 1 takes no request while its warning is not acknowledged (OUT_ERRORE_1 ≠ 0).
         ScriviWordPlc(102, 2)
         ScriviWordPlc(103, 12206)
-        ScriviWordPlc(100, 1 Or 2 Or 4 Or 8 Or 32 Or 128 Or 64)
+        ScriviWordPlc(100, HyperTests.Abilitazioni Or 64)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) <> 0))
         Dim r() As String = HyperTests.Record("Stainless-HPR260.usr", "H12206")
         Assert.Equal(HyperTests.Valori(r), LeggiFloatPlc(300, 17))
         ' Generator 2 is woken and gets the process: current, corner current, N2 (6) and N2.
         Assert.True(Aspetta(Function() Regex.IsMatch(g.Dispositivo, "RX >08500025F<\s+TX >08500025F<\s+RX >095" & r(9) & " " & r(10) & " 6 6 ")))
-        ScriviWordPlc(100, 1 Or 2 Or 4 Or 8 Or 32 Or 128)
+        ScriviWordPlc(100, HyperTests.Abilitazioni)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0))
     End Sub
 

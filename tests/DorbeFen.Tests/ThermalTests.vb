@@ -35,10 +35,15 @@ Public MustInherit Class MacchinaThermal
         Do Until File.Exists(sTty) Or Now > t : Thread.Sleep(100) : Loop
     End Sub
 
-    ''' <summary>Waits for the screen as a user sees it ready for c: shown and enabled, the link idle (0 or 12,
-    ''' the states in which BIT_Gestione_Thermal sets the controls) and c enabled.</summary>
+    ''' <summary>True while the link is idle (0 or 12), the only states in which BIT_Gestione_Thermal
+    ''' sets the screen's controls and takes a request of the PLC.</summary>
+    Protected Shared Function Libera() As Boolean
+        Return nStatoSeriale_Thermal = 0 Or nStatoSeriale_Thermal = 12
+    End Function
+
+    ''' <summary>Waits for the screen as a user sees it ready for c: shown and enabled, the link idle and c enabled.</summary>
     Protected Shared Sub Pronto(ByVal c As Control)
-        Assert.True(Aspetta(Function() frmPlasmaThermal1.Visible And frmPlasmaThermal1.Enabled And (nStatoSeriale_Thermal = 0 Or nStatoSeriale_Thermal = 12) And c.Enabled))
+        Assert.True(Aspetta(Function() frmPlasmaThermal1.Visible And frmPlasmaThermal1.Enabled And Libera() And c.Enabled))
     End Sub
 
     ''' <summary>Sends the shown process with the button (F10) and waits for the end of the sequence (OUT bit 8192).</summary>
@@ -206,7 +211,7 @@ Public Class ThermalTests
     <Fact>
     Public Sub RichiestaDelPlcConIlBit64()
         ' The PLC's request is taken only with the link idle.
-        Assert.True(Aspetta(Function() nStatoSeriale_Thermal = 0 Or nStatoSeriale_Thermal = 12))
+        Assert.True(Aspetta(AddressOf Libera))
         Dim sId As String = If(Funzione() = "13103", "12101", "13103")
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, CInt(sId))
@@ -223,7 +228,7 @@ Public Class ThermalTests
 
     <Fact>
     Public Sub RichiestaDelPlcDiUnProcessoCheNonCe()
-        Assert.True(Aspetta(Function() nStatoSeriale_Thermal = 0 Or nStatoSeriale_Thermal = 12))
+        Assert.True(Aspetta(AddressOf Libera))
         ScriviWordPlc(102, 1)
         ScriviWordPlc(103, 12345)
         ScriviWordPlc(100, ABILITAZIONI Or 64)
