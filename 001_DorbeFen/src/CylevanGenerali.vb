@@ -324,6 +324,7 @@ Module CylevanGenerali
 		End If
 		FileOpen(kContatore, sFFF, OpenMode.Output, OpenAccess.Write)
 
+		Try
 		' *** ripeto le prime 10 righe e prosegui
 		For kCountPosition = 0 To 9
 			szLine = LineInput(n)
@@ -370,7 +371,7 @@ Module CylevanGenerali
 				PrintLine(kContatore, szLine)
 
 				' *** trovata riga MATERIALE MARK
-				Do
+				Do While Not EOF(n)
 					szLine = LineInput(n)
 
 					szParams = Split(szLine, ",", , CompareMethod.Text)
@@ -406,9 +407,11 @@ Module CylevanGenerali
 				PrintLine(kContatore, szLine)
 			End If
 		Loop
+		Finally
 		' Both handles must be closed before Kill and Rename can touch the files.
 		FileClose(n) ' *** chiudo volume
 		FileClose(kContatore) ' *** chiudo volume
+		End Try
 
 		' The old user file is deleted before the temporary file takes its name. The order matters
 		' because Rename fails if the target exists.
@@ -872,7 +875,7 @@ Module CylevanGenerali
 
             'Tipo Torcia
             KeyIniName = "TipoTorcia"
-            SIniDefault = "CPxxxx"
+            SIniDefault = "0"
             sRetVal = Space(256)
             ris = GetPrivateProfileString(SectionIniName, KeyIniName, SIniDefault, sRetVal, 256, szConfigFilePathCylevan)
             With tArrayGeneratori_Cylevan(Generatore)
