@@ -658,9 +658,9 @@ FileBad:
         Select Case Err.Number
             Case 53
                 ' Only this message offers Abort, Retry and Ignore. The others show just an OK
-                ' button, whose result matches no case below, so control leaves the sub without
-                ' resuming.
-                nTipoMessaggio = MsgBox("File not Found: " & vbCrLf & sNomeFileFac, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "CYLEVAN WARNING")
+                ' button, whose result reaches Case Else below, which closes the file, so control
+                ' leaves the sub without resuming.
+                nTipoMessaggio = MsgBox("File not Found: " & vbCrLf & sNomeFileFac, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Critical, "CYLEVAN WARNING")
             Case 55
                 nTipoMessaggio = MsgBox("File already Open: " & vbCrLf & sNomeFileFac, MsgBoxStyle.Exclamation, "CYLEVAN WARNING")
             Case 62
@@ -679,6 +679,8 @@ FileBad:
                 Resume
             Case MsgBoxResult.Ignore
                 Resume Next
+            Case Else
+                FileClose(nFileFac)
         End Select
     End Sub
     ''' <summary>
@@ -827,8 +829,8 @@ FileBad:
             For i = 0 To .nNumeroProcessi - 1
                 ' sProcCutID is a String and nProcess a Short, so this comparison is numeric. The
                 ' text is converted to Double, "00042" equals 42, and text that is not a number
-                ' raises an error. The Mark and Spot searches compare CStr(nProcess) as text
-                ' instead, where "00042" does not equal "42".
+                ' raises an error. The Spot search compares CStr(nProcess) as text instead,
+                ' where "00042" does not equal "42".
                 If .sProcessi(i).sProcCutID = nProcess Then
                     ' Structure assignment copies the fields, but sConsumabili in the copy refers
                     ' to the same array as the table entry.
@@ -861,14 +863,15 @@ FileBad:
         nProcIndex = 0
         With tDbCylevanFULL.USR
             For i = 0 To .nNumeroProcessi - 1
-                If .sProcessi(i).sProcCutID = CStr(nProcess) Then
+                If Val(.sProcessi(i).sProcCutID) = nProcess Then
                     ' Starting from the first row with the requested ID, this moves forward to the
                     ' next Mark row without checking the ID again. The Mark row must therefore
-                    ' follow its cut row in file order. If no Mark row follows, i passes the last
-                    ' entry and the array access raises an exception.
-                    Do Until .sProcessi(i).sTipoTaglio = "Mark"
+                    ' follow its cut row in file order. If no Mark row follows, the search ends
+                    ' and the function returns False.
+                    Do Until i >= CInt(.nNumeroProcessi) OrElse .sProcessi(i).sTipoTaglio = "Mark"
                         i = i + 1
                     Loop
+                    If i >= CInt(.nNumeroProcessi) Then Exit For
                     sArrayProcesso = .sProcessi(i)
                     ' This index is for the FULL user table. Callers also use it on the FULL
                     ' factory table, which relies on both tables holding the same rows in the same
@@ -1037,8 +1040,9 @@ FileBad:
         ' RIPRISTINO I PARAMETRI DI MARK PER IL PROCESSO SELEZIONATO E PER L'UTENTE
         usProcessoSelezionato = CType(tArrayGeneratori_Cylevan(Generali.IndexGeneratoreAttuale - 1).sFunzioneH, UShort)
         ' RICERCA INDICE PER PROCESSO MARK
-        Call LoadProcessParametersMarkFULL_Cylevan(CType(usProcessoSelezionato, Short), sArray, nIndexProcessoMark)
-        CloneProcess_Cylevan(tDbCylevanFULL.FAC.sProcessi(nIndexProcessoMark), tDbCylevanFULL.USR.sProcessi(nIndexProcessoMark))
+        If LoadProcessParametersMarkFULL_Cylevan(CType(usProcessoSelezionato, Short), sArray, nIndexProcessoMark) Then
+            CloneProcess_Cylevan(tDbCylevanFULL.FAC.sProcessi(nIndexProcessoMark), tDbCylevanFULL.USR.sProcessi(nIndexProcessoMark))
+        End If
         ' DISPLAY DEL PROCESSO SELEZIONATO
         Call frmCylevanMarkSpot1.ShowParametriMarcatura_Cylevan(tDbCylevanFULL.USR.sProcessi(nIndexProcessoMark))
 
