@@ -89,7 +89,7 @@ Partial Module Generali
         If nStatoSeriale_Kjellberg = 0 Or nStatoSeriale_Kjellberg = 12 Then
             ' Buttons change only while the Kjellberg serial state is 0 or 12. In any other state
             ' they keep whatever was last set.
-            If (IN_TECNOLOGIA_A_VIDEO >= 1 And IN_TECNOLOGIA_A_VIDEO <= 4) Then
+            If (IN_TECNOLOGIA_A_VIDEO >= 0 And IN_TECNOLOGIA_A_VIDEO <= 5) Then
 
                 ' attivazione tasti Edit dati tecnologia Kjellberg
                 If BIT_IN_Chk(&H2S) = 1 Then
@@ -209,7 +209,7 @@ Partial Module Generali
         BIT_Copia(&H400S)
         If nStatoSeriale_Kjellberg = 0 Or nStatoSeriale_Kjellberg = 12 Then
             ' *** [1] su Plasma Kjellberg ***
-            If BIT_IN_Chk(&H200S) = 1 And OssitaglioGestioneTabelle.ArrayOssiTaglio.Presente = "YES" Then
+            If BIT_IN_Chk(&H200S) = 1 And (OssitaglioGestioneTabelle.ArrayOssiTaglio.Presente = "YES" Or OssitaglioGestioneTabelle.ArrayOssiTaglio.Presente = "SI") Then
                 bPermettiButOssiTaglio = True
             Else
                 bPermettiButOssiTaglio = False
@@ -223,7 +223,7 @@ Partial Module Generali
         ' *** [2] su OssiTaglio ***
         BIT_Copia(&H200S)
         If nStatoSeriale_Kjellberg = 0 Or nStatoSeriale_Kjellberg = 12 Then
-            If BIT_IN_Chk(&H100S) = 1 And WaterGestioneTabelle.tArray_WaterJet.Presente = "YES" Then
+            If BIT_IN_Chk(&H100S) = 1 And (WaterGestioneTabelle.tArray_WaterJet.Presente = "YES" Or WaterGestioneTabelle.tArray_WaterJet.Presente = "SI") Then
                 bPermettiButWaterJet = True
             Else
                 bPermettiButWaterJet = False
