@@ -151,7 +151,7 @@ Partial Module Generali
         BIT_Copia(1)
         ' While the serial link is busy, these flags and buttons are left as they were.
         If nStatoSeriale_Cylevan = C0_STATOSERIALECEBORA_NOCOMM Then
-            If IN_TECNOLOGIA_A_VIDEO >= C1_PCO_Cylevan_1Plasma And IN_TECNOLOGIA_A_VIDEO <= C4_PCO_Cylevan_4Plasma Then
+            If IN_TECNOLOGIA_A_VIDEO >= C0_PCO_Cylevan And IN_TECNOLOGIA_A_VIDEO <= C5_TAG_WaterJet Then
                 If BIT_IN_Chk(2) = C1_SI Then
                     bPermettiResettaSalva = True
                     bPermettiAggiungiElimina = True
@@ -245,8 +245,7 @@ Partial Module Generali
 
         BIT_Copia(1024)
         If nStatoSeriale_Cylevan = C0_STATOSERIALECEBORA_NOCOMM Then
-            ' Only "YES" enables the oxy-fuel button here. "SI" is not accepted.
-            If BIT_IN_Chk(512) = C1_SI And OssitaglioGestioneTabelle.ArrayOssiTaglio.Presente = "YES" Then
+            If BIT_IN_Chk(512) = C1_SI And (OssitaglioGestioneTabelle.ArrayOssiTaglio.Presente = "YES" Or OssitaglioGestioneTabelle.ArrayOssiTaglio.Presente = "SI") Then
                 bPermettiButOssiTaglio = True
             Else
                 bPermettiButOssiTaglio = False
@@ -260,8 +259,7 @@ Partial Module Generali
         End If
         BIT_Copia(512)
         If nStatoSeriale_Cylevan = C0_STATOSERIALECEBORA_NOCOMM Then
-            ' Only "YES" enables the waterjet button here. "SI" is not accepted.
-            If BIT_IN_Chk(256) = C1_SI And WaterGestioneTabelle.tArray_WaterJet.Presente = "YES" Then
+            If BIT_IN_Chk(256) = C1_SI And (WaterGestioneTabelle.tArray_WaterJet.Presente = "YES" Or WaterGestioneTabelle.tArray_WaterJet.Presente = "SI") Then
                 bPermettiButWaterJet = True
             Else
                 bPermettiButWaterJet = False
