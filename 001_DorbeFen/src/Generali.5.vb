@@ -124,9 +124,9 @@ Partial Module Generali
         'BIT 1 IN_BYTE 8
         'BIT 1 OUT_BYTE 8
         If nStatoSeriale_HyperXPR = 0 Then
-            ' The permission flags are recomputed only in serial state 0 with plasma technology
-            ' 1..4. Otherwise they keep their previous values.
-            If IN_TECNOLOGIA_A_VIDEO >= 1 And IN_TECNOLOGIA_A_VIDEO <= 4 Then
+            ' The permission flags are recomputed only in serial state 0 with technology
+            ' 0..5. Otherwise they keep their previous values.
+            If IN_TECNOLOGIA_A_VIDEO >= 0 And IN_TECNOLOGIA_A_VIDEO <= 5 Then
                 'ricevo dal plc: salva su File (resetta nuove tecnologie, salva, newHyper e etcEtera)
                 If BIT_IN_Chk(2) = 1 Then        'Abilitato a selezionare i materiali da inviare al PLC
                     bPermettiResettaSalva = True 'Consento di Modificare
@@ -229,7 +229,7 @@ Partial Module Generali
         Call BIT_Copia(1024)
 
         If nStatoSeriale_HyperXPR = 0 Then
-            If BIT_IN_Chk(512) = 1 And ArrayOssiTaglio.Presente = "YES" Then
+            If BIT_IN_Chk(512) = 1 And (ArrayOssiTaglio.Presente = "YES" Or ArrayOssiTaglio.Presente = "SI") Then
                 bPermettiButOssiTaglio = True  'Consento di Modificare
             Else
                 bPermettiButOssiTaglio = False 'Contro di non Modificare
@@ -243,7 +243,7 @@ Partial Module Generali
         Call BIT_Copia(512)
 
         If nStatoSeriale_HyperXPR = 0 Then
-            If BIT_IN_Chk(256) = 1 And tArray_WaterJet.Presente = "YES" Then
+            If BIT_IN_Chk(256) = 1 And (tArray_WaterJet.Presente = "YES" Or tArray_WaterJet.Presente = "SI") Then
                 bPermettiButWaterJet = True  'Consento di Modificare
             Else
                 bPermettiButWaterJet = False 'Contro di non Modificare
