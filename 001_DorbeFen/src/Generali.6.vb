@@ -151,9 +151,9 @@ Partial Module Generali
         '= 0: non abilito le ops resetta, salva, aggiungi, elimina
         '= 1: abilito
         If nStatoSeriale_Thermal = 0 Or nStatoSeriale_Thermal = 12 Then
-            ' Reset, save, add and delete permissions change only while a thermal technology (1 to
-            ' 4) is on screen. For other values the flags keep their last state.
-            If IN_TECNOLOGIA_A_VIDEO >= 1 And IN_TECNOLOGIA_A_VIDEO <= 4 Then
+            ' Reset, save, add and delete permissions change only while a technology (0 to
+            ' 5) is on screen. For other values the flags keep their last state.
+            If IN_TECNOLOGIA_A_VIDEO >= 0 And IN_TECNOLOGIA_A_VIDEO <= 5 Then
                 nBit = &H2
                 If BIT_IN_Chk(nBit) = 1 Then
                     bPermettiResettaSalva = True
@@ -268,9 +268,8 @@ Partial Module Generali
 
         If nStatoSeriale_Thermal = 0 Or nStatoSeriale_Thermal = 12 Then
             nBit = &H200
-            ' Only "YES" enables this button. "SI" shows the forms but does not enable it. Option
-            ' Compare Text makes the match ignore case.
-            If BIT_IN_Chk(nBit) = 1 And ArrayOssiTaglio.Presente = "YES" Then
+            ' Option Compare Text makes the match ignore case.
+            If BIT_IN_Chk(nBit) = 1 And (ArrayOssiTaglio.Presente = "YES" Or ArrayOssiTaglio.Presente = "SI") Then
                 bPermettiButOssiTaglio = True
             Else
                 bPermettiButOssiTaglio = False
@@ -290,8 +289,7 @@ Partial Module Generali
         Call BIT_Copia(512)
         If nStatoSeriale_Thermal = 0 Or nStatoSeriale_Thermal = 12 Then
             nBit = &H100
-            ' As for oxy-fuel, only "YES" enables the waterjet button, not "SI".
-            If BIT_IN_Chk(nBit) = 1 And WaterGestioneTabelle.tArray_WaterJet.Presente = "YES" Then
+            If BIT_IN_Chk(nBit) = 1 And (WaterGestioneTabelle.tArray_WaterJet.Presente = "YES" Or WaterGestioneTabelle.tArray_WaterJet.Presente = "SI") Then
                 bPermettiButWaterJet = True
             Else
                 bPermettiButWaterJet = False
