@@ -320,8 +320,8 @@ Partial Module Generali
 
         'ABILITAZIONE DEL PASSAGGIO TRA PLASMA E OSSITAGLIO
         '--------------------------------
-        If BIT_IN_Chk(512) = 1 And ArrayOssiTaglio.Presente = "YES" Then
-            ' This check accepts only "YES" for ArrayOssiTaglio.Presente. Option Compare Text
+        If BIT_IN_Chk(512) = 1 And (ArrayOssiTaglio.Presente = "YES" Or ArrayOssiTaglio.Presente = "SI") Then
+            ' This check accepts "YES" or "SI" for ArrayOssiTaglio.Presente. Option Compare Text
             ' makes the comparison case-insensitive.
             bPermettiButOssiTaglio = True
         Else
@@ -337,8 +337,8 @@ Partial Module Generali
         '********************************************************************************************************************
         'ANALISI DEL BIT DI ABILITAZIONE PULSANTE DI PASSAGGIO PLASMA / WATERJET
         '------------------------------------------------------
-        If BIT_IN_Chk(256) = 1 And tArray_WaterJet.Presente = "YES" Then
-            ' This check accepts only "YES" for tArray_WaterJet.Presente, compared
+        If BIT_IN_Chk(256) = 1 And (tArray_WaterJet.Presente = "YES" Or tArray_WaterJet.Presente = "SI") Then
+            ' This check accepts "YES" or "SI" for tArray_WaterJet.Presente, compared
             ' case-insensitively.
             bPermettiButWaterJet = True
         Else
