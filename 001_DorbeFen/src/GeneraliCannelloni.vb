@@ -213,7 +213,8 @@ Partial Module Generali
             Next
 
         Catch ex As Exception
-
+            frmTrace1.ShowTrace("Errore UWordRead: " & ex.Message)
+            Exit Sub
         End Try
 
         ReDim Dati(WriteWordNumeroU - 1)
@@ -229,7 +230,7 @@ Partial Module Generali
             esito = PlcArea.UWordWrite(WriteWordPrimaU, Dati_DATI, WriteWordNumeroU)
 
         Catch ex As Exception
-
+            frmTrace1.ShowTrace("Errore UWordWrite: " & ex.Message)
         End Try
 
         '''''''''''''''''''''''''''''''''''
@@ -245,7 +246,8 @@ Partial Module Generali
                 Next
 
             Catch ex As Exception
-
+                frmTrace1.ShowTrace("Errore UWordRead: " & ex.Message)
+                Exit Sub
             End Try
         End If
 
@@ -261,7 +263,7 @@ Partial Module Generali
                 esito = PlcArea.UWordWrite(WriteWordPrimaU_XPR, Dati_DATI, WriteWordNumeroU_XPR)
 
             Catch ex As Exception
-
+                frmTrace1.ShowTrace("Errore UWordWrite: " & ex.Message)
             End Try
         End If
 
@@ -285,7 +287,7 @@ Partial Module Generali
                     esito = PlcArea.UWordWrite(DigInpWriteWordPrima_Cylevan, Dati_DATI, DigInpWriteWordNumero_Cylevan)
 
                 Catch ex As Exception
-
+                    frmTrace1.ShowTrace("Errore UWordWrite: " & ex.Message)
                 End Try
 
                 ReDim DatiS(AnaInpWriteWordNumero_Cylevan - 1)
@@ -298,7 +300,7 @@ Partial Module Generali
                     esito = PlcArea.UWordWrite(AnaInpWriteWordPrima_Cylevan, Dati_DATI, AnaInpWriteWordNumero_Cylevan)
 
                 Catch ex As Exception
-
+                    frmTrace1.ShowTrace("Errore UWordWrite: " & ex.Message)
                 End Try
 
                 ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
