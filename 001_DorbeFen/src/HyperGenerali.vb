@@ -718,9 +718,8 @@ AbilitaBottoni:
                                 nTimeOut = 0
                                 ' Reached on the third timeout in a row, because nTimeOut values 0
                                 ' and 1 lead to a resend. Only generators 1 to 4 get code 1000,
-                                ' and only when their error slot is still 0. The command is not
-                                ' dequeued: the next call still finds it INVIATO_H past its
-                                ' timeout and starts a new round of resends.
+                                ' and only when their error slot is still 0. The command is then
+                                ' dequeued so that the following commands can proceed.
                                 Select Case .tComando(.pToDo).nGeneratore
                                     Case 1
                                         If OUT_ERRORE_1 = 0 Then OUT_ERRORE_1 = 1000
@@ -731,6 +730,9 @@ AbilitaBottoni:
                                     Case 4
                                         If OUT_ERRORE_4 = 0 Then OUT_ERRORE_4 = 1000
                                 End Select
+                                .tComando(nIndex).iStatus = ANALIZZATO_H
+                                If .pToDo = 30 Then .pToDo = 1 Else .pToDo = .pToDo + 1
+                                .nComandiPresenti = .nComandiPresenti - 1
                                 frmTrace1.ShowTrace("TimeOut in ricezione")
                                 With frmTrace1
                                     If .Visible Then
@@ -797,7 +799,7 @@ RispostaOK_Hyper:
             ' PERMETTO SUPERAMENTO FORMATO
             If KeyAscii = 27 Then
                 '    '   task Accetto esc per ripristino dato pre-editing
-                With ArrayDatiGeneratori_Hyper(IndexGeneratoreAttuale - 1).FAC
+                With ArrayDatiGeneratori_Hyper(IndexGeneratoreAttuale - 1).USR
                     '   Identifico quale tabella debbo utilizzare dal nome textbox
                     If Mid(txtBOX.Name, 1, 1) = "_" Then txtBOX.Name = Mid(txtBOX.Name, 2)
                     nIndiceInUso = InStr(txtBOX.Name, "_")
@@ -809,7 +811,7 @@ RispostaOK_Hyper:
                     Else
                         idTxt = txtBOX.Name
                     End If
-                    ' Escape restores the FAC value, not the USR one. Key 27 then fails the digit
+                    ' Escape restores the USR value, not the FAC one. Key 27 then fails the digit
                     ' test below and is cleared, so no character is inserted.
                     Select Case idTxt
 
