@@ -459,6 +459,7 @@ Module HyperGeneraliXPR
             'righe dei processi del materiale selezionato
             nFileIn = FreeFile()
             FileOpen(nFileIn, sFileName, OpenMode.Input, OpenAccess.Read)
+            Try
             While Not EOF(nFileIn)
                 szLine = LineInput(nFileIn)
                 ' Each process line must have at least 15 comma-separated fields, because index 14
@@ -487,7 +488,9 @@ Module HyperGeneraliXPR
                     PrintLine(FileNumber, szLine)
                 End If
             End While
+            Finally
             FileClose(nFileIn)
+            End Try
         End If
     End Sub
     Public Sub SettaForecolorDatiDefault_HyperXPR()
