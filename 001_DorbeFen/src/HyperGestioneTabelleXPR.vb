@@ -277,6 +277,7 @@ Module HyperGestioneTabelleXPR
                 ' Output mode recreates the export file, so each run replaces the previous export
                 ' instead of appending to it.
                 FileOpen(nFileNum, tNomeFile, OpenMode.Output, OpenAccess.Write)
+                Try
                 Call EsportaUnProcesso_HyperXPR(True, sPlasmaProcTable(0), sGasTable(0), sCorrentiTable(0), sSpessoriTable(0), nFileNum, sPath)
 
 
@@ -285,7 +286,9 @@ Module HyperGestioneTabelleXPR
                     PrintLine(nFileNum, "")
                 Next
 
+                Finally
                 FileClose(nFileNum)
+                End Try
 
             End If
 
@@ -385,7 +388,7 @@ L_Errori_File_OpenXPR:
         '-------------------------------------------------------------------------------------------------------------------------------------------------
         Select Case Err.Number
             ' Only file-not-found offers Abort, Retry and Ignore. The other messages have a single
-            ' OK button that no Case below matches, so the sub returns. nNumeroProcessi keeps the
+            ' OK button, so the sub closes the file and returns. nNumeroProcessi keeps the
             ' 0 set above when the error came before the loop ended.
             Case 53
                 response = MsgBox("File not Found: " & vbCrLf & sPath, MsgBoxStyle.Exclamation + MsgBoxStyle.AbortRetryIgnore, "XPR WARNING")
@@ -413,6 +416,10 @@ L_Errori_File_OpenXPR:
             Case MsgBoxResult.Ignore
 
                 Resume Next
+
+            Case Else
+
+                FileClose(nFileNum)
 
         End Select
 
@@ -837,6 +844,7 @@ L_Errori_File_OpenXPR:
 
         nFileNum = FreeFile()
         FileOpen(nFileNum, HyperGeneraliXPR.szPathFileFAC_PlasmaXPR, OpenMode.Input)
+        Try
 
         While EOF(nFileNum) = False 'SCANDISCE FILE DI CONFIGURAZIONE
             sLine = LineInput(nFileNum)
@@ -864,7 +872,9 @@ L_Errori_File_OpenXPR:
 
         End While
 
+        Finally
         FileClose(nFileNum)
+        End Try
 
     End Sub
 
@@ -908,6 +918,7 @@ L_Errori_File_OpenXPR:
 
         nFileNum = FreeFile()
         FileOpen(nFileNum, HyperGeneraliXPR.szPathFileUSR_PlasmaXPR, OpenMode.Input)
+        Try
 
         While EOF(nFileNum) = False 'SCANDISCE FILE DI CONFIGURAZIONE
             sLine = LineInput(nFileNum)
@@ -929,7 +940,9 @@ L_Errori_File_OpenXPR:
 
         End While
 
+        Finally
         FileClose(nFileNum)
+        End Try
 
     End Sub
 
@@ -1570,6 +1583,7 @@ L_Errori_File_OpenXPR:
         szRetValue = Space(256)
         szParametro = "Item"
         lResult = Generali.GetPrivateProfileString(szSezione, szParametro, szDefaultString, szRetValue, 256, HyperGenerali.szPathFileFAC_Plasma)
+        szRetValue = Left(szRetValue, CInt(lResult))
 
         'Analisy
         sTmp = Split(szRetValue, ",")
