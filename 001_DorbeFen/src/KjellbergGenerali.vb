@@ -434,9 +434,14 @@ Module KjellbergGenerali
 		lResult = GetPrivateProfileString(sBlkName, sKeyName, sDefault, sField, 256, szConfigFilePathKjellberg)
 		sTmp_Str = Left(Trim(sField), Len(Trim(sField)) - 1)
 		KjellbergLineaSeriale.ComKjellberg.Port = sTmp_Str
-		' Takes only the fourth character as the port digit and stores it zero-based, so "COM3"
-		' gives 2. Ports above 9 lose their second digit.
-		tAreeR.PortaCom.Dati(0) = Mid(sTmp_Str, 4, 1) - 1
+		' A plain number is taken as the port itself. Otherwise only the fourth character is taken
+		' as the port digit. Both are stored zero-based, so "COM3" gives 2. Ports above 9 lose
+		' their second digit.
+		If IsNumeric(sTmp_Str) Then
+			tAreeR.PortaCom.Dati(0) = CInt(sTmp_Str) - 1
+		Else
+			tAreeR.PortaCom.Dati(0) = Mid(sTmp_Str, 4, 1) - 1
+		End If
 
 		sKeyName = "Baud"
 		sDefault = "38000"
@@ -1045,6 +1050,7 @@ Module KjellbergGenerali
 			SetAttr(sCUTCHARTtmp, vbNormal)
 		End If
 		FileOpen(DestTEMP, sCUTCHARTtmp, OpenMode.Output, OpenAccess.Write)
+		Try
 
 		' Copies ten header lines, then every line up to and including the one starting ",,,,".
 		' Process rows follow.
@@ -1092,7 +1098,7 @@ Module KjellbergGenerali
 					sSplitLine(26) = MettiPunto((.txtAltezzaInnesco(IndexGeneratoreAttuale).Text * 10))
 					KjellbergGestioneTabelle.tDbKjellbergFULL.USR.sProcessi(ii).sHeader.sIgnitionHeight = sSplitLine(26)
 					sSplitLine(34) = MettiPunto((.txtAltezzaSfondamento(IndexGeneratoreAttuale).Text * 10))
-					KjellbergGestioneTabelle.tDbKjellbergFULL.USR.sProcessi(ii).sHeader.sAdditionalHeight = sSplitLine(28)
+					KjellbergGestioneTabelle.tDbKjellbergFULL.USR.sProcessi(ii).sHeader.sAdditionalHeight = sSplitLine(34)
 					sSplitLine(30) = MettiPunto(CStr(CDbl(.txtTensioneArco(IndexGeneratoreAttuale).Text)))
 					KjellbergGestioneTabelle.tDbKjellbergFULL.USR.sProcessi(ii).sHeader.sCuttingVoltage = sSplitLine(30)
 					sSplitLine(3) = MettiPunto(CStr(CDbl(.txtCorrenteArco(IndexGeneratoreAttuale).Text)))
@@ -1110,6 +1116,12 @@ Module KjellbergGenerali
 
 			End If
 		Next ii
+		Catch
+			FileClose(SrcUSR)
+			FileClose(DestTEMP)
+			Kill(sCUTCHARTtmp)
+			Throw
+		End Try
 
 		'----------------------------------- Chiudi i files
 		FileClose(SrcUSR)
