@@ -466,8 +466,8 @@ Module KjellbergGestioneTabelle
         FileClose(uFile)
         Exit Sub
 ' Errors raised inside FillProcessParam_Kjellberg also arrive here. Only the file-not-found box
-' offers Abort, Retry and Ignore. The other boxes return OK (1), which matches none of the cases
-' below, so the routine ends after the message.
+' offers Abort, Retry and Ignore. The other boxes return OK (1), which closes the file, and the
+' routine ends after the message.
 Err_Routine:
         Select Case Err.Number
             Case 53
@@ -491,14 +491,15 @@ Err_Routine:
                 Resume
             Case 5       'Premuto ignore, ignora l'errore e va avanti
                 Resume Next
+            Case Else
+                FileClose(uFile)
         End Select
     End Sub
 
     ''' <summary>
     ''' Reads lines until the first field is numeric, which skips comment and blank lines, then maps
     ''' fields 0 to 48 onto the header. A line with fewer than 49 fields raises an index error.
-    ''' Reaching end of file while skipping raises error 62, which the caller's handler receives.
-    ''' The function returns True whenever it returns.
+    ''' Reaching end of file while skipping returns False. Otherwise the function returns True.
     ''' </summary>
     Public Function FillProcessParam_Kjellberg(ByRef tDbPlasmaGEN As FULL_DATI_DATA_BASE_K, ByRef nFileNum As Short, ByRef sArray As DATI_PROCESSI_ID_K) As Boolean
         Dim sStr As String
@@ -510,6 +511,7 @@ Err_Routine:
         sStr = LineInput(nFileNum)
         data = Split(sStr, sSeparatore_K)
         Do While Not IsNumeric(data(0))   ' Cerco ad un certo punto il Processo Successivo
+            If EOF(nFileNum) Then Exit Function
             sStr = LineInput(nFileNum)
             data = Split(sStr, sSeparatore_K)
         Loop
@@ -677,6 +679,7 @@ Err_Routine:
 
 
         FileOpen(iTmpNum, sTmpFile, OpenMode.Output, OpenAccess.Write)
+        Try
 
         ' Scrivo Header nel nuovo File Usr
         For i = 0 To 9
@@ -720,6 +723,13 @@ Err_Routine:
                 PrintLine(iTmpNum, sNewUsrRec) ' Scrivo Usr nel File Tmp
             End If
         Next
+        Catch
+            FileClose(iUsrNum)
+            FileClose(iFacNum)
+            FileClose(iTmpNum)
+            Kill(sTmpFile)
+            Throw
+        End Try
 
         FileClose(iUsrNum)
         FileClose(iFacNum)
