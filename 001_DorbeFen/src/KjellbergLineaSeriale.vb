@@ -525,8 +525,10 @@ Module KjellbergLineaSeriale
             Dim nErrWrite As Short
             Try
                 nErrWrite = PlcArea.UFloatWrite(Generali.KjellbergContourCut_Prima_U, oOut, Generali.KjellbergContourCut_Numero_U)
-            Catch
-                frmTrace1.ShowTrace("Errore scrivendo variabili " & "U120...U125: " & "esito= " & Hex(nErrWrite))
+            Catch ex As Exception
+                frmTrace1.ShowTrace("Errore scrivendo variabili " & "U120...U125: " & ex.Message)
+                MemAndSendDatiToCncAndGeneratore_Kjellberg = False
+                Exit Function
             End Try
 
             '120: 'KjellBerg-Velocita  Cn m/min (Float)
@@ -644,8 +646,9 @@ Module KjellbergLineaSeriale
                     ' values (80..86), matching the log split after index 6 in
                     ' VisualizzaDatiSpediti_Kjellberg.
                     nErr = CncArea.RDoubleWrite(KjellbergScambio_Prima_R + 80, oTempOut, UBound(tAreeR.TxPS.Dati) + 1) 'R = Kjellberg Scambio Prima R (Int) 'da 100 byte
-                Catch
-                    frmTrace1.ShowTrace("Errore RDoubleWrite: " & "esito= " & Hex(nErr))
+                Catch ex As Exception
+                    frmTrace1.ShowTrace("Errore RDoubleWrite: " & ex.Message)
+                    Exit Sub
                 End Try
 
                 nIdx = 0
@@ -667,8 +670,9 @@ Module KjellbergLineaSeriale
                     ' 87 = 80 + 7. If TxPS.Dati changes size, this offset and the split in the log
                     ' must change with it.
                     nErr = CncArea.RDoubleWrite(KjellbergScambio_Prima_R + 87, oTempOut, UBound(tAreeR.TxGAC.Dati) + 1) 'R = Kjellberg Scambio Prima R (Int) 'da 100 byte
-                Catch
-                    frmTrace1.ShowTrace("Errore RDoubleWrite: " & "esito= " & Hex(nErr))
+                Catch ex As Exception
+                    frmTrace1.ShowTrace("Errore RDoubleWrite: " & ex.Message)
+                    Exit Sub
                 End Try
             End If
             ' Index 5 and offset +5 below equal _CMD_. This is where the command code travels.
@@ -680,8 +684,9 @@ Module KjellbergLineaSeriale
                 ' The command code is written after the data blocks, so a SET_ALL's data is
                 ' already in the R area when the command value changes.
                 nErr = CncArea.RDoubleWrite(KjellbergScambio_Prima_R + 5, oTempOut, 1) 'R = Kjellberg Scambio Prima R (Int)
-            Catch
-                frmTrace1.ShowTrace("Error writing data: " & "esito= " & Hex(nErr))
+            Catch ex As Exception
+                frmTrace1.ShowTrace("Error writing data: " & ex.Message)
+                Exit Sub
             End Try
 
             Call VisualizzaDatiSpediti_Kjellberg(.tComando(.pToDo).nComandoDaInviare, dTempOut)
