@@ -194,6 +194,12 @@ Module OssitaglioGenerali
                         nValueFloat,
                         OssiTaglioWriteFloatNumeroU)
 
+                    If iRet <> 1 Then
+                        frmTrace1.ShowTrace("OssiTaglio: fallito UFloatWrite(): " + sFunzH)
+                        If OUT_ERRORE_0 = 0 Then OUT_ERRORE_0 = 1002
+                        Exit Sub
+                    End If
+
                     ' --- Legge solo il primo argomento 
                     OUT_FUNZIONE_H = CInt(Mid(sFunzH, 2))
                     IN_FUNZIONE_H = 0
@@ -240,6 +246,11 @@ FallitoFileLettura:
                         OssiTaglioWriteFloatPrimaU,
                         nValueFloat,
                         OssiTaglioWriteFloatNumeroU)
+
+                    If iRet <> 1 Then
+                        frmTrace1.ShowTrace("OssiTaglio: fallito UFloatWrite(): " + sFunzH)
+                        If OUT_ERRORE_0 = 0 Then OUT_ERRORE_0 = 1002
+                    End If
 
                 End With
                 ' Unlike the button version, this one does not set OUT_FUNZIONE_H or reset
