@@ -223,8 +223,8 @@ Module ThermalGenerali
             ' when none is known yet.
             If sSeparatore_T = "" Then
                 sSeparatore_T = Mid(nRead, 2, 1)
-                seps = sSeparatore_T & "2"
             End If
+            seps = sSeparatore_T & "2"
 
             ' A line whose characters 2-3 are the separator and "2" gets "1" there. If characters
             ' 8-9 also match, they change too. Example with ";": "C;2;001;2;..." becomes
@@ -662,9 +662,9 @@ Module ThermalGenerali
         Dim oBuffer As Object
 
         With tComandiDaInviare_Thermal
-            ' Both tests must hold: a non-zero count and the two pointers apart. When pFree equals
-            ' pToDo the queue is reported empty, whatever the count says.
-            If .nComandiPresenti > 0 And .pFree <> .pToDo Then
+            ' A non-zero count means there is work to do. pFree equals pToDo both when the queue
+            ' is empty and when it is full, so the count decides.
+            If .nComandiPresenti > 0 Then
                 nIndex = .pToDo
 
                 ' Each call moves the slot at pToDo at most one step: DA_INVIARE_T to INVIATO_T,
@@ -766,7 +766,7 @@ Module ThermalGenerali
                             frmTrace1.ShowTrace("Ricevuto ErrorReplay")
                             sComando = System.Text.Encoding.Unicode.GetBytes(.tComando(.pToDo).sRisposta)
                             ' leggo il parametro del comando
-                            nDato = CShort(sComando(6))
+                            If sComando.Length > 6 Then nDato = CShort(sComando(6))
 
                             .tComando(nIndex).iStatus = DA_INVIARE_T
                         Else
