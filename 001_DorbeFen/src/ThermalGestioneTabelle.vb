@@ -363,6 +363,7 @@ Module ThermalGestioneTabelle
             nFile = FreeFile()
 
             FileOpen(nFile, sFile, OpenMode.Output, OpenAccess.Write)
+            Try
             Select Case chDBtipo
                 Case "FAC"
                     sRigaArray = "Factory"
@@ -407,7 +408,9 @@ Module ThermalGestioneTabelle
                     End If
                 Next nProcesso
             Next i
-            FileClose(nFile)
+            Finally
+                FileClose(nFile)
+            End Try
         Next chDBtipo
         ' Aprire File
 
@@ -699,12 +702,13 @@ Module ThermalGestioneTabelle
                         sTmp = Mid(tDbPlasmaGEN.sProcessi(n).sHeader.sSpessore, 1, nPosMUP - 1)
                     Else
                         nPosMUP = InStr(1, tDbPlasmaGEN.sProcessi(n).sHeader.sSpessore, "ga", CompareMethod.Text)
-                        ' When the suffix is absent, InStr returns 0 and Mid gets a length of -1,
-                        ' which raises an error handled by SUB_ERR.
+                        ' When the suffix is absent, InStr returns 0 and the whole text is kept.
+                        If nPosMUP = 0 Then nPosMUP = Len(tDbPlasmaGEN.sProcessi(n).sHeader.sSpessore) + 1
                         sTmp = Mid(tDbPlasmaGEN.sProcessi(n).sHeader.sSpessore, 1, nPosMUP - 1)
                     End If
                 Else
                     nPosMUP = InStr(1, tDbPlasmaGEN.sProcessi(n).sHeader.sSpessore, "mm", CompareMethod.Text)
+                    If nPosMUP = 0 Then nPosMUP = Len(tDbPlasmaGEN.sProcessi(n).sHeader.sSpessore) + 1
                     sTmp = Mid(tDbPlasmaGEN.sProcessi(n).sHeader.sSpessore, 1, nPosMUP - 1)
                 End If
                 tDbPlasmaGEN.sProcessi(n).sHeader.sSpessore = sTmp
@@ -737,6 +741,8 @@ SUB_ERR:
 
             Case MsgBoxResult.Ignore
                 Resume Next
+            Case Else
+                FileClose(nFile)
         End Select
     End Sub
 
@@ -1186,6 +1192,7 @@ There_Error:
 
 
 
+        Try
         ' Apre il file FACTORY
         nFileFAC = FreeFile()
         FileOpen(nFileFAC, sFileFAC, OpenMode.Input)
@@ -1253,6 +1260,12 @@ There_Error:
         FileClose(nFileUSR)
         FileClose(nFileFAC)
         FileClose(nFileDest)
+        Catch
+            If nFileFAC IsNot Nothing Then FileClose(nFileFAC)
+            If nFileUSR IsNot Nothing Then FileClose(nFileUSR)
+            If nFileDest IsNot Nothing Then FileClose(nFileDest)
+            Throw
+        End Try
         ' All three files are closed first, because an open file cannot be deleted or renamed. The
         ' user file is deleted before the rename because Rename fails when the target name already
         ' exists.
