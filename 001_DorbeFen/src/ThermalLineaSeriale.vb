@@ -795,8 +795,8 @@ ErrHand:
     End Function
 
     ''' <summary>
-    ''' Checks address, length, STX, ETX and CRC in that order. On the first failure it dumps the
-    ''' frame in hex to the trace.
+    ''' Checks minimum length, address, length, STX, ETX and CRC in that order. On the first
+    ''' failure it dumps the frame in hex to the trace.
     ''' </summary>
     Public Function CheckIntegritaMsgRicevuto_Thermal(ByRef sMsg() As Byte) As Boolean
         Dim i, j As Short
@@ -807,15 +807,15 @@ ErrHand:
         StrErr = ""
         s = "RX:"
 
-        ' The header is decoded before the checks, so tHM is overwritten even by a frame that is
-        ' then rejected.
-        EstraiHeader_Thermal(sMsg)
+        ' The header of a frame of at least six bytes is decoded before the other checks, so tHM
+        ' is overwritten even by a frame that is then rejected.
+        If UBound(sMsg) >= 5 Then EstraiHeader_Thermal(sMsg)
         Ris = False
 
-        If tHM.nNode > 112 Or tHM.nDevice > 2 Then
-            StrErr = "Indirizzo errato"
-        ElseIf UBound(sMsg) < 4 Then                             ' Stx,Addr,Len,Val,Ical,ETX
+        If UBound(sMsg) < 5 Then                             ' Stx,Addr,Len,Val,Ical,ETX
             StrErr = "Messaggio troppo corto"
+        ElseIf tHM.nNode > 112 Or tHM.nDevice > 2 Then
+            StrErr = "Indirizzo errato"
         ElseIf sMsg(2) <> UBound(sMsg) + 1 Then
             StrErr = "Lunghezza errata"
         Else
