@@ -59,10 +59,9 @@ Module Timers
         Static nFreq As Int64
         Dim fValue As Int64
 
-        ' On the first call only the frequency is fetched, and nActTim is left as passed in.
+        ' The frequency is cached per routine and fetched only on the first call.
         If nFreq = 0 Then
             QueryPerformanceFrequency(nFreq)
-            Exit Sub
         End If
         QueryPerformanceCounter(fValue)
         nActTim = 1000000 / nFreq * fValue - cStartTimer
@@ -92,14 +91,14 @@ Module Timers
         ' Descrizione:
         '  Trasforma nTimer ( in microsecondi ) in stringa HH:MM:SS:MIL
         '--------------------------------------------------------------
-        Dim vnAppit As Integer
+        Dim vnAppit As Long
         Dim vnHour As Decimal
         Dim vnMin As Decimal
         Dim vnSec As Decimal
         Dim vnMilliSec As Decimal
 
-        ' CInt overflows above 2,147,483,647 microseconds, about 35.8 minutes.
-        vnAppit = CInt(nTimer)
+        ' CLng holds microsecond values far beyond any practical elapsed time.
+        vnAppit = CLng(nTimer)
         vnAppit = vnAppit \ 1000
 
         vnHour = vnAppit \ 3600000
