@@ -197,8 +197,8 @@ Module Utility
             Case 2 : sFrmt = "0.00"
             Case 3 : sFrmt = "0.000"
         End Select
-        ' Divides by 3.785: "7.57" with nDec 2 gives 2.00.
-        sDato = VB6.Format(CDbl(sGph) / 3.785, sFrmt)
+        ' Multiplies by 3.785: "2" with nDec 2 gives 7.57.
+        sDato = VB6.Format(CDbl(sGph) * 3.785, sFrmt)
         GphToLpo = AggiornaPunto(sDato)
     End Function
     Public Function LpoToGph(ByRef sLpo As String, ByRef nDec As Short) As String
@@ -210,7 +210,7 @@ Module Utility
             Case 2 : sFrmt = "0.00"
             Case 3 : sFrmt = "0.000"
         End Select
-        sDato = VB6.Format(CDbl(sLpo) * 3.785, sFrmt)
+        sDato = VB6.Format(CDbl(sLpo) / 3.785, sFrmt)
         LpoToGph = AggiornaPunto(sDato)
     End Function
     Public Function MmToInch(ByRef sMm As String, ByRef nDec As Short) As String
@@ -346,9 +346,8 @@ Module Utility
 
 
         ReDim dblComodo(Tot - 1)
-        ' 12345 is the starting minimum, so the first result never exceeds it: "20000,30000" gives
-        ' 12345, 20000.
-        dblMinore = 12345
+        ' The first value is the starting minimum: "20000,30000" gives 20000, 30000.
+        dblMinore = dblMain(0)
 
         'Trova il minore
         For u = 0 To Tot - 1
