@@ -58,7 +58,7 @@ Partial Friend Class frmCylevan
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = txtPressioneCutflow.GetIndex(eventSender)
 		
-		If Not bPermettiModificaDati Then KeyCode = 0
+		If Not bPermettiModificaDati Then KeyCode = 0 : eventArgs.SuppressKeyPress = True
 	End Sub
 	
 	
@@ -101,7 +101,7 @@ Partial Friend Class frmCylevan
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = txtRitardoInserzioneHCS.GetIndex(eventSender)
 		
-		If Not bPermettiModificaDati Then KeyCode = 0
+		If Not bPermettiModificaDati Then KeyCode = 0 : eventArgs.SuppressKeyPress = True
 	End Sub
 	
 	
@@ -146,7 +146,7 @@ Partial Friend Class frmCylevan
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = txtRitardoMovimentoHCS.GetIndex(eventSender)
 		
-		If Not bPermettiModificaDati Then KeyCode = 0
+		If Not bPermettiModificaDati Then KeyCode = 0 : eventArgs.SuppressKeyPress = True
 	End Sub
 	
 	
@@ -189,7 +189,7 @@ Partial Friend Class frmCylevan
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = txtTempoSfondamento.GetIndex(eventSender)
 		
-		If Not bPermettiModificaDati Then KeyCode = 0
+		If Not bPermettiModificaDati Then KeyCode = 0 : eventArgs.SuppressKeyPress = True
 	End Sub
 	
 	
@@ -233,7 +233,7 @@ Partial Friend Class frmCylevan
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = txtTensioneArco.GetIndex(eventSender)
 		
-		If Not bPermettiModificaDati Then KeyCode = 0
+		If Not bPermettiModificaDati Then KeyCode = 0 : eventArgs.SuppressKeyPress = True
 	End Sub
 	
 	
@@ -276,7 +276,7 @@ Partial Friend Class frmCylevan
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = txtVelocita.GetIndex(eventSender)
 		
-		If Not bPermettiModificaDati Then KeyCode = 0
+		If Not bPermettiModificaDati Then KeyCode = 0 : eventArgs.SuppressKeyPress = True
 	End Sub
 	
 	
