@@ -141,7 +141,8 @@ FindCutSpessore:
         ' numbers returned in dImax.
         cbSpessore(nActTabStrip).Items.Clear()
         ' dImax starts unallocated, so the UBound below needs SortCurrencyDOWN to have filled it.
-        SortCurrencyDOWN(sSpessoriTaglioTrovati, dImax)
+        ' With no thickness found, dImax is left empty and the box stays empty.
+        If sSpessoriTaglioTrovati <> "" Then SortCurrencyDOWN(sSpessoriTaglioTrovati, dImax) Else dImax = New Decimal() {}
 
         ' Items are added in reverse order of dImax: for dImax = {a, b, c} the box gets c, b, a.
         ' The item text comes from CStr of a Decimal, not from the table text.
@@ -169,7 +170,7 @@ FindCutSpessore:
 
             ' Without a process ID, the first thickness in the box is chosen.
             i = 0
-            sSpessoreSelezionato = Utility.MettiPunto(VB6.GetItemString(cbSpessore(nActTabStrip), i))
+            If cbSpessore(nActTabStrip).Items.Count > 0 Then sSpessoreSelezionato = Utility.MettiPunto(VB6.GetItemString(cbSpessore(nActTabStrip), i))
 
         End If
 
@@ -391,6 +392,7 @@ find_cut_corrente:
         Else
 
             i = 0
+            If cbCorrente(nActTabStrip).Items.Count > 0 Then sCorrente = VB6.GetItemString(cbCorrente(nActTabStrip), i)
         End If
 
         'Box per la selezione delle correnti: se il generatore è stato aggiornato con un elemento, allora associa questo elemento al generatore
@@ -536,6 +538,7 @@ find_cut_corrente:
             txtAltezzaTrasferimento(i).Enabled = bState
             txtTensioneArco(i).Enabled = bState
             txtCorrenteArco(i).Enabled = bState
+            txtCorrenteSpigolo(i).Enabled = bState
         Next i
 
 
