@@ -163,7 +163,7 @@ Partial Friend Class frmCylevan
         Else
             frmTrace1.Visible = False
             If frmTiming1.Visible Then
-                SetNoTopmostWindow(frmTrace1.Handle.ToInt32)
+                SetNoTopmostWindow(frmTiming1.Handle.ToInt32)
                 frmTiming1.Visible = False
             End If
         End If
@@ -312,6 +312,7 @@ Partial Friend Class frmCylevan
         Dim Index As Short = txtAltezzaSfondamento.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         Else
 
@@ -387,6 +388,7 @@ Partial Friend Class frmCylevan
         Dim Index As Short = txtAltezzaTaglio.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         Else
 
@@ -446,6 +448,7 @@ Partial Friend Class frmCylevan
         Dim Index As Short = txtAltezzaTrasferimento.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         Else
 
@@ -505,6 +508,7 @@ Partial Friend Class frmCylevan
         Dim Index As Short = txtCorrenteArco.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         Else
 
@@ -563,6 +567,7 @@ Partial Friend Class frmCylevan
         Dim Index As Short = txtCorrenteSpigolo.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         Else
 
@@ -621,6 +626,7 @@ Partial Friend Class frmCylevan
         Dim Index As Short = txtKerf.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         Else
 
@@ -681,6 +687,7 @@ Partial Friend Class frmCylevan
         Dim Index As Short = txtPressionePreflow.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         Else
 
@@ -739,6 +746,7 @@ Partial Friend Class frmCylevan
         Dim Index As Short = txtPressioneSecondaryPreflow.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         Else
 
@@ -798,6 +806,7 @@ Partial Friend Class frmCylevan
         Dim Index As Short = txtPressioneSecondaryCutflow.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         Else
 
