@@ -157,7 +157,7 @@ Partial Friend Class frmCylevanDiag
 		Else
 			frmTrace1.Visible = False
 			If frmTiming1.Visible Then
-				Call SetNoTopmostWindow(frmTrace1.Handle.ToInt32)
+				Call SetNoTopmostWindow(frmTiming1.Handle.ToInt32)
 				frmTiming1.Visible = False
 			End If
 		End If
@@ -229,8 +229,12 @@ Partial Friend Class frmCylevanDiag
 	
 	Private Sub tabStripTestCylevan_Selecting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles tabStripTestCylevan.Selecting
 		nPreviousTabDiag = tabStripTestCylevan.SelectedIndex
-		' Cancels the change when the generator for the currently selected index is not present.
-		If Not tArrayGeneratori_Cylevan(tabStripTestCylevan.SelectedIndex).bPresente Then
+		' Cancels the change when the generator for the target tab is not present. When generator 1
+		' is absent its tab is removed once the form is activated, so the remaining tab then belongs
+		' to generator 2.
+		Dim nGen As Integer = e.TabPageIndex
+		If nGen >= 0 AndAlso Not tArrayGeneratori_Cylevan(0).bPresente AndAlso tabStripTestCylevan.TabPages.Count < MAX_GEN_C Then nGen = nGen + 1
+		If nGen >= 0 AndAlso Not tArrayGeneratori_Cylevan(nGen).bPresente Then
 			e.Cancel = True
 		End If
 	End Sub
