@@ -206,6 +206,7 @@ Partial Friend Class frmCylevanMarkSpot
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -250,6 +251,7 @@ Partial Friend Class frmCylevanMarkSpot
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -287,6 +289,7 @@ Partial Friend Class frmCylevanMarkSpot
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -323,6 +326,7 @@ Partial Friend Class frmCylevanMarkSpot
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -361,6 +365,7 @@ Partial Friend Class frmCylevanMarkSpot
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
