@@ -55,6 +55,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtGas2.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
@@ -95,6 +96,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtKerf.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
@@ -132,6 +134,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtPlasmaPreflusso.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
@@ -169,6 +172,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtPlasmaTaglio.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
@@ -206,6 +210,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtProtezionePreflusso.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
@@ -243,6 +248,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtProtezioneTaglio.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
@@ -280,6 +286,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtRitardoInserzione.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
@@ -317,6 +324,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtRitardoMovimento.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
@@ -354,6 +362,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtTempoSfondamento.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
@@ -391,6 +400,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtTensioneArco.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
@@ -429,6 +439,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtVelocita.GetIndex(eventSender)
         If Not bPermettiModificaDati Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         End If
     End Sub
 
