@@ -354,7 +354,7 @@ Partial Friend Class frmHyper
         If cbTipoTorcia(IndexGeneratore).Text <> "" And cbMateriale(IndexGeneratore).Text <> "" And cbCorrente(IndexGeneratore).Text <> "" And cbTipoGas(IndexGeneratore).Text <> "" And cbSpessore(IndexGeneratore).Text <> "" Then
             If VerificaSeDatiSonoCambiati_Hyper() Then
                 ' Answering No skips the save and the switch goes ahead.
-                If MsgBox(MsgDatiCambiati, MsgBoxStyle.Question Or MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, MsgAttenzione) = MsgBoxResult.Yes Then
+                If MsgBox(MsgDatiCambiati, MsgBoxStyle.Question Or MsgBoxStyle.YesNo, MsgAttenzione) = MsgBoxResult.Yes Then
                     SalvaProcessoAttuale_Hyper()
                 End If
             End If
