@@ -168,7 +168,7 @@ Partial Friend Class frmHyper
                     If rc = 0 Then
                         ' The selection is set only once every entry has been added, so the lookup
                         ' searches the complete list.
-                        .SelectedIndex = GetIndexCombo(cbTipoTorcia(i), ArrayGeneratori_Hyper(IndexGeneratoreAttuale - 1).TipoTorcia)
+                        .SelectedIndex = GetIndexCombo(cbTipoTorcia(i), ArrayGeneratori_Hyper(i - 1).TipoTorcia)
                         Exit Do
                     End If
                     ' Drops the last character left after Trim. The 256-space buffer is filled
@@ -194,7 +194,7 @@ Partial Friend Class frmHyper
                     szStringa = Space(256)
                     rc = GetPrivateProfileString(szSezione, szChiave, szDefault, szStringa, 256, szConfigFilePathHyper)
                     If rc = 0 Then
-                        .SelectedIndex = GetIndexCombo(cbMateriale(i), ArrayGeneratori_Hyper(IndexGeneratoreAttuale - 1).Materiale)
+                        .SelectedIndex = GetIndexCombo(cbMateriale(i), ArrayGeneratori_Hyper(i - 1).Materiale)
                         Exit Do
                     End If
                     .Items.Add(VB.Left(Trim(szStringa), Len(Trim(szStringa)) - 1))
@@ -318,7 +318,7 @@ Partial Friend Class frmHyper
         Else
             frmTrace1.Visible = False
             If frmTiming1.Visible = True Then
-                SetNoTopmostWindow(frmTrace1.Handle.ToInt32())
+                SetNoTopmostWindow(frmTiming1.Handle.ToInt32())
                 frmTiming1.Visible = False
             End If
         End If
@@ -560,6 +560,7 @@ Partial Friend Class frmHyper
 
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -609,6 +610,7 @@ Partial Friend Class frmHyper
 
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -656,6 +658,7 @@ Partial Friend Class frmHyper
 
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -703,6 +706,7 @@ Partial Friend Class frmHyper
 
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -750,6 +754,7 @@ Partial Friend Class frmHyper
 
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -825,6 +830,7 @@ Partial Friend Class frmHyper
         Dim Index As Short = txtGas1.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
             Exit Sub
         End If
 
