@@ -361,6 +361,9 @@ Partial Friend Class frmHyper
 					PrintLine(nFileUsr, sLineDest)
 NextLine: 
 				Loop 
+				Do While Not EOF(nFileTempUsr)
+					PrintLine(nFileUsr, LineInput(nFileTempUsr))
+				Loop
 				FileClose(nFileFac)
 				FileClose(nFileTempUsr)
 				FileClose(nFileUsr)
