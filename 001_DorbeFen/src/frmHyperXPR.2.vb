@@ -212,7 +212,7 @@ Partial Friend Class frmHyperXPR
                 nIndexGeneratore = frmPlasmaHyperXPR1.tabStripHyper.SelectedIndex + 1
                 If cbTipoTorcia(nIndexGeneratore).Text <> "" And cbMateriale(nIndexGeneratore).Text <> "" And cbCorrente(nIndexGeneratore).Text <> "" And cbTipoGas(nIndexGeneratore).Text <> "" And cbSpessore(nIndexGeneratore).Text <> "" And cbCutType(nIndexGeneratore).Text <> "" Then
                     If VerificaSeDatiSonoCambiati_HyperXPR() = True Then
-                        If MsgBox(MsgDatiCambiati, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgAttenzione) = MsgBoxResult.Yes Then
+                        If MsgBox(MsgDatiCambiati, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgAttenzione) = MsgBoxResult.Yes Then
                             Call HyperGestioneTabelleXPR.SalvaProcessoAttuale_HyperXPR()
                         End If
                     End If
@@ -236,7 +236,7 @@ Partial Friend Class frmHyperXPR
             szTipoGas = Trim(Mid(sFullParam, SelSqr + 1))
             SelSqr = InStr(szTipoGas, " Marking")
             If SelSqr > 0 Then
-                szTipoGas = Trim(Mid(szTipoGas, 1, Len(szTipoGas) - (SelSqr + 1)))
+                szTipoGas = Trim(Mid(szTipoGas, 1, SelSqr - 1))
             End If
 
             szCutType = Trim(sSingleParam(5))
@@ -466,7 +466,7 @@ Partial Friend Class frmHyperXPR
         Else
             frmTrace1.Visible = False
             If frmTiming1.Visible = True Then
-                Call SetNoTopmostWindow(frmTrace1.Handle.ToInt32)
+                Call SetNoTopmostWindow(frmTiming1.Handle.ToInt32)
                 frmTiming1.Visible = False
             End If
         End If
