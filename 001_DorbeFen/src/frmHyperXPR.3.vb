@@ -123,8 +123,9 @@ Partial Friend Class frmHyperXPR
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = txtAltezzaTaglio.GetIndex(eventSender)
 		If bPermettiModificaDati = False Then
-			KeyCode = 0
+			txtAltezzaTaglio(Index).ReadOnly = True
 		Else
+			txtAltezzaTaglio(Index).ReadOnly = False
 		End If
 	End Sub
 	
@@ -162,8 +163,9 @@ Partial Friend Class frmHyperXPR
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = txtAltezzaTrasferimento.GetIndex(eventSender)
 		If bPermettiModificaDati = False Then
-			KeyCode = 0
+			txtAltezzaTrasferimento(Index).ReadOnly = True
 		Else
+			txtAltezzaTrasferimento(Index).ReadOnly = False
 		End If
 	End Sub
 	
