@@ -308,7 +308,7 @@ Partial Friend Class frmHyperXPR
 			If VerificaSeDatiSonoCambiati_HyperXPR() Then ' Ci metto tutti i dati che mi interessa vedere se sono cambiati
 				' Deselecting is never cancelled, so the tab always changes. Answering No only
 				' skips the save.
-				If MsgBox(MsgDatiCambiati, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgAttenzione) = MsgBoxResult.Yes Then
+				If MsgBox(MsgDatiCambiati, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgAttenzione) = MsgBoxResult.Yes Then
 					Call SalvaProcessoAttuale_HyperXPR()
 				End If
 			End If
