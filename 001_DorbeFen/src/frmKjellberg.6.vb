@@ -202,7 +202,7 @@ esci:
                     tArrayGeneratori_Kjellberg(IndexGeneratoreAttuale - 1).sMateriale = val1
                     cbMateriale(nIndexGeneratore).SelectedIndex = i
                 Else
-                    tArrayGeneratori_Kjellberg(IndexGeneratoreAttuale - 1).sMateriale = val2
+                    tArrayGeneratori_Kjellberg(IndexGeneratoreAttuale - 1).sMateriale = GetItemString(cbMateriale(nIndexGeneratore), 0)
                     cbMateriale(nIndexGeneratore).SelectedIndex = 0
                 End If
             End If
@@ -343,6 +343,7 @@ esci:
                 Next i
             Else
                 i = 0
+                ValueString = GetItemString(cbCorrente(nIndexGeneratore), i)
             End If
 
             If cbCorrente(nIndexGeneratore).Items.Count > 0 Then
