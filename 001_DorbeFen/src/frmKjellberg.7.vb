@@ -191,6 +191,7 @@ Partial Friend Class frmKjellberg
                         ' Thickness is compared as text against the combo's displayed value, not
                         ' as a number.
                         If .sProcessi(nI).sHeader.sThickness = cbSpessore(nActTabStrip).Text Then
+                            sTipoTaglio = .sProcessi(nI).sHeader.sCommentary
                             cbTipoTaglio(nActTabStrip).Items.Add(sTipoTaglio)
                         End If
                     End If
