@@ -110,7 +110,7 @@ Partial Friend Class frmOssiTaglio
 		StringaMsg = MsgEliminaSpessore
 		' Nothing is removed until the operator confirms. Cancel leaves the files, the arrays and
 		' the combo unchanged.
-		Ret = MsgBox(StringaMsg & vbNewLine & txtProcesso.Text, MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgAttenzione)
+		Ret = MsgBox(StringaMsg & vbNewLine & txtProcesso.Text, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, MsgAttenzione)
 		If (Ret = MsgBoxResult.Cancel) Then Exit Sub
 		
 		'ELIMINAZIONE RECORD DA FILE USR--------------------------------------------------
@@ -238,9 +238,9 @@ Partial Friend Class frmOssiTaglio
             
             
             ' Setting Text raises txtProcesso_TextChanged, which rewrites the Spessore config key
-            ' and reloads the tables while bAggiornamentoInCorso is False. The process list is not
-            ' rebuilt in this routine, so entry 0 comes from the last
-            ' MemorizzaListaProcessi_OssiTaglio call.
+            ' and reloads the tables while bAggiornamentoInCorso is False. The process list is
+            ' rebuilt first, so entry 0 comes from the list without the removed thickness.
+            MemorizzaListaProcessi_OssiTaglio()
             txtProcesso.Text = ListaProcessi_OssiTaglio(0)
             
             If .Visible = True Then
@@ -693,6 +693,7 @@ Partial Friend Class frmOssiTaglio
     
     
     Private Sub txtAccelerazioneInizio_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtAccelerazioneInizio.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -706,6 +707,7 @@ Partial Friend Class frmOssiTaglio
     End Sub
     
     Private Sub txtKerf_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtKerf.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -718,6 +720,7 @@ Partial Friend Class frmOssiTaglio
         End If
     End Sub
     Private Sub txtPerforazioneSpegnimento_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtPerforazioneSpegnimento.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -730,6 +733,7 @@ Partial Friend Class frmOssiTaglio
         End If
     End Sub
     Private Sub txtPressioneGasPilota_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtPressioneGasPilota.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -742,6 +746,7 @@ Partial Friend Class frmOssiTaglio
         End If
     End Sub
     Private Sub txtPressioneGasRiscaldo_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtPressioneGasRiscaldo.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -754,6 +759,7 @@ Partial Friend Class frmOssiTaglio
         End If
     End Sub
     Private Sub txtPressioneMaxOssigeno_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtPressioneMaxOssigeno.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -766,6 +772,7 @@ Partial Friend Class frmOssiTaglio
         End If
     End Sub
     Private Sub txtPressioneMinOssigeno_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtPressioneMinOssigeno.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -778,6 +785,7 @@ Partial Friend Class frmOssiTaglio
         End If
     End Sub
     Private Sub txtPressioneOssigenoPilota_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtPressioneOssigenoPilota.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -790,6 +798,7 @@ Partial Friend Class frmOssiTaglio
         End If
     End Sub
     Private Sub txtPressioneOssigenoRiscaldo_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtPressioneOssigenoRiscaldo.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -940,6 +949,7 @@ Partial Friend Class frmOssiTaglio
     End Sub
     
     Private Sub txtTempoDiPerforazione_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtTempoDiPerforazione.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -955,6 +965,7 @@ Partial Friend Class frmOssiTaglio
     End Sub
     
     Private Sub txtTempoDiRiscaldo_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtTempoDiRiscaldo.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -970,6 +981,7 @@ Partial Friend Class frmOssiTaglio
     End Sub
     
     Private Sub txtTempoPminPmax_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtTempoPminPmax.KeyDown
+        If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
@@ -1000,6 +1012,7 @@ Partial Friend Class frmOssiTaglio
 	End Sub
 	
 	Private Sub txtVelocita_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtVelocita.KeyDown
+		If bPermettiModificaDati = False Then eventArgs.SuppressKeyPress = True
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
