@@ -198,6 +198,7 @@ Friend Class frmSelSpessoreWater
         If Me.Handle.ToInt32 <> 0 Then SetTopmostWindow(Me.Handle.ToInt32)
         ' Activated runs each time the form regains focus, so the list is redrawn and the cancel
         ' values are captured again on every activation.
+        nListIndexSpessore = 0
         Call ShowListaSpessori()
         nSavIndexParamSelezionato = fGridSpessore.RowSel
         sSavParamSelezionato = fGridSpessore.Text
