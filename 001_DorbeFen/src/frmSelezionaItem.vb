@@ -164,6 +164,7 @@ nextX:
 
         If KeyCode <> System.Windows.Forms.Keys.Escape And KeyCode <> System.Windows.Forms.Keys.Space And KeyCode <> System.Windows.Forms.Keys.Return And (Shift <> 4 And (KeyCode <> System.Windows.Forms.Keys.Up And KeyCode <> System.Windows.Forms.Keys.Down)) Then
             KeyCode = 0
+            eventArgs.Handled = True
         End If
     End Sub
     Private Sub frmSelezionaItem_KeyPress(ByVal eventSender As Object, ByVal eventArgs As KeyPressEventArgs) Handles MyBase.KeyPress
