@@ -61,7 +61,7 @@ Friend Class frmSelezionaMateriale
                 End If
                 .Row = .Row + 1
             Next
-            nListIndexMateriali = nList + 8
+            nListIndexMateriali = 0
             .Row = 0
             For nList = 0 To UBound(tListaMateriali_WaterJet.sMaterialFile)
                 ' The current material is matched by name, so with duplicate names the first one
