@@ -51,7 +51,7 @@ Dim lExtStyle As Integer
             .Row = .Row + 1
         Next e
 
-        nListIndexProcessi = nListIndexProcessi + 8
+        nListIndexProcessi = 0
         .Row = 0
         For i = 0 To UBound(ListaProcessi)
             If ListaProcessi(i) = sParamSelezionato Then
