@@ -342,7 +342,7 @@ Partial Friend Class frmThermal
                                                 .txtCrc.ForeColor = System.Drawing.ColorTranslator.FromOle(&H80000012)
                                             End If
                                         End With
-                                        RxPeriodicoType4 = MSComm.Input
+                                        sRxBuffer_Thermal = ""
                                     End If
                                 Else
                                     ' Length and end byte matched but the type marker did not, so
@@ -383,7 +383,7 @@ Partial Friend Class frmThermal
                                                 .txtCrc.ForeColor = System.Drawing.ColorTranslator.FromOle(&H80000012)
                                             End If
                                         End With
-                                        RxPeriodicoType4 = MSComm.Input
+                                        sRxBuffer_Thermal = ""
                                     End If
                                 Else
                                     sRxBuffer_Thermal = ""
@@ -423,7 +423,7 @@ Partial Friend Class frmThermal
                                                 .txtCrc.ForeColor = System.Drawing.ColorTranslator.FromOle(&H80000012)
                                             End If
                                         End With
-                                        RxPeriodicoType4 = MSComm.Input
+                                        sRxBuffer_Thermal = ""
                                     End If
                                 Else
                                     sRxBuffer_Thermal = ""
@@ -432,8 +432,8 @@ Partial Friend Class frmThermal
                         End If
                     End If
                     ' Anything longer than the largest frame (10) matched no pattern and is
-                    ' discarded. An 8-byte buffer that failed its integrity check is dropped this
-                    ' way two bytes later.
+                    ' discarded. A buffer that failed its integrity check is already cleared where
+                    ' the check fails.
                     If Len(sRxBuffer_Thermal) > RX_DATA_SIZE_MARK_6_BYTES Then
                         sRxBuffer_Thermal = ""
                     End If
@@ -556,6 +556,7 @@ Partial Friend Class frmThermal
         Dim Index As Short = txtAltezzaSfondamento.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         Else
         End If
     End Sub
@@ -596,6 +597,7 @@ Partial Friend Class frmThermal
         Dim Index As Short = txtAltezzaTaglio.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         Else
         End If
     End Sub
@@ -635,6 +637,7 @@ Partial Friend Class frmThermal
         Dim Index As Short = txtAltezzaTrasferimento.GetIndex(eventSender)
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         Else
         End If
     End Sub
