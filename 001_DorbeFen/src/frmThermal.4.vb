@@ -74,6 +74,7 @@ Partial Friend Class frmThermal
         With txtCorrenteArco(Index)
             If Not bPermettiModificaDati Then
                 KeyCode = 0
+                eventArgs.SuppressKeyPress = True
             Else
             End If
         End With
@@ -119,6 +120,7 @@ Partial Friend Class frmThermal
         With txtKerf(Index)
             If Not bPermettiModificaDati Then
                 KeyCode = 0
+                eventArgs.SuppressKeyPress = True
             Else
             End If
         End With
@@ -162,6 +164,7 @@ Partial Friend Class frmThermal
         With txtPressionePreflusso(Index)
             If Not bPermettiModificaDati Then
                 KeyCode = 0
+                eventArgs.SuppressKeyPress = True
             Else
             End If
         End With
@@ -222,6 +225,7 @@ Partial Friend Class frmThermal
         With txtPressioneProtezione(Index)
             If Not bPermettiModificaDati Then
                 KeyCode = 0
+                eventArgs.SuppressKeyPress = True
             Else
             End If
         End With
@@ -291,6 +295,7 @@ Partial Friend Class frmThermal
         With txtPressioneTaglio(Index)
             If Not bPermettiModificaDati Then
                 KeyCode = 0
+                eventArgs.SuppressKeyPress = True
             Else
             End If
         End With
@@ -341,6 +346,7 @@ Partial Friend Class frmThermal
         With txtRitardoInserzione(Index)
             If Not bPermettiModificaDati Then
                 KeyCode = 0
+                eventArgs.SuppressKeyPress = True
             Else
             End If
         End With
@@ -388,6 +394,7 @@ Partial Friend Class frmThermal
         With txtRitardoMovimento(Index)
             If Not bPermettiModificaDati Then
                 KeyCode = 0
+                eventArgs.SuppressKeyPress = True
             Else
             End If
         End With
@@ -430,6 +437,7 @@ Partial Friend Class frmThermal
         With txtTempoSfondamento(Index)
             If Not bPermettiModificaDati Then
                 KeyCode = 0
+                eventArgs.SuppressKeyPress = True
             Else
             End If
         End With
@@ -478,6 +486,7 @@ Partial Friend Class frmThermal
         With txtTensioneArco(Index)
             If Not bPermettiModificaDati Then
                 KeyCode = 0
+                eventArgs.SuppressKeyPress = True
             Else
             End If
         End With
@@ -520,6 +529,7 @@ Partial Friend Class frmThermal
         With txtVelocita(Index)
             If Not bPermettiModificaDati Then
                 KeyCode = 0
+                eventArgs.SuppressKeyPress = True
             Else
             End If
         End With
