@@ -52,9 +52,9 @@ Partial Friend Class frmThermal
         '
         Do Until EOF(I)
             q = LineInput(I)
-            ' This is a prefix match, and with Option Compare Text it ignores case. The first line
-            ' that starts with the key wins, and the rest of the file is not read.
-            If Mid(q, 1, Len(szStrErr)) = szStrErr Then
+            ' The first ";" field must equal the key, and with Option Compare Text it ignores case.
+            ' The first line whose first field is the key wins, and the rest of the file is not read.
+            If Split(q, ";")(0) = szStrErr Then
                 ' sErr gets every ";" field of the matched line, and the key itself is at index 0.
                 sErr = Split(q, ";")
                 Found = True
@@ -192,26 +192,28 @@ Partial Friend Class frmThermal
 
         'PRESSIONE PROTEZIONE PLASMA
         'controllo se il gas di protezione (terzo gas) e oxigen, in questo caso uso la pressione gph,altrimeti psi/bar
-        If CDbl(sArrayProcess.sParam10496.sData(2)) = 10 Then
-            szValue1 = CStr(CDbl(sArrayProcess.sParam14848.sData(0)) / 10)
+        If sArrayProcess.sParam10496.sData(2) <> "" AndAlso CDbl(sArrayProcess.sParam10496.sData(2)) = 10 Then
+            szValue1 = sArrayProcess.sParam14848.sData(0)
+            If szValue1 <> "" Then szValue1 = CStr(CDbl(szValue1) / 10)
 
             If Not bInch Then
                 labGasSchermo(Riga).Text = "LPO"
-                txtPressioneProtezione(Riga).Text = AggiornaPunto(GphToLpo(szValue1, 2))
+                txtPressioneProtezione(Riga).Text = If(szValue1 = "", "", AggiornaPunto(GphToLpo(szValue1, 2)))
             Else
                 labGasSchermo(Riga).Text = "GPH"
-                txtPressioneProtezione(Riga).Text = VB6.Format(szValue1, AggiornaPunto("0.00"))
+                txtPressioneProtezione(Riga).Text = If(szValue1 = "", "", VB6.Format(szValue1, AggiornaPunto("0.00")))
             End If
 
         Else
-            szValue1 = CStr(CDbl(sArrayProcess.sParam14784.sData(0)) / 10)
+            szValue1 = sArrayProcess.sParam14784.sData(0)
+            If szValue1 <> "" Then szValue1 = CStr(CDbl(szValue1) / 10)
 
             If Not bInch Then
                 labGasSchermo(Riga).Text = "bar"
-                txtPressioneProtezione(Riga).Text = AggiornaPunto(PsiToBar(szValue1, 2))
+                txtPressioneProtezione(Riga).Text = If(szValue1 = "", "", AggiornaPunto(PsiToBar(szValue1, 2)))
             Else
                 labGasSchermo(Riga).Text = "psi"
-                txtPressioneProtezione(Riga).Text = VB6.Format(szValue1, AggiornaPunto("0.00"))
+                txtPressioneProtezione(Riga).Text = If(szValue1 = "", "", VB6.Format(szValue1, AggiornaPunto("0.00")))
             End If
 
         End If
@@ -293,7 +295,7 @@ Partial Friend Class frmThermal
             cbMateriale(RigaCorrente).SelectedIndex = I
         Else
             ArrayGeneratori_Thermal(IndexGeneratoreAttuale - 1).sMateriale = ""
-            cbMateriale(RigaCorrente).SelectedIndex = 0
+            If cbMateriale(RigaCorrente).Items.Count > 0 Then cbMateriale(RigaCorrente).SelectedIndex = 0
         End If
     End Sub
 
