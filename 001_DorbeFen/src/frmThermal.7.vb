@@ -89,7 +89,7 @@ ProxCorrente_Thermal:
             ' Items.Count, so i < Count means it was found. With no saved process, i is 0 and the
             ' first item is chosen.
             If i < cbCorrente(ComboIndex).Items.Count Then
-                ThermalGestioneTabelle.ArrayGeneratori_Thermal(Generali.IndexGeneratoreAttuale - 1).sCorrente = szCorrente
+                ThermalGestioneTabelle.ArrayGeneratori_Thermal(Generali.IndexGeneratoreAttuale - 1).sCorrente = GetItemString(cbCorrente(ComboIndex), i)
                 cbCorrente(ComboIndex).SelectedIndex = i
             Else
                 'Nuovo Materiale
@@ -193,7 +193,7 @@ ProxTipoTaglio_Thermal:
         If Not frmPlasmaThermal1.Visible Then Exit Sub
 
         'Creo Tab mancanti (Load Image)
-        For i = 1 To tabStripThermal.TabPages.Count
+        For i = tabStripThermal.TabPages.Count To 1 Step -1
             ' The page of each generator with bPresente False is removed from the tab strip.
             If ThermalGestioneTabelle.ArrayGeneratori_Thermal(i - 1).bPresente = False Then
                 tabStripThermal.Controls.Remove(tabStripThermal.TabPages(i - 1))
