@@ -21,6 +21,7 @@ Partial Friend Class frmThermalDiag
 		' Pending window messages run here, so other handlers, including another tab change, can
 		' run before the data loads.
 		Application.DoEvents()
+		If Generali.IndexGeneratoreAttuale <> nIndice Then Exit Sub
 		' The generator array starts at 0, hence nIndice - 1.
 		If ThermalGestioneTabelle.ArrayGeneratori_Thermal(nIndice - 1).bInizializzato = True Then
 			ShowDataTest_Thermal()
