@@ -489,7 +489,7 @@ Partial Friend Class frmWaterJet
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If KeyCode = 13 Then
-			frmWaterSelAbrasivo.ShowDialog()
+			txtAbrasivo_Click(txtAbrasivo, New System.EventArgs())
 		Else
 			KeyCode = 0
 			Exit Sub
@@ -553,6 +553,7 @@ Partial Friend Class frmWaterJet
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If bPermettiModificaDati = False Then
 			KeyCode = 0
+			eventArgs.SuppressKeyPress = True
 			Exit Sub
 		Else
 		End If
@@ -585,6 +586,7 @@ Partial Friend Class frmWaterJet
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If bPermettiModificaDati = False Then
 			KeyCode = 0
+			eventArgs.SuppressKeyPress = True
 			Exit Sub
 		Else
 		End If
@@ -617,6 +619,7 @@ Partial Friend Class frmWaterJet
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If bPermettiModificaDati = False Then
 			KeyCode = 0
+			eventArgs.SuppressKeyPress = True
 			Exit Sub
 		Else
 		End If
@@ -644,7 +647,7 @@ Partial Friend Class frmWaterJet
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
 		If KeyCode = 13 Then
-			frmSelezionaMateriale.ShowDialog()
+			txtMateriale_Click(txtMateriale, New System.EventArgs())
 		Else
 			KeyCode = 0
 		End If
@@ -714,6 +717,7 @@ Partial Friend Class frmWaterJet
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		If bPermettiModificaDati = False Then
 			KeyCode = 0
+			eventArgs.SuppressKeyPress = True
 			Exit Sub
 		Else
 		End If
