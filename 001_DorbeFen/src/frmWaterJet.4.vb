@@ -94,8 +94,7 @@ Partial Friend Class frmWaterJet
 
         If KeyCode = System.Windows.Forms.Keys.Return Then
 
-            ListaProcessi = VB6.CopyArray(ListaProcessi_WaterJet)
-            frmSelezionaProcessi.ShowDialog()
+            txtProcesso_Click(txtProcesso, New System.EventArgs())
 
         Else
             KeyCode = 0
@@ -126,6 +125,7 @@ Partial Friend Class frmWaterJet
 
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         Else
 
         End If
@@ -162,6 +162,7 @@ Partial Friend Class frmWaterJet
 
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         Else
 
         End If
@@ -214,6 +215,7 @@ Partial Friend Class frmWaterJet
 
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         Else
 
         End If
@@ -288,7 +290,7 @@ Partial Friend Class frmWaterJet
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        If KeyCode = System.Windows.Forms.Keys.Return Then
+        If KeyCode = System.Windows.Forms.Keys.Return AndAlso BIT_IN_Chk(4) = 1 Then
             sParamSelezionato = ""
             frmSelSpessoreWater.ShowDialog()
 
@@ -341,12 +343,12 @@ Partial Friend Class frmWaterJet
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        If KeyCode = System.Windows.Forms.Keys.Return Then
+        If KeyCode = System.Windows.Forms.Keys.Return AndAlso BIT_IN_Chk(4) = 1 Then
             frmWaterSelTipo.ShowDialog()
 
             With tTipoInizioTaglio
-                ' Unlike the click handler, this compares only the mode and the standard index.
-                If tArrayDati_WaterJet.USR.Dati(1) <> .nIndexMode Or tArrayDati_WaterJet.USR.Dati(2) <> .tStandard.nIndex Then
+                ' Same comparison as the click handler.
+                If tArrayDati_WaterJet.USR.Dati(1) <> .nIndexMode Or tArrayDati_WaterJet.USR.Dati(2) <> .tStandard.nIndex Or tArrayDati_WaterJet.USR.Dati(3) <> tArrayDati_WaterJet.FAC.Dati(3) Or tArrayDati_WaterJet.USR.Dati(4) <> tArrayDati_WaterJet.FAC.Dati(4) Or tArrayDati_WaterJet.USR.Dati(5) <> tArrayDati_WaterJet.FAC.Dati(5) Or tArrayDati_WaterJet.USR.Dati(6) <> tArrayDati_WaterJet.FAC.Dati(6) Or tArrayDati_WaterJet.USR.Dati(7) <> tArrayDati_WaterJet.FAC.Dati(7) Or tArrayDati_WaterJet.USR.Dati(8) <> tArrayDati_WaterJet.FAC.Dati(8) Then
                     txtTipoInizioTaglio.ForeColor = System.Drawing.ColorTranslator.FromOle(255)
                 Else
                     txtTipoInizioTaglio.ForeColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
@@ -382,6 +384,7 @@ Partial Friend Class frmWaterJet
 
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         Else
 
         End If
@@ -400,6 +403,7 @@ Partial Friend Class frmWaterJet
 
         If bPermettiModificaDati = False Then
             KeyCode = 0
+            eventArgs.SuppressKeyPress = True
         Else
 
         End If
