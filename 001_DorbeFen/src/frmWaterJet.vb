@@ -120,14 +120,14 @@ Partial Friend Class frmWaterJet
     ' SETTO MATERIALE
     ' Cerco questo materiale nell'elenco dei materiale e poi setto l'indice avuto
     With tListaMateriali_WaterJet
-      ' With no match the loop ends at UBound + 1, one past the last entry, and that value is
-      ' stored as the index.
+      ' With no match the loop ends at UBound + 1, one past the last entry, and the stored
+      ' index is then left as it was.
       For ii = 0 To UBound(.sMaterialName)
         If Me.txtMateriale.Text = .sMaterialName(ii) Then
           Exit For
         End If
       Next ii
-      WaterGenerali.tListaMateriali_WaterJet.nIndexMat = ii
+      If ii <= UBound(.sMaterialName) Then WaterGenerali.tListaMateriali_WaterJet.nIndexMat = ii
     End With
 
     ' -----------------
