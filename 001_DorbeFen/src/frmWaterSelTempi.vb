@@ -15,8 +15,8 @@ Friend Class frmWaterSelTempi
         With tArrayDati_WaterJet
             ' Fields 0 and 1 map to Dati(7) and Dati(8). The same +7 offset is used at load and in
             ' TextChanged, so keep all three in step.
-            .USR.Dati(7) = CDec(txtValueTempi(0).Text)
-            .USR.Dati(8) = CDec(txtValueTempi(1).Text)
+            If IsNumeric(txtValueTempi(0).Text) Then .USR.Dati(7) = CDec(txtValueTempi(0).Text) Else .USR.Dati(7) = 0
+            If IsNumeric(txtValueTempi(1).Text) Then .USR.Dati(8) = CDec(txtValueTempi(1).Text) Else .USR.Dati(8) = 0
         End With
         Me.Close()
     End Sub
@@ -89,7 +89,7 @@ Friend Class frmWaterSelTempi
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Index As Short = txtValueTempi.GetIndex(eventSender)
-        If Not bPermettiModificaDati Then KeyCode = 0 : Exit Sub
+        If Not bPermettiModificaDati Then KeyCode = 0 : eventArgs.SuppressKeyPress = True : Exit Sub
     End Sub
     Private Sub txtValueTempi_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtValueTempi.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
