@@ -19,6 +19,8 @@ Friend Class frmWaterSelValori
         ' The current quality picks the text box, so it must be 1 to 5, the indices the designer
         ' gives txtValue.
         i = CShort(tQualitaTaglio.nIndex)
+        ' Enter applies without leaving the box, so Leave has not yet turned an emptied box into "0".
+        If Not IsNumeric(Me.txtValue(i).Text) Then Me.txtValue(i).Text = "0"
 
         ' The parameter index is a base per value kind plus the quality minus one. The bases are 5
         ' apart, one slot per quality Q1 to Q5. For example, kind 1 with quality 3 gives 20 + 2 =
@@ -173,6 +175,7 @@ Friend Class frmWaterSelValori
 		
 		If bPermettiModificaDati = False Then
 			KeyCode = 0
+			eventArgs.SuppressKeyPress = True
 			Exit Sub
 		End If
 		
