@@ -6,6 +6,7 @@ Option Compare Text
 ''' name is not already in use.
 ''' </summary>
 Public Class frmWizardInputNuovoMateriale_WaterJet
+    Private bCampiCaricati As Boolean = False
     '-------------------------------------------------------------------------------
     Private Sub butApplica_Click(sender As Object, e As EventArgs) Handles butApplica.Click
         '
@@ -87,18 +88,22 @@ Public Class frmWizardInputNuovoMateriale_WaterJet
         ' set del focus su iniziali
         txtITA.Focus()
         '
+        If Not bCampiCaricati Then
         txtITA.Text = WizArrayNewMaterialName(0)
         ' Activated also fires whenever the form regains focus, for example after the message box
-        ' closes. Each time, the fields are reloaded from the array and typed text is replaced.
+        ' closes. The fields are loaded from the array only once after Load, so typed text is kept.
         txtENG.Text = WizArrayNewMaterialName(1)
         txtFRA.Text = WizArrayNewMaterialName(2)
         txtSPA.Text = WizArrayNewMaterialName(3)
         txtDEU.Text = WizArrayNewMaterialName(4)
         txtCST.Text = WizArrayNewMaterialName(5)
+            bCampiCaricati = True
+        End If
     End Sub
     '-------------------------------------------------------------------------------
     Private Sub frmWizardInputNuovoMateriale_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '
+        bCampiCaricati = False
         WizArrayNewMaterialName(0) = ""
         ' Clearing the array here makes Activated show empty fields instead of the designer's
         ' sample names.
