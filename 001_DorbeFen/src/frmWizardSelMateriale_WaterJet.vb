@@ -196,10 +196,10 @@ Public Class frmWizardSelMateriale_WaterJet
 
                         szFile = Mid(sMatPath, Index + 1)
                         sTarget = sRecoveryFolder & "\" & szFile
-                        ' Read-only is cleared so the move can go through. MoveFile does not
-                        ' overwrite, so it throws if RECOVERY already holds a file with this name.
+                        ' Read-only is cleared so the move can go through. A file with this name
+                        ' already in RECOVERY is replaced.
                         SetAttr(sMatPath, FileAttribute.Normal)
-                        My.Computer.FileSystem.MoveFile(sMatPath, sTarget)
+                        My.Computer.FileSystem.MoveFile(sMatPath, sTarget, True)
 
                         'NEW
                         Index = InStrRev(szFile, ".USR")
@@ -208,7 +208,7 @@ Public Class frmWizardSelMateriale_WaterJet
                         ' A FAC file is optional and is moved only when present.
                         If Dir(sPathFAC, FileAttribute.Normal) <> "" Then
                             SetAttr(sPathFAC, FileAttribute.Normal)
-                            My.Computer.FileSystem.MoveFile(sPathFAC, sPathFileFAC_SPOS)
+                            My.Computer.FileSystem.MoveFile(sPathFAC, sPathFileFAC_SPOS, True)
                         End If
 
                         Dim sLangID As String
@@ -231,7 +231,7 @@ Public Class frmWizardSelMateriale_WaterJet
                                 ' The record key is built from the entry at the selected index,
                                 ' which was restored after the dialog so that it still points at
                                 ' the material being deleted.
-                                Call EliminaRecordMateriale_WaterJet(sMatPath, "MAT_" & tListaMateriali_WaterJet.nMaterialID(lbMateriali.SelectedIndex))
+                                Call EliminaRecordMateriale_WaterJet(sMatPath, "MAT_" & VB6.Format(tListaMateriali_WaterJet.nMaterialID(lbMateriali.SelectedIndex), "00"))
                             Next j
                         End With
 
@@ -325,7 +325,7 @@ Public Class frmWizardSelMateriale_WaterJet
             'Home\DorbefenJet\DbWaterJet\DB materiale.USR
 
             'Full Path of File
-            szPathFileUsrTmp = My.Application.Info.DirectoryPath & "\DbWaterJet\" & "DB " & sSelectedMaterialName & ".USR"
+            szPathFileUsrTmp = tListaMateriali_WaterJet.sMaterialFile(lbMateriali.SelectedIndex)
 
             ' Despite its name this is the new material's USR path. For example, copying INOX as
             ' INOX2 reads "DB INOX.USR" and writes "DB INOX2.USR".
@@ -338,9 +338,9 @@ Public Class frmWizardSelMateriale_WaterJet
                 ReDim Preserve .nMaterialID(i + 1)
                 ReDim Preserve .sMaterialName(i + 1)
                 ReDim Preserve .sMaterialFile(i + 1)
-                .nMaterialID(IndexMat) = IndexMat
-                .sMaterialName(IndexMat) = szNewMaterialName_LANG
-                .sMaterialFile(IndexMat) = szPathFileFacTmp
+                .nMaterialID(i + 1) = IndexMat
+                .sMaterialName(i + 1) = szNewMaterialName_LANG
+                .sMaterialFile(i + 1) = szPathFileFacTmp
 
                 'Aggiorno l'Id per materiale selezionato
                 'Nella pagina avanti e' lo stesso sia per Mat che per Spess
@@ -540,14 +540,14 @@ Public Class frmWizardSelMateriale_WaterJet
 
                 .sMatID = "MAT_" & VB6.Format(nID, "00")
 
+                'NEW 23.07.2010
+                Call MemorizzaProcessiSpessoriDatiPerMateriale_WaterJet(szPathFileUSR_WaterJet)
+
                 ' The material must list at least one thickness.
                 sSpessNameSelWiz = .sSpessoriName(0)
                 .sSpessoreAttuale = sSpessNameSelWiz
 
                 .nIndexSpessoreAttuale = CInt(.sSpessoriIndex(0))
-
-                'NEW 23.07.2010
-                Call MemorizzaProcessiSpessoriDatiPerMateriale_WaterJet(szPathFileUSR_WaterJet)
 
             Else
 
@@ -914,10 +914,12 @@ Trovato:
         ' The selected item is drawn in bold on white. Every item then gets a black border.
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
 
-            e.Graphics.FillRectangle(New SolidBrush(Color.White), e.Bounds)
+            e.Graphics.FillRectangle(Brushes.White, e.Bounds)
 
             ' Now Draw the text
-            e.Graphics.DrawString(stExisting, New Font(e.Font, FontStyle.Bold), New SolidBrush(Color.Black), e.Bounds)
+            Using boldFont As New Font(e.Font, FontStyle.Bold)
+                e.Graphics.DrawString(stExisting, boldFont, Brushes.Black, e.Bounds)
+            End Using
 
         Else
 
@@ -932,6 +934,7 @@ Trovato:
         Dim BlackPen As Pen = New Pen(Color.Black)
 
         e.Graphics.DrawRectangle(BlackPen, e.Bounds)
+        BlackPen.Dispose()
 
 
     End Sub
