@@ -85,6 +85,7 @@ Friend Class frmConvertCSV
         ' Output mode creates the file, or empties it if it already exists.
         FileOpen(NumeroPhigen, sFileDstCSV, OpenMode.Output, OpenAccess.Write)
 
+        Try
         Do While Not EOF(numeroFileLocale)
             sRec = LineInput(numeroFileLocale)
             If SeparatoreCSV = "" Then
@@ -217,9 +218,10 @@ Friend Class frmConvertCSV
 
             PrintLine(NumeroPhigen, sRec)
         Loop
-
+        Finally
         FileClose(numeroFileLocale)
         FileClose(NumeroPhigen)
+        End Try
 
         Application.DoEvents()
 
