@@ -269,6 +269,7 @@ Friend Class frmConvertCSV
 
         ret = True
 
+        Try
         Do While Not EOF(AR)
             sLineo = LineInput(AR)
             sTemp = Split(sLineo, SeparatoreCSV, , CompareMethod.Text)
@@ -340,6 +341,11 @@ Friend Class frmConvertCSV
             End If
         Loop
         bRet = True
+        Catch
+            FileClose(AR)
+            FileClose(AW)
+            Throw
+        End Try
 
 Vattene:
         FileClose(AR)
