@@ -144,6 +144,52 @@ Public Class WaterJetTests
     End Sub
 
     <Fact>
+    Public Sub InvioApplicaIValori()
+        Scegli("Steel", "10")
+        Dim t As Task = Nothing
+        Dim dv = Apre(Of frmWaterSelValori)(frmWaterJet1.txtVelocitaTaglio, t)
+        ' Enter presses the form's accept button, with the focus still in the box.
+        Esegui(Sub()
+                   dv.txtValue(tQualitaTaglio.nIndex).Text = "118,5"
+                   dv.AcceptButton.PerformClick()
+               End Sub)
+        Assert.True(t.Wait(Attesa))
+        Assert.Equal("118,5", Leggi(Function() frmWaterJet1.txtVelocitaTaglio.Text))
+    End Sub
+
+    <Fact>
+    Public Sub TempoSvuotatoEInvio()
+        Scegli("Steel", "20")
+        Dim t As Task = Nothing
+        Dim dt = Apre(Of frmWaterSelTipo)(frmWaterJet1.txtTipoInizioTaglio, t)
+        Clicca(dt.labTipoParam(2))
+        Esegui(Sub() dt.butApplica.PerformClick())
+        Assert.True(t.Wait(Attesa))
+        Dim dp = Task.Run(Sub() Esegui(Sub() frmWaterJet1.butParameter.PerformClick()))
+        Dim ds = Dialogo(Of frmWaterSelTempi)()
+        Esegui(Sub()
+                   ds.txtValueTempi(0).Text = ""
+                   ds.AcceptButton.PerformClick()
+               End Sub)
+        Assert.True(dp.Wait(Attesa))
+        Premi(frmWaterJet1, Keys.F2)
+        Assert.Equal("0", Campo("Db Steel.USR", "Spessore_20", 7))
+    End Sub
+
+    <Fact>
+    Public Sub InvioSenzaLivello3NonApreIlMateriale()
+        ScriviWordPlc(100, BIT And Not 4)
+        Assert.True(Aspetta(Function() BIT_IN_Chk(4) = 0))
+        Dim t = Task.Run(Sub() Premi(frmWaterJet1.txtMateriale, Keys.Return))
+        Dim bAperto = Aspetta(Function() Application.OpenForms.OfType(Of frmSelezionaMateriale).Any(Function(f) f.Visible), 2000)
+        If bAperto Then Esegui(Sub() Application.OpenForms.OfType(Of frmSelezionaMateriale).First(Function(f) f.Visible).butAnnulla.PerformClick())
+        Assert.True(t.Wait(Attesa))
+        ScriviWordPlc(100, BIT)
+        Assert.True(Aspetta(Function() BIT_IN_Chk(4) = 1))
+        Assert.False(bAperto)
+    End Sub
+
+    <Fact>
     Public Sub ModificaSalvaERipristina()
         Scegli("Aluminium", "10")
         Esegui(Sub() frmWaterJet1.txtPressioneDiTaglio.Text = "3650")
