@@ -204,6 +204,7 @@ Partial Class frmConvertCSV
 
         'creo il nuovo record e lo accodo al file in output
         Dim riga As String
+        Try
         Do While Not EOF(tlnSrc)
 
             riga = LineInput(tlnSrc)
@@ -285,6 +286,11 @@ Partial Class frmConvertCSV
 
         ' Reached only when every line was converted.
         ritorno = True
+        Catch
+            FileClose(tlnSrc)
+            FileClose(tlnDst)
+            Throw
+        End Try
 
 ChiudiFile:
         'chiudo file appena letto
@@ -321,6 +327,7 @@ ChiudiFile:
         'leggo i numeri di marcatura dal file TMP
         Dim riga As String
 
+        Try
         Do While Not EOF(tlnSrc)
             riga = LineInput(tlnSrc)
 
@@ -350,12 +357,13 @@ ChiudiFile:
                 Application.DoEvents()
             End If
         Loop
-
+        Finally
         'chiudo file appena letto
         FileClose(tlnSrc)
 
         'chiudo file di output
         FileClose(tlnDst)
+        End Try
 
         SetAttr(sFileSrcTMP, vbNormal)
         Kill(sFileSrcTMP)
