@@ -54,4 +54,18 @@ Public Class SelezionaProcessiTests
         Assert.Equal(sPrima, Leggi(Function() frmPlasmaHyper1.txtFunzioneH.Text))
     End Sub
 
+    <Fact>
+    Public Sub RiattivataMostraAncoraIlProcessoDellaConsole()
+        Dim t As Task = Nothing
+        Dim sPrima As String = Leggi(Function() frmPlasmaHyper1.txtFunzioneH.Text)
+        Dim f As frmSelezionaProcessi = Apri(t)
+        ' The user switches to another window and back: Activated fills the grid again.
+        Esegui(Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty}))
+        Dim sDopo As String = Leggi(Function() f.fGridProcesso.Text)
+        Esegui(Sub() f.butSeleziona.PerformClick())
+        Assert.True(t.Wait(Attesa))
+        Assert.Equal(sPrima, sDopo)
+        Assert.Equal(sPrima, Leggi(Function() frmPlasmaHyper1.txtFunzioneH.Text))
+    End Sub
+
 End Class
