@@ -11,10 +11,12 @@ Imports System.Reflection
 ''' </summary>
 Public Module Convertitore
 
-    ''' <summary>Converts the sample CSV of build/sParte and returns the .FAC lines and the count shown.</summary>
-    Public Function Converti(ByVal sParte As String, ByVal sNome As String, Optional ByRef sProcessi As String = "") As String()
+    ''' <summary>Converts the sample CSV of build/sParte, with line sRiga added at its end if given,
+    ''' and returns the .FAC lines and the count shown.</summary>
+    Public Function Converti(ByVal sParte As String, ByVal sNome As String, Optional ByRef sProcessi As String = "", Optional ByVal sRiga As String = Nothing) As String()
         Dim sExe As String = Path.Combine(Cartella, "..", "..", "..", sParte, "ConvertiCSV.exe")
         File.Copy(Path.Combine(Path.GetDirectoryName(sExe), sNome & ".CSV"), Path.Combine(Cartella, sNome & ".CSV"), True)
+        If sRiga IsNot Nothing Then File.AppendAllText(Path.Combine(Cartella, sNome & ".CSV"), sRiga & vbLf)
         ' An old .FAC would make the converter ask before overwriting it.
         File.Delete(Path.Combine(Cartella, sNome & ".FAC"))
         Dim f As Form = Activator.CreateInstance(Assembly.LoadFrom(sExe).GetType("ConvertiCSV.frmConvertCSV"))
@@ -50,6 +52,13 @@ Public Class ConvertiCSV002Tests
         Assert.Equal(Tabella("DbThermaDyne", "CUTCHART"), aFac)
     End Sub
 
+    <Fact>
+    Public Sub RigaCortaChiudeIFile()
+        ' A C row with too few fields stops the conversion; its files are closed, so the next run works.
+        Assert.ThrowsAny(Of Exception)(Function() Converti("002_ConvertiCSV", "CUTCHART", , "C,10"))
+        Assert.Equal(Tabella("DbThermaDyne", "CUTCHART"), Converti("002_ConvertiCSV", "CUTCHART"))
+    End Sub
+
 End Class
 
 <Trait("Programma", "V3")>
@@ -67,6 +76,13 @@ Public Class ConvertiCSV003Tests
         Assert.Equal(Tabella("DbKjellberg", "KJ_CUTCHART"), aFac)
     End Sub
 
+    <Fact>
+    Public Sub RigaCortaChiudeIFile()
+        ' A process row with too few fields stops the conversion; its files are closed, so the next run works.
+        Assert.ThrowsAny(Of Exception)(Function() Converti("003_ConvertiCSV", "KJ_CUTCHART", , "7,1.0037 St37"))
+        Assert.Equal(Tabella("DbKjellberg", "KJ_CUTCHART"), Converti("003_ConvertiCSV", "KJ_CUTCHART"))
+    End Sub
+
 End Class
 
 <Trait("Programma", "V4")>
@@ -82,6 +98,13 @@ Public Class ConvertiCSV004Tests
         Assert.All(aFac, Sub(s) Assert.EndsWith(",0.3,0.5", s))
         Assert.Equal("2.3", aFac(1).Split(","c)(29))
         Assert.Equal(Tabella("DbHyperThermXPR", "XPR_CUTCHART"), aFac)
+    End Sub
+
+    <Fact>
+    Public Sub RigaVuotaChiudeIFile()
+        ' A blank last line stops the conversion; its files are closed, so the next run works.
+        Assert.ThrowsAny(Of Exception)(Function() Converti("004_ConvertiCSV", "XPR_CUTCHART", , ""))
+        Assert.Equal(Tabella("DbHyperThermXPR", "XPR_CUTCHART"), Converti("004_ConvertiCSV", "XPR_CUTCHART"))
     End Sub
 
 End Class
