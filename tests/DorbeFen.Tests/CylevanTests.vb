@@ -307,4 +307,57 @@ Public Class CylevanTests
         Riconosci(1004)
     End Sub
 
+    <Fact>
+    Public Sub ConfigurazioneSenzaTipoTorcia()
+        ' Cylevan.ini without the torch type: the torch reads as 0, "undefined", and is sent as 0.
+        Dim sPrima = Leggi(Function() File.ReadAllText(sIni))
+        Try
+            Esegui(Sub()
+                       File.WriteAllText(sIni, Text.RegularExpressions.Regex.Replace(sPrima, "TipoTorcia=.*\n", ""))
+                       LeggiFileConfig_Cylevan()
+                   End Sub)
+            Assert.Equal({"0", "undefined"}, Leggi(Function() {tArrayGeneratori_Cylevan(0).nTipoTorcia, tArrayGeneratori_Cylevan(0).sTipoTorcia}))
+            ' CAN data: console 1, torch 0.
+            Scegli("H11001")
+            Esegui(Sub() Generali.PlcArea.UFloatWrite(440, New Double(18) {}, 19))
+            InviaDalBottone()
+            Assert.Equal({1, 0}, LeggiFloatPlc(440, 2))
+        Finally
+            Esegui(Sub()
+                       File.WriteAllText(sIni, sPrima)
+                       LeggiFileConfig_Cylevan()
+                   End Sub)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SalvataggioDellUltimoProcessoSenzaMarcatura()
+        ' A user table whose last cut line has no mark line after it: that process shows and saves.
+        Dim sPrima = Leggi(Function() File.ReadAllText(sUsr))
+        ' The reload keeps the mark table's array at the count it finds, so the full one is put back after.
+        Dim tMark = Leggi(Function() tDbCylevanMARK.USR)
+        Try
+            Esegui(Sub()
+                       File.WriteAllText(sUsr, sPrima.Substring(0, sPrima.TrimEnd().LastIndexOf(vbLf) + 1))
+                       LeggiFileFacUsr_Cylevan(tDbCylevanFULL.USR, False)
+                       LoadDbProcessiFacUsr_MARK_Cylevan(False)
+                   End Sub)
+            Scegli("H12001")
+            Pronto(frmPlasmaCylevan1.butSalva)
+            Esegui(Sub()
+                       frmPlasmaCylevan1.txtVelocita(1).Text = "1950"
+                       frmPlasmaCylevan1.butSalva.PerformClick()
+                   End Sub)
+            Assert.Equal("1950", Riga("12001")(42))
+            Assert.Equal(1, Leggi(Function() File.ReadAllLines(sUsr)).Count(Function(l) l.StartsWith("12001,")))
+        Finally
+            Esegui(Sub()
+                       File.WriteAllText(sUsr, sPrima)
+                       tDbCylevanMARK.USR = tMark
+                       LeggiFileFacUsr_Cylevan(tDbCylevanFULL.USR, False)
+                       LoadDbProcessiFacUsr_MARK_Cylevan(False)
+                   End Sub)
+        End Try
+    End Sub
+
 End Class
