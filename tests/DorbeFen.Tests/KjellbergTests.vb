@@ -222,6 +222,30 @@ Public Class KjellbergTests
     End Sub
 
     <Fact>
+    Public Sub PortaComeNumeroRilettaAlReset()
+        If Leggi(Function() nStatoSeriale_Kjellberg) <> 12 Then Invia()
+        ' The port stored as a plain number; [RESET] while the link reports bad port parameters
+        ' (-2) reads the settings again.
+        Dim sIni = Path.Combine(Cartella, "Configuration", "Kjellberg.ini")
+        Generali.WritePrivateProfileString("Comunicazioni", "Porta", "1", sIni)
+        ScriviWordPlc(100, BIT Or 4096)
+        ScriviR(1012, -2)
+        ScriviR(1206, 5)
+        Assert.True(Aspetta(Function() frmPlasmaKjellberg1.stbPlasmaKjellberg_Panel1.Text = "Parameters error on serial port COM1"))
+        ScriviR(1206, 0)
+        ScriviWordPlc(100, BIT)
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 4096) = 0))
+        Generali.WritePrivateProfileString("Comunicazioni", "Porta", "COM1", sIni)
+        ' The link back: [RESET] while it reports "interrupted" opens the port again.
+        ScriviR(1012, -1)
+        ScriviWordPlc(100, BIT Or 4096)
+        Assert.True(Aspetta(Function() LeggiWordPlc(125) = 0 And (LeggiR(1005) = 1010 Or LeggiR(1005) = 1012)))
+        ScriviR(1012, 1)
+        ScriviWordPlc(100, BIT)
+        Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 4096) = 0))
+    End Sub
+
+    <Fact>
     Public Sub PollingEErrori()
         If Leggi(Function() nStatoSeriale_Kjellberg) <> 12 Then Invia()
         ScriviR(1005, 0)
