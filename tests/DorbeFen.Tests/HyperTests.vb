@@ -151,9 +151,9 @@ Public Class HyperTests
         Assert.True(Digita(t, "4"c))
         Esegui(Sub() t.Text = "4")
         Assert.Equal(255, Leggi(Function() ColorTranslator.ToOle(t.ForeColor)))
-        ' Esc puts the factory value back.
+        ' Esc puts the value of the user table back.
         Digita(t, ChrW(27))
-        Assert.Equal(Record("MildSteel-HPR130.fac", "H21101")(0), Leggi(Function() t.Text))
+        Assert.Equal(Record("MildSteel-HPR130.usr", "H11101")(0), Leggi(Function() t.Text))
         Assert.NotEqual(255, Leggi(Function() ColorTranslator.ToOle(t.ForeColor)))
         ' Without PLC bit 4 no value can be typed.
         ScriviWordPlc(100, Abilitazioni And Not 4)
