@@ -15,8 +15,17 @@ Public Class HyperTests
     Friend Const Abilitazioni As Integer = 1 Or 2 Or 4 Or 8 Or 32 Or 128
     ' The screen as the start left it: process, the five combos and the 17 values of generator 1.
     Private Shared sAvvio() As String
+    ''' <summary>A thickness the user added at the end of a user table that the start found.</summary>
+    Private Const sAggiunta As String = "Spessore_8=H11299,500,2.7,0.6,0.5,0.3,3.1,5.0,7.0,154,130,78,25,73,65,35,25,50,220637,220638,220754,220439,220436,220435,220340"
 
     Public Sub New()
+        ' A user table older than its factory one: its last line lacks the consumables, and the user added a line.
+        PrimaDellAvvio = Sub()
+                             Dim r As List(Of String) = File.ReadAllLines(Path.Combine(Cartella, "DbHyperTherm", "Stainless-HPR130.fac")).Select(Function(l) l.Replace("=H2", "=H1").Replace("=Factory", "=User")).ToList()
+                             r(r.Count - 1) = String.Join(",", Split(r(r.Count - 1), ",").Take(18))
+                             r.Add(sAggiunta)
+                             File.WriteAllLines(Path.Combine(Cartella, "DbHyperTherm", "Stainless-HPR130.usr"), r)
+                         End Sub
         Programma.Avvia("HyperTherm")
         If sAvvio Is Nothing Then sAvvio = Leggi(Function() Schermo())
     End Sub
@@ -115,6 +124,13 @@ Public Class HyperTests
     End Sub
 
     <Fact>
+    Public Sub AvvioCompletaLaTabellaUtenteESerbaLeSueRighe()
+        Dim r() As String = File.ReadAllLines(Path.Combine(Cartella, "DbHyperTherm", "Stainless-HPR130.usr"))
+        Assert.Equal(sAggiunta, r.Last())
+        Assert.Equal(Record("Stainless-HPR130.fac", "H21208").Skip(17), Record("Stainless-HPR130.usr", "H11208").Skip(17))
+    End Sub
+
+    <Fact>
     Public Sub CombiMostranoIValoriDelProcesso()
         Mostra()
         Scegli("HPR130", "Stainless", "80", "N2/N2", "10")
@@ -159,6 +175,18 @@ Public Class HyperTests
         ScriviWordPlc(100, Abilitazioni And Not 4)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 4) = 0))
         Assert.False(Digita(t, "4"c))
+    End Sub
+
+    <Fact>
+    Public Sub EscRipristinaIlValoreSalvato()
+        Mostra()
+        Scegli("HPR130", "MildSteel", "80", "O2/Air", "12")
+        Dim t As TextBox = frmPlasmaHyper1.txtVelocita(1)
+        Esegui(Sub() t.Text = "300")
+        Premi(frmPlasmaHyper1, Keys.F2)
+        Esegui(Sub() t.Text = "4")
+        Digita(t, ChrW(27))
+        Assert.Equal("300", Leggi(Function() t.Text))
     End Sub
 
     <Fact>
