@@ -94,6 +94,13 @@ Public Class ThermalTests
         Return e.Handled
     End Function
 
+    ' The Delete key in a box; True when the box refuses it.
+    Private Shared Function Cancella(ByVal t As TextBox) As Boolean
+        Dim e As New KeyEventArgs(Keys.Delete)
+        Esegui(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {e}))
+        Return e.SuppressKeyPress
+    End Function
+
     <Fact>
     Public Sub AvvioCaricaLaTabellaEIlPlcMostraLoSchermo()
         Assert.True(Aspetta(Function() frmPlasmaThermal1.Visible))
@@ -162,6 +169,19 @@ Public Class ThermalTests
         Assert.True(Aspetta(Function() Digita(t, "7"c)))
         ScriviWordPlc(100, ABILITAZIONI)
         Assert.True(Aspetta(Function() Not Digita(t, "7"c)))
+    End Sub
+
+    <Fact>
+    Public Sub CancellaSenzaIlPermessoDelPlc()
+        Pronto(frmPlasmaThermal1.txtCorrenteArco(1))
+        ScriviWordPlc(100, ABILITAZIONI And Not 4)
+        Assert.True(Aspetta(Function() Not bPermettiModificaDati))
+        Dim bCorrente As Boolean = Cancella(Leggi(Function() frmPlasmaThermal1.txtCorrenteArco(1)))
+        Dim bAltezza As Boolean = Cancella(Leggi(Function() frmPlasmaThermal1.txtAltezzaTaglio(1)))
+        ScriviWordPlc(100, ABILITAZIONI)
+        Assert.True(Aspetta(Function() bPermettiModificaDati))
+        Assert.True(bCorrente)
+        Assert.True(bAltezza)
     End Sub
 
     <Fact>
@@ -283,6 +303,16 @@ Public Class ThermalGuastoTests
         Dim m As Func(Of Form) = Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Text = "WARNING PLASMA 1")
         Assert.True(Aspetta(Function() m() IsNot Nothing))
         Esegui(Sub() m().Close())
+    End Sub
+
+    <Fact>
+    Public Sub GuastoConUnCodicePiuLungoPrimaNelFile()
+        ' CCM-1-12 starts with the digits of CCM-1-1 and comes first; the line of CCM-1-1 is shown.
+        Dim sFile As String = Path.Combine(Cartella, "LANGUAGES", "01.ENG", "FaultCodesCSV.ENG")
+        File.WriteAllText(sFile, "CCM-1-12;Coolant temperature high;The coolant is too hot;Let it cool" & vbLf & File.ReadAllText(sFile))
+        If Not Leggi(Function() frmPlasmaThermal1.butFaultInfo.Visible) Then InviaConBottone()
+        Esegui(Sub() frmPlasmaThermal1.stbPlasmaThermal.Items(0).Text = "") ' shown anew on the next pass
+        Assert.True(Aspetta(Function() frmPlasmaThermal1.stbPlasmaThermal.Items(0).Text = "(PLASMA 1) CCM-1-1 Gas pressure low "))
     End Sub
 
 End Class
