@@ -352,7 +352,7 @@ Friend Class frmHyperDiagXPR
         Else
             frmTrace1.Visible = False
             If frmTiming1.Visible = True Then
-                SetNoTopmostWindow(frmTrace1.Handle.ToInt32)
+                SetNoTopmostWindow(frmTiming1.Handle.ToInt32)
                 frmTiming1.Visible = False
             End If
         End If

@@ -105,7 +105,7 @@ Partial Friend Class frmKjellberg
             frmTrace1.Visible = False
 
             If frmTiming1.Visible Then
-                SetNoTopmostWindow(frmTrace1.Handle.ToInt32)
+                SetNoTopmostWindow(frmTiming1.Handle.ToInt32)
                 frmTiming1.Visible = False
             End If
         End If

@@ -683,7 +683,7 @@ Partial Friend Class frmOssiTaglio
         Else
             frmTrace1.Visible = False
             If frmTiming1.Visible = True Then
-                Call SetNoTopmostWindow(frmTrace1.Handle.ToInt32())
+                Call SetNoTopmostWindow(frmTiming1.Handle.ToInt32())
                 frmTiming1.Visible = False
             End If
         End If

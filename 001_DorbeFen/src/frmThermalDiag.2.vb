@@ -538,7 +538,7 @@ Partial Friend Class frmThermalDiag
             frmTrace1.Visible = False
 
             If frmTiming1.Visible Then
-                Call SetNoTopmostWindow(frmTrace1.Handle.ToInt32)
+                Call SetNoTopmostWindow(frmTiming1.Handle.ToInt32)
                 frmTiming1.Visible = False
             End If
         End If
