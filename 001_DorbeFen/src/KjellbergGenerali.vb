@@ -672,9 +672,9 @@ Module KjellbergGenerali
 
 			frmTrace1.ShowTrace("tComando.iStatus: " & .tComando(.pToDo).iStatus)
 
-			' A queue with pFree equal to pToDo is not processed here, even when commands are
-			' present.
-			If .nComandiPresenti > 0 And .pFree <> .pToDo Then '---------------------DEVO OCCUPARMI DI QUALCHE COMANDO
+			' A non-zero count means there is work to do. pFree equals pToDo both when the queue
+			' is empty and when it is full, so the count decides.
+			If .nComandiPresenti > 0 Then '---------------------DEVO OCCUPARMI DI QUALCHE COMANDO
 
 				If bComPortInizializzata = False Then
 					GestisciComandi_Kjellberg = False
