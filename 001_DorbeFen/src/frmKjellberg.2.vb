@@ -132,7 +132,7 @@ Partial Friend Class frmKjellberg
 	End Sub
 	
 	Private Sub butFactory_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles butFactory.Click
-		If MsgBox(MsgRipristinaDatiFactory, MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, MsgAttenzione) = MsgBoxResult.Yes Then
+		If MsgBox(MsgRipristinaDatiFactory, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgAttenzione) = MsgBoxResult.Yes Then
 			RipristinaDatiFactory_Kjellberg()
 		End If
 		
