@@ -119,7 +119,7 @@ Partial Class frmWaterSelAbrasivo
         '
         'frmWaterSelAbrasivo
         '
-        Me.AcceptButton = Me.butAnnulla
+        Me.AcceptButton = Me.butApplica
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.GrayText
