@@ -118,6 +118,7 @@ Friend Class frmWaterSelForatura
 		Dim Index As Short = Me.txtValueForatura.GetIndex(eventSender)
 		If bPermettiModificaDati = False Then
 			KeyCode = 0
+			eventArgs.SuppressKeyPress = True
 			Exit Sub
         End If
 	End Sub
