@@ -630,10 +630,12 @@ Public Class frmWizardSelSpessore_WaterJet
             ' background. A black frame is drawn round every row.
             If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then ' If selected...
                 ' Set the new white background
-                e.Graphics.FillRectangle(New SolidBrush(Color.White), e.Bounds)
+                e.Graphics.FillRectangle(Brushes.White, e.Bounds)
 
                 ' Draw the text on
-                e.Graphics.DrawString(curItem, New Font(e.Font, FontStyle.Bold), New SolidBrush(Color.Black), e.Bounds)
+                Using boldFont As New Font(e.Font, FontStyle.Bold)
+                    e.Graphics.DrawString(curItem, boldFont, Brushes.Black, e.Bounds)
+                End Using
             Else ' Else it isn't selected so draw the basics
                 e.DrawBackground()
                 e.Graphics.DrawString(curItem, e.Font, Brushes.Black, e.Bounds)
@@ -643,6 +645,7 @@ Public Class frmWizardSelSpessore_WaterJet
             Dim MyPen As Pen
             MyPen = New Pen(System.Drawing.Color.Black)
             e.Graphics.DrawRectangle(MyPen, e.Bounds)
+            MyPen.Dispose()
         End If
 
     End Sub
