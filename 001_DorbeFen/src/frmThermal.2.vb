@@ -96,7 +96,7 @@ Partial Friend Class frmThermal
         ' Pending edits are either saved or overwritten by the factory data before the new process
         ' replaces the screen.
         If VerificaSeDatiSonoCambiati_Thermal() = True Then
-            If MsgBox(MsgDatiCambiati, MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgAttenzione) = MsgBoxResult.Yes Then
+            If MsgBox(MsgDatiCambiati, MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgAttenzione) = MsgBoxResult.Yes Then
                 SalvaProcessoAttuale_Thermal()
             Else
                 RipristinaDatiFactory_Thermal()
