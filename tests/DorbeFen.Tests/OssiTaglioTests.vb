@@ -112,6 +112,35 @@ Public Class OssiTaglioTests
     End Sub
 
     <Fact>
+    Public Sub EliminaIlPrimoSpessoreDellaLista()
+        ' 5mm is H10005, the first process of the list: the screen must move off the deleted thickness.
+        Dim sPrima As String = File.ReadAllText(sUsr)
+        Spessore("5")
+        Esegui(Sub() frmOssiTaglio1.ActiveControl = frmOssiTaglio1.cbSpessore)
+        Dim t = Task.Run(Sub() Premi(frmOssiTaglio1, Keys.F4))
+        Assert.True(Aspetta(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Visible AndAlso f.GetType.Name = "MessageBoxForm")))
+        Esegui(Sub()
+                   Dim f = Application.OpenForms.Cast(Of Form).First(Function(x) x.GetType.Name = "MessageBoxForm")
+                   f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+               End Sub)
+        Assert.True(t.Wait(Attesa))
+        Assert.Null(Record("Spessore_5"))
+        Assert.DoesNotContain(" - 5mm", Leggi(Function() frmOssiTaglio1.txtProcesso.Text))
+        Assert.DoesNotContain("Spessore=5", File.ReadAllLines(Path.Combine(Cartella, "Configuration", "OssiTaglio.ini")))
+
+        ' 5 goes back as the operator adds it, and the file as it was, for the other cases.
+        t = Task.Run(Sub() Premi(frmOssiTaglio1, Keys.F3))
+        Dim dlg = Dialogo(Of frmSelezionaItem)()
+        Esegui(Sub()
+                   dlg.cbElementi.SelectedItem = "5"
+                   dlg.butAggiungi.PerformClick()
+               End Sub)
+        Assert.True(t.Wait(Attesa))
+        File.WriteAllText(sUsr, sPrima)
+        Spessore("10")
+    End Sub
+
+    <Fact>
     Public Sub InvioDaBottone()
         Spessore("10")
         Assert.True(Aspetta(Function() frmOssiTaglio1.butInviaDati.Enabled))
