@@ -64,6 +64,24 @@ Public Class SistemaTests
     End Sub
 
     <Fact>
+    Public Sub PresenteSiAbilitaIPassaggi()
+        ' "SI" in DorbeFen.ini is taken as present like "YES": the switch buttons follow bits 512 and 256.
+        Esegui(Sub()
+                   ArrayOssiTaglio.Presente = "SI"
+                   tArray_WaterJet.Presente = "SI"
+               End Sub)
+        Try
+            Plc(1, 1 Or 256 Or 512)
+            Assert.True(Aspetta(Function() frmPlasmaHyper1.butOssiTaglio.Enabled And frmPlasmaHyper1.butWaterJet.Enabled))
+        Finally
+            Esegui(Sub()
+                       ArrayOssiTaglio.Presente = "YES"
+                       tArray_WaterJet.Presente = "YES"
+                   End Sub)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub OperatorePassaTraPlasmaOssitaglioWaterjet()
         Plc(1, 1 Or 256 Or 512 Or 1024)
         Assert.True(Aspetta(Function() frmPlasmaHyper1.Visible And frmPlasmaHyper1.butOssiTaglio.Enabled))
