@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Stand-in for the COM class Scripting.FileSystemObject (scrrun.dll), which frmWaterJet.3.vb makes
+' Stand-in for the COM class Scripting.FileSystemObject (scrrun.dll), which frmWaterJet.FileFac.vb makes
 ' with CreateObject("Scripting.FileSystemObject"). Mono's CreateObject finds a class by its full
 ' name in the assemblies beside the exe, so the namespace and class name are the ProgId.
 

@@ -1,6 +1,6 @@
 /* Stand-in for the Windows user32.dll functions DorbeFen calls (GENERALI.VB:36-56): the forms'
    drag by the client area (ReleaseCapture + SendMessage WM_NCLBUTTONDOWN, HTCAPTION), the style
-   test of the grid dialogs (GetWindowLong), IsIconic (frmTrace) and SetWindowPos (Generali.2.vb,
+   test of the grid dialogs (GetWindowLong), IsIconic (frmTrace) and SetWindowPos (Generali.FileConfig.vb,
    SetTopmostWindow). */
 #include <X11/Xlib.h>
 #include <unistd.h>
