@@ -5,9 +5,6 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Module Generali
 
 
-    ''' <summary>
-    ''' Single-bit masks in the same form as the literal masks below: 2^5 = 32 and 2^13 = 8192.
-    ''' </summary>
 
     ' indirizzi ingressi
 

@@ -10,10 +10,6 @@ Imports WaterJetGlobal
 
 Partial Module Generali
 
-    ''' <summary>
-    ''' These are single-bit values, 2^5 and 2^13, passed to the bit checks like the literal bits 1
-    ''' to 32768.
-    ''' </summary>
 
     '******************************************************************************************************
     '*                          GESTIONE DEL PULSANTE SALVA E RESETTA DATI HYPERTHERM                     *

@@ -5,9 +5,6 @@ Option Explicit On
 Imports Microsoft.VisualBasic.Compatibility
 Partial Module Generali
 
-    ''' <summary>
-    ''' Control-bit masks are single-bit values: 32 = 2^5, 8192 = 2^13.
-    ''' </summary>
 
     ''-------------------------------------------------------------
     ''Routine di gestione dello scambio dati per Hyper XPR

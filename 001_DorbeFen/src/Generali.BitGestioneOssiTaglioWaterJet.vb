@@ -12,9 +12,6 @@ Partial Module Generali
 
 #Region "Definizione Maschere Automatica"
 
-	''' <summary>
-	''' Single-bit masks: 32 is 2^5 and 8192 is 2^13, like the other values passed to BIT_IN_Chk.
-	''' </summary>
 
 #End Region
 
