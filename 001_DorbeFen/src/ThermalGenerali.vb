@@ -1024,7 +1024,7 @@ Module ThermalGenerali
                 If sFunzH <> "" Then .tComando(nPosFree).sFunzH = sFunzH
 
                 If .pFree = MAX_CMD_T Then
-                    .pFree = CShort(1)
+                    .pFree = 1
                 Else
                     .pFree = CShort(.pFree + 1)
                 End If
