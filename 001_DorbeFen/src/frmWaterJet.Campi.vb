@@ -344,16 +344,7 @@ Partial Friend Class frmWaterJet
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
         If KeyCode = System.Windows.Forms.Keys.Return AndAlso BIT_IN_Chk(4) = 1 Then
-            frmWaterSelTipo.ShowDialog()
-
-            With tTipoInizioTaglio
-                ' Same comparison as the click handler.
-                If tArrayDati_WaterJet.USR.Dati(1) <> .nIndexMode Or tArrayDati_WaterJet.USR.Dati(2) <> .tStandard.nIndex Or tArrayDati_WaterJet.USR.Dati(3) <> tArrayDati_WaterJet.FAC.Dati(3) Or tArrayDati_WaterJet.USR.Dati(4) <> tArrayDati_WaterJet.FAC.Dati(4) Or tArrayDati_WaterJet.USR.Dati(5) <> tArrayDati_WaterJet.FAC.Dati(5) Or tArrayDati_WaterJet.USR.Dati(6) <> tArrayDati_WaterJet.FAC.Dati(6) Or tArrayDati_WaterJet.USR.Dati(7) <> tArrayDati_WaterJet.FAC.Dati(7) Or tArrayDati_WaterJet.USR.Dati(8) <> tArrayDati_WaterJet.FAC.Dati(8) Then
-                    txtTipoInizioTaglio.ForeColor = System.Drawing.ColorTranslator.FromOle(255)
-                Else
-                    txtTipoInizioTaglio.ForeColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
-                End If
-            End With
+            txtTipoInizioTaglio_Click(txtTipoInizioTaglio, New System.EventArgs())
         Else
             KeyCode = 0
             Exit Sub
