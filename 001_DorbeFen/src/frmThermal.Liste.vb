@@ -192,7 +192,7 @@ Partial Friend Class frmThermal
 
         'PRESSIONE PROTEZIONE PLASMA
         'controllo se il gas di protezione (terzo gas) e oxigen, in questo caso uso la pressione gph,altrimeti psi/bar
-        If sArrayProcess.sParam10496.sData(2) <> "" AndAlso CDbl(sArrayProcess.sParam10496.sData(2)) = 10 Then
+        If CDbl(sArrayProcess.sParam10496.sData(2)) = 10 Then
             szValue1 = sArrayProcess.sParam14848.sData(0)
             If szValue1 <> "" Then szValue1 = CStr(CDbl(szValue1) / 10)
 
