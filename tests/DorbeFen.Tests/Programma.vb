@@ -136,6 +136,12 @@ Public Module Utente
         Esegui(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)}))
     End Sub
 
+    ''' <summary>Answers the message box the program shows with its button of text sBottone.</summary>
+    Public Sub Rispondi(ByVal sBottone As String)
+        Assert.True(Aspetta(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Visible AndAlso f.GetType.Name = "MessageBoxForm")))
+        Esegui(Sub() Application.OpenForms.Cast(Of Form).First(Function(x) x.GetType.Name = "MessageBoxForm").Controls.OfType(Of Button).First(Function(b) b.Text = sBottone).PerformClick())
+    End Sub
+
     ''' <summary>The modal dialog T the program opened, once it shows (the click that opened it runs on a task).</summary>
     Public Function Dialogo(Of T As Form)() As T
         Assert.True(Aspetta(Function() Application.OpenForms.OfType(Of T).Any(Function(f) f.Visible)), GetType(T).Name)

@@ -58,6 +58,19 @@ Public Class WaterJetTests
         Assert.Equal(sMateriale & "|" & sSpessore, Leggi(Function() frmWaterJet1.txtMateriale.Text & "|" & frmWaterJet1.txtSpessore.Text))
     End Sub
 
+    ''' <summary>Steel of thickness sSpessore with a parameter start type, and the dwell dialog that its
+    ''' Parameter button opens; dp runs on until the dialog closes.</summary>
+    Private Function ApreTempi(ByVal sSpessore As String, ByRef dp As Task) As frmWaterSelTempi
+        Scegli("Steel", sSpessore)
+        Dim t As Task = Nothing
+        Dim dt = Apre(Of frmWaterSelTipo)(frmWaterJet1.txtTipoInizioTaglio, t)
+        Clicca(dt.labTipoParam(2))
+        Esegui(Sub() dt.butApplica.PerformClick())
+        Assert.True(t.Wait(Attesa))
+        dp = Task.Run(Sub() Esegui(Sub() frmWaterJet1.butParameter.PerformClick()))
+        Return Dialogo(Of frmWaterSelTempi)()
+    End Function
+
     <Fact>
     Public Sub PlcMostraLoSchermo()
         ScriviWordPlc(100, 0)
@@ -112,14 +125,8 @@ Public Class WaterJetTests
 
     <Fact>
     Public Sub TipoInizioEParametri()
-        Scegli("Steel", "5")
-        Dim t As Task = Nothing
-        Dim dt = Apre(Of frmWaterSelTipo)(frmWaterJet1.txtTipoInizioTaglio, t)
-        Clicca(dt.labTipoParam(2))
-        Esegui(Sub() dt.butApplica.PerformClick())
-        Assert.True(t.Wait(Attesa))
-        Dim dp = Task.Run(Sub() Esegui(Sub() frmWaterJet1.butParameter.PerformClick()))
-        Dim ds = Dialogo(Of frmWaterSelTempi)()
+        Dim dp As Task = Nothing
+        Dim ds = ApreTempi("5", dp)
         Esegui(Sub()
                    ds.txtValueTempi(0).Text = "2,5"
                    ds.butApplica.PerformClick()
@@ -159,14 +166,8 @@ Public Class WaterJetTests
 
     <Fact>
     Public Sub TempoSvuotatoEInvio()
-        Scegli("Steel", "20")
-        Dim t As Task = Nothing
-        Dim dt = Apre(Of frmWaterSelTipo)(frmWaterJet1.txtTipoInizioTaglio, t)
-        Clicca(dt.labTipoParam(2))
-        Esegui(Sub() dt.butApplica.PerformClick())
-        Assert.True(t.Wait(Attesa))
-        Dim dp = Task.Run(Sub() Esegui(Sub() frmWaterJet1.butParameter.PerformClick()))
-        Dim ds = Dialogo(Of frmWaterSelTempi)()
+        Dim dp As Task = Nothing
+        Dim ds = ApreTempi("20", dp)
         Esegui(Sub()
                    ds.txtValueTempi(0).Text = ""
                    ds.AcceptButton.PerformClick()
