@@ -132,9 +132,12 @@ Public Module Utente
         Esegui(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty}))
     End Sub
 
-    Public Sub Premi(ByVal c As Control, ByVal k As Keys)
-        Esegui(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)}))
-    End Sub
+    ''' <summary>Key k pressed in c; the event's arguments tell what the handlers did with it.</summary>
+    Public Function Premi(ByVal c As Control, ByVal k As Keys) As KeyEventArgs
+        Dim e As New KeyEventArgs(k)
+        Esegui(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e}))
+        Return e
+    End Function
 
     ''' <summary>Answers the message box the program shows with its button of text sBottone.</summary>
     Public Sub Rispondi(ByVal sBottone As String)

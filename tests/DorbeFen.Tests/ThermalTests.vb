@@ -94,13 +94,6 @@ Public Class ThermalTests
         Return e.Handled
     End Function
 
-    ' The Delete key in a box; True when the box refuses it.
-    Private Shared Function Cancella(ByVal t As TextBox) As Boolean
-        Dim e As New KeyEventArgs(Keys.Delete)
-        Esegui(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {e}))
-        Return e.SuppressKeyPress
-    End Function
-
     <Fact>
     Public Sub AvvioCaricaLaTabellaEIlPlcMostraLoSchermo()
         Assert.True(Aspetta(Function() frmPlasmaThermal1.Visible))
@@ -176,8 +169,9 @@ Public Class ThermalTests
         Pronto(frmPlasmaThermal1.txtCorrenteArco(1))
         ScriviWordPlc(100, ABILITAZIONI And Not 4)
         Assert.True(Aspetta(Function() Not bPermettiModificaDati))
-        Dim bCorrente As Boolean = Cancella(Leggi(Function() frmPlasmaThermal1.txtCorrenteArco(1)))
-        Dim bAltezza As Boolean = Cancella(Leggi(Function() frmPlasmaThermal1.txtAltezzaTaglio(1)))
+        ' The Delete key in each box is refused.
+        Dim bCorrente As Boolean = Premi(Leggi(Function() frmPlasmaThermal1.txtCorrenteArco(1)), Keys.Delete).SuppressKeyPress
+        Dim bAltezza As Boolean = Premi(Leggi(Function() frmPlasmaThermal1.txtAltezzaTaglio(1)), Keys.Delete).SuppressKeyPress
         ScriviWordPlc(100, ABILITAZIONI)
         Assert.True(Aspetta(Function() bPermettiModificaDati))
         Assert.True(bCorrente)
