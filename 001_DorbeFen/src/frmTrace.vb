@@ -25,8 +25,8 @@ Friend Class frmTrace
     ''' </summary>
     Private Structure OPENFILENAME
         Dim lStructSize As Integer   'long
-        Dim hwndOwner As Integer       'long
-        Dim hInstance As Integer     'long
+        Dim hwndOwner As IntPtr       'handle
+        Dim hInstance As IntPtr     'handle
         Dim lpstrFilter As String
         Dim lpstrCustomFilter As String
         Dim nMaxCustFilter As Integer
@@ -41,8 +41,8 @@ Friend Class frmTrace
         Dim nFileOffset As Short ' integer
         Dim nFileExtension As Short ' integer
         Dim lpstrDefExt As String
-        Dim lCustData As Integer 'long
-        Dim lpfnHook As Integer 'long
+        Dim lCustData As IntPtr 'pointer-sized
+        Dim lpfnHook As IntPtr 'pointer
         Dim lpTemplateName As String
     End Structure
 
@@ -311,9 +311,9 @@ Friend Class frmTrace
         ' The extra Chr(0) added below ends the list.
         sFilter = "Files di LOG (*.log)" & Chr(0) & "*.log"
         With OFName
-            .lStructSize = 80
-            .hwndOwner = Me.Handle.ToInt32()
-            .hInstance = VB6.Support.GetHInstance.ToInt32
+            .lStructSize = System.Runtime.InteropServices.Marshal.SizeOf(OFName)
+            .hwndOwner = Me.Handle
+            .hInstance = VB6.Support.GetHInstance
             .lpstrFilter = sFilter & Chr(0)
             ' The dialog writes the chosen path into this buffer, and nMaxFile tells it how much
             ' room there is.

@@ -5,9 +5,9 @@
 
 /* OPENFILENAME as Mono lays out the structure of frmTrace. */
 typedef struct {
-    int lStructSize, hwndOwner, hInstance; char *lpstrFilter, *lpstrCustomFilter; int nMaxCustFilter, nFilterIndex;
+    int lStructSize; void *hwndOwner, *hInstance; char *lpstrFilter, *lpstrCustomFilter; int nMaxCustFilter, nFilterIndex;
     char *lpstrFile; int nMaxFile; char *lpstrFileTitle; int nMaxFileTitle; char *lpstrInitialDir, *lpstrTitle;
-    int flags; short nFileOffset, nFileExtension; char *lpstrDefExt; int lCustData, lpfnHook; char *lpTemplateName;
+    int flags; short nFileOffset, nFileExtension; char *lpstrDefExt; void *lCustData, *lpfnHook; char *lpTemplateName;
 } OPENFILENAME;
 
 int GetOpenFileNameA(OPENFILENAME *o)
