@@ -383,7 +383,7 @@ Partial Friend Class frmKjellberg
         If System.Drawing.ColorTranslator.ToOle(txtRitardoInserzioneHCS(Index).ForeColor) = &HFF Then
             'aggiorna db
             X = FindProcessIndexFULL_USR_Kjellberg(tArrayGeneratori_Kjellberg(Index - 1).sFunzioneH)
-            tDbKjellbergFULL.USR.sProcessi(X).sHeader.sAltTaglio = txtRitardoInserzioneHCS(Index).Text
+            tDbKjellbergFULL.USR.sProcessi(X).sHeader.sRitardoInserzioneHCS = txtRitardoInserzioneHCS(Index).Text
         End If
 
     End Sub
@@ -432,7 +432,7 @@ Partial Friend Class frmKjellberg
         If System.Drawing.ColorTranslator.ToOle(txtRitardoMovimentoHCS(Index).ForeColor) = &HFF Then
             'aggiorna db
             X = FindProcessIndexFULL_USR_Kjellberg(tArrayGeneratori_Kjellberg(Index - 1).sFunzioneH)
-            tDbKjellbergFULL.USR.sProcessi(X).sHeader.sAltTaglio = txtRitardoMovimentoHCS(Index).Text
+            tDbKjellbergFULL.USR.sProcessi(X).sHeader.sRitardoMovimentoHCS = txtRitardoMovimentoHCS(Index).Text
         End If
 
     End Sub
@@ -483,7 +483,7 @@ Partial Friend Class frmKjellberg
         If System.Drawing.ColorTranslator.ToOle(txtCorrenteSpigolo(Index).ForeColor) = &HFF Then
             'aggiorna db
             X = FindProcessIndexFULL_USR_Kjellberg(tArrayGeneratori_Kjellberg(Index - 1).sFunzioneH)
-            tDbKjellbergFULL.USR.sProcessi(X).sHeader.sAltTaglio = txtCorrenteSpigolo(Index).Text
+            tDbKjellbergFULL.USR.sProcessi(X).sHeader.sCornerCurrent = txtCorrenteSpigolo(Index).Text
         End If
 
     End Sub

@@ -166,6 +166,23 @@ Public Class KjellbergTests
     End Sub
 
     <Fact>
+    Public Sub RitardiHCSECorrenteSpigoloModificatiEInviati()
+        Scegli("H14000")
+        ' Each box, edited and left, keeps its value in its own field of the process, which F10 sends.
+        Esegui(Sub()
+                   With frmPlasmaKjellberg1
+                       For Each p In {(.txtRitardoInserzioneHCS(1), "2"), (.txtRitardoMovimentoHCS(1), "3"), (.txtCorrenteSpigolo(1), "90")}
+                           p.Item1.Text = p.Item2
+                           GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.Item1, {EventArgs.Empty})
+                       Next
+                   End With
+               End Sub)
+        Invia()
+        Assert.Equal({2.0, 3.0}, LeggiFloatPlc(303, 2))
+        Assert.Equal(90.0, LeggiR(1082))
+    End Sub
+
+    <Fact>
     Public Sub RichiestaDalPlc()
         Assert.True(Aspetta(AddressOf Libera))
         Esegui(Sub() Generali.PlcArea.UFloatWrite(300, New Double(16) {}, 17))
