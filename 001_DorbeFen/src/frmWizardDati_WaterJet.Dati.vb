@@ -47,6 +47,11 @@ Partial Friend Class frmWizardDati_WaterJet
 
 		ActControl = Me.ActiveControl
 
+		' The choices shown (by Load, or by the operator before a reactivation) are kept
+		' across the refill below.
+		Dim nTipo As Integer = cbTipoInizioTaglio.SelectedIndex
+		Dim nAbrasivo As Integer = cbAbrasivo.SelectedIndex
+
 		'resetta gli items della combo
 		Me.cbTipoInizioTaglio.Items.Clear()
 
@@ -57,6 +62,7 @@ Partial Friend Class frmWizardDati_WaterJet
 				cbTipoInizioTaglio.Items.Add(.sTipoInizioTaglio(i))
 			Next i
 		End With
+		cbTipoInizioTaglio.SelectedIndex = nTipo
 
 		'resetta gli items della combo
 		With tTipoAbrasivo
@@ -66,6 +72,7 @@ Partial Friend Class frmWizardDati_WaterJet
 				cbAbrasivo.Items.Add(.sTipoAbrasivoText(i))
 			Next i
 		End With
+		cbAbrasivo.SelectedIndex = nAbrasivo
 
 	End Sub
 	Private Sub frmWaterJetWizardDati_Deactivate(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Deactivate

@@ -350,6 +350,9 @@ Public Class WaterJetCopiaTests
         Dim dd = Dialogo(Of frmWizardDati_WaterJet)()
         ' Its activation shows the chosen thickness's data.
         Assert.True(Aspetta(Function() dd.labSpessore.Text = "15mm"))
+        ' Laying the texts of the start-type and abrasive boxes keeps the stored choices (2, 2).
+        Assert.True(Aspetta(Function() dd.cbAbrasivo.Items.Contains("With abrasive")))
+        Assert.Equal({"With dwell times", "With abrasive"}, Leggi(Function() {dd.cbTipoInizioTaglio.Text, dd.cbAbrasivo.Text}))
         Esegui(Sub() dd.txtPressioneDiTaglio.Text = "3777")
         Preme(dd.butSalvaDb)
         Risponde(7, True)
