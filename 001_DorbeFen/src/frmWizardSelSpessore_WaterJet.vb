@@ -174,9 +174,9 @@ Public Class frmWizardSelSpessore_WaterJet
 
                 ' dopo se non c'era prima qui lo inserisce in /RECOVERY
                 If Dir(szPathFAC, FileAttribute.Normal) <> "" Then
-                    If Dir(sDestPath_Recovery, FileAttribute.Normal) <> "" Then
-                        SetAttr(szPathFAC, FileAttribute.Normal)
-                    End If
+                    ' Read-only is cleared whether or not a recovery copy exists yet, as for the
+                    ' USR file above, so the FAC writes below go through.
+                    SetAttr(szPathFAC, FileAttribute.Normal)
                     If Dir(sDestPath_Recovery, FileAttribute.Normal) = "" Then
                         My.Computer.FileSystem.CopyFile(szPathFAC, sDestPath_Recovery)
                     End If

@@ -394,9 +394,12 @@ Public Class WaterJetEliminaTests
         Dim ds = Dialogo(Of frmWizardSelSpessore_WaterJet)()
         Assert.True(Aspetta(Function() ds.lbSpessori.Items.Count = 3 AndAlso ds.lbSpessori.Items.Contains("5")))
         Esegui(Sub() ds.lbSpessori.SelectedItem = "5")
+        ' A read-only FAC with no recovery copy yet is made writable before it is changed.
+        File.SetAttributes(Path.Combine(sDb, "Db Steel.FAC"), FileAttributes.ReadOnly)
         Preme(ds.butEliminaSpessore)
         Risponde(11, True)
         Assert.True(Aspetta(Function() Not ds.lbSpessori.Items.Contains("5")))
+        Assert.False(File.GetAttributes(Path.Combine(sDb, "Db Steel.FAC")).HasFlag(FileAttributes.ReadOnly))
         Assert.Null(Record("Db Steel.USR", "Spessore_5"))
         Assert.Equal("Item=10,20", Record("Db Steel.FAC", "Item"))
 
