@@ -74,8 +74,9 @@ Friend Class frmConvertCSV
         Me.txtProcessi.Text = 0
         ' This lets the reset counter show before the blocking file work starts.
         Windows.Forms.Application.DoEvents()
-        ' This rewrites XPR_CUTCHART.CSV in place, turning every comma into a dot, before
-        ' conversion reads it. Running the program again works on the already rewritten file.
+        ' This rewrites XPR_CUTCHART.CSV in place, turning every decimal comma into a dot (a
+        ' source separated by commas keeps them), before conversion reads it. Running the program
+        ' again works on the already rewritten file.
         CambiaSeparatoreDecimali(sFileCSV, sFileTMP1)
         'converte separatore da ; a ,
 
@@ -160,11 +161,15 @@ Friend Class frmConvertCSV
         AW = FreeFile()
         FileOpen(AW, sFileDst, OpenMode.Output, OpenAccess.Write, OpenShare.Default)
 
+        ' The field separator is the 13th character of the first line, as the conversion reads it:
+        ' commas become dots only when they are not the field separator.
+        SeparatoreCSV = ""
         Do While Not EOF(AR)
             sLineo = LineInput(AR)
+            If SeparatoreCSV = "" Then SeparatoreCSV = Mid(sLineo, 13, 1)
             lLen = Len(sLineo)
             For ContaCampi = 1 To lLen
-                If Mid(sLineo, ContaCampi, 1) = "," Then Mid(sLineo, ContaCampi, 1) = "."
+                If Mid(sLineo, ContaCampi, 1) = "," And SeparatoreCSV <> "," Then Mid(sLineo, ContaCampi, 1) = "."
             Next
 
             PrintLine(AW, sLineo)

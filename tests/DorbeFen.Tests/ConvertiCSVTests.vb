@@ -12,11 +12,12 @@ Imports System.Reflection
 Public Module Convertitore
 
     ''' <summary>Converts the sample CSV of build/sParte, with line sRiga added at its end if given,
-    ''' and returns the .FAC lines and the count shown.</summary>
-    Public Function Converti(ByVal sParte As String, ByVal sNome As String, Optional ByRef sProcessi As String = "", Optional ByVal sRiga As String = Nothing) As String()
+    ''' rewritten by fSorgente if given, and returns the .FAC lines and the count shown.</summary>
+    Public Function Converti(ByVal sParte As String, ByVal sNome As String, Optional ByRef sProcessi As String = "", Optional ByVal sRiga As String = Nothing, Optional ByVal fSorgente As Func(Of String, String) = Nothing) As String()
         Dim sExe As String = Path.Combine(Cartella, "..", "..", "..", sParte, "ConvertiCSV.exe")
         File.Copy(Path.Combine(Path.GetDirectoryName(sExe), sNome & ".CSV"), Path.Combine(Cartella, sNome & ".CSV"), True)
         If sRiga IsNot Nothing Then File.AppendAllText(Path.Combine(Cartella, sNome & ".CSV"), sRiga & vbLf)
+        If fSorgente IsNot Nothing Then File.WriteAllText(Path.Combine(Cartella, sNome & ".CSV"), fSorgente(File.ReadAllText(Path.Combine(Cartella, sNome & ".CSV"))))
         ' An old .FAC would make the converter ask before overwriting it.
         File.Delete(Path.Combine(Cartella, sNome & ".FAC"))
         Dim f As Form = Activator.CreateInstance(Assembly.LoadFrom(sExe).GetType("ConvertiCSV.frmConvertCSV"))
@@ -98,6 +99,12 @@ Public Class ConvertiCSV004Tests
         Assert.All(aFac, Sub(s) Assert.EndsWith(",0.3,0.5", s))
         Assert.Equal("2.3", aFac(1).Split(","c)(29))
         Assert.Equal(Tabella("DbHyperThermXPR", "XPR_CUTCHART"), aFac)
+    End Sub
+
+    <Fact>
+    Public Sub SorgenteSeparataDaVirgole()
+        ' A source whose fields are separated by "," (decimals by ".") gives the same table.
+        Assert.Equal(Tabella("DbHyperThermXPR", "XPR_CUTCHART"), Converti("004_ConvertiCSV", "XPR_CUTCHART", fSorgente:=Function(s) s.Replace(",", ".").Replace(";", ",")))
     End Sub
 
     <Fact>
