@@ -338,7 +338,7 @@ Friend Class frmTimerSistema
                                 ' GeneratoreAttivo, and section "Generatore n", key FunzioneH, are
                                 ' written to the console's ini file.
                                 tArrayGeneratori_Kjellberg(IN_TECNOLOGIA_DATI - 1).bInizializzato = True
-                                DatiInviati_Kjellberg(IN_TECNOLOGIA_DATI) = tArrayGeneratori_Kjellberg(IN_TECNOLOGIA_DATI - 1)
+                                DatiInviati_Kjellberg(IN_TECNOLOGIA_DATI - 1) = tArrayGeneratori_Kjellberg(IN_TECNOLOGIA_DATI - 1)
 
                                 NomeTab = "Generale"
                                 Chiave = "GeneratoreAttivo"

@@ -194,6 +194,8 @@ Public Class KjellbergTests
         Assert.Equal({1, 14000}, {LeggiWordPlc(122), LeggiWordPlc(123)})
         Assert.Equal(2000.0, LeggiFloatPlc(300, 1)(0))
         Assert.Equal(130.0, LeggiR(1080))
+        ' The sent process is kept in generator 1's slot of the last sent data.
+        Assert.Equal("14000", Leggi(Function() DatiInviati_Kjellberg(0).sFunzioneH))
         ScriviWordPlc(100, BIT)
         Assert.True(Aspetta(Function() (LeggiWordPlc(120) And 64) = 0))
     End Sub
