@@ -1400,7 +1400,7 @@ Friend Class frmTimerSistema
         If bSuspended Then
             Exit Sub
         Else
-
+            bSuspended = True
         End If
 
         EseguiComando_HyperXPR()
