@@ -149,7 +149,7 @@ Friend Class frmTimerSistema
                 nCommDeviceTimer = 0
                 ' The loop sets iGeneratoreCom to 1 and leaves only when slot 0 is marked present.
                 ' Sub_Main ends the program when a second generator is configured for console K,
-                ' so this sequence works on generator 1 alone.
+                ' or the first is not, so this sequence works on generator 1 alone.
                 Do
                     iGeneratoreCom = 1
                 Loop Until tArrayGeneratori_Kjellberg(iGeneratoreCom - 1).bPresente
@@ -2074,8 +2074,8 @@ Friend Class frmTimerSistema
                 LeggiFileConfig_Kjellberg()
 
                 ' Only one generator is allowed for console K, and the state machine in
-                ' tmrSistema_Kjellberg works on generator 1 alone.
-                If tArrayGeneratori_Kjellberg(1).bPresente Then
+                ' tmrSistema_Kjellberg works on generator 1 alone, which must then be present.
+                If tArrayGeneratori_Kjellberg(1).bPresente Or Not tArrayGeneratori_Kjellberg(0).bPresente Then
                     MsgBox("Only one Kjellberg generator is Allowed", MsgBoxStyle.Exclamation, "WARNING")
                     End
                 End If
