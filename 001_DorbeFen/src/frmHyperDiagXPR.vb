@@ -135,9 +135,9 @@ Friend Class frmHyperDiagXPR
             ' Hide keeps this instance alive; closing it would run FormClosed and close the other
             ' open forms.
             Me.Hide()
+            ' Pairs with BIT_OUT_Set in Activated. 16384 is bit 14 (&H4000).
+            BIT_OUT_Clr(16384) 'Abilita lato operatore su modulo
         End If
-        ' Runs on both branches and pairs with BIT_OUT_Set in Activated. 16384 is bit 14 (&H4000).
-        BIT_OUT_Clr(16384) 'Abilita lato operatore su modulo
     End Sub
 
 

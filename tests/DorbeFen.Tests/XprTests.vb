@@ -261,6 +261,27 @@ Public Class XprTests
     End Sub
 
     <Fact>
+    Public Sub ChiusuraRifiutataDuranteIlTest()
+        ApriDiagnostica()
+        Premi(frmHyperDiagXPR1, Keys.F1)
+        ScriviWordPlc(103, 672)
+        Assert.True(Aspetta(Function() LeggiWordPlc(123) = 0 And tComandiDaInviare_HyperXPR.nComandiPresenti = 0))
+        ' F10 while the test runs: the window stays open, and the PLC still sees the operator in it.
+        Dim tk = Task.Run(Sub() Premi(frmHyperDiagXPR1, Keys.F10))
+        Rispondi("OK")
+        Assert.True(tk.Wait(Attesa))
+        Attendi(1000)
+        Assert.True(Leggi(Function() frmHyperDiagXPR1.Visible))
+        Dim nNotifiche As Integer = LeggiWordPlc(120)
+        Premi(frmHyperDiagXPR1, Keys.F1)
+        ScriviWordPlc(103, 673)
+        Assert.True(Aspetta(Function() LeggiWordPlc(123) = 0 And tComandiDaInviare_HyperXPR.nComandiPresenti = 0))
+        ScriviWordPlc(103, 0)
+        ChiudiDiagnostica()
+        Assert.NotEqual(0, nNotifiche And 16384)
+    End Sub
+
+    <Fact>
     Public Sub InfoGuasto()
         ScriviWordPlc(201, 24)
         ApriDiagnostica()
