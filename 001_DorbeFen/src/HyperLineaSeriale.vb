@@ -148,6 +148,7 @@ Module HyperLineaSeriale
             Case Cmd_MANUAL_PUMP_CONTROL
                 sCmdName = "MANUAL_PUMP_CONTROL"
                 nLen = 8
+                sCorpo = sCorpo & sDati(0)
 
             Case Cmd_READ_GAS_PRESSURES
                 sCmdName = "READ_GAS_PRESSURES"

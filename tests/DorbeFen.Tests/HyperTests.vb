@@ -448,4 +448,19 @@ Public Class HyperSerialeTests
         Assert.True(t.Wait(Attesa))
     End Sub
 
+    <Fact>
+    Public Sub DiagnosticaAccendeESpegneLaPompa()
+        Dim t As Task = Nothing
+        Dim f As frmHyperDiag = HyperTests.Apri(Of frmHyperDiag)(Keys.F5, t)
+        Assert.True(Aspetta(Function() f.txtST(1).Text = "3" And f.txtCS(1).Text = "1001" And f.butTestPompa.Enabled))
+        ' From idle the pump goes on (data 1) and the state becomes 22; from 22 it goes off (data 0).
+        Esegui(Sub() f.butTestPompa.PerformClick())
+        Assert.True(Aspetta(Function() f.txtST(1).Text = "22"))
+        Esegui(Sub() f.butTestPompa.PerformClick())
+        Assert.True(Aspetta(Function() f.txtST(1).Text = "3"))
+        Premi(f, Keys.F10)
+        Assert.True(t.Wait(Attesa))
+        Assert.Matches("RX >0711C9<(.|\n)*RX >0710C8<", g.Dispositivo)
+    End Sub
+
 End Class
