@@ -289,6 +289,7 @@ Module HyperLineaSeriale
             Case Cmd_READ_ERROR_LOG
                 Call Send_READ_ERROR_LOG()
             Case Cmd_LAST_ERROR
+                Call Send_LAST_ERROR()
         End Select
     End Sub
 
